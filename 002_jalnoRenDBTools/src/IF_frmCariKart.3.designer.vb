@@ -1,0 +1,4 @@
+Partial Class IF_frmCariKart
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

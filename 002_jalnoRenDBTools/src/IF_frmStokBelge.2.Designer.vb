@@ -1,0 +1,67 @@
+Partial Class IF_frmStokBelge
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ALTISKTUTARRADIO As System.Windows.Forms.RadioButton
+    Friend WithEvents ALTISKORANRADIO As System.Windows.Forms.RadioButton
+    Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl30 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtToplamKalemIskOran As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtToplamKalemIskTutar As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAltMasraf As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAltIskOran As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtAltIskTutar As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtGenelToplam As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtToplamKDV As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAraToplam As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TxtToplamIskonto As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAnaToplam As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SimpleButton4 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents CARIISK3 As System.Windows.Forms.Label
+    Friend WithEvents CARIISK2 As System.Windows.Forms.Label
+    Friend WithEvents CARIISK1 As System.Windows.Forms.Label
+    Friend WithEvents FRMKAPAT As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents IND As System.Windows.Forms.Label
+    Friend WithEvents BARKODLBL As System.Windows.Forms.Label
+    Friend WithEvents txtKurORJ As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CARIIND As System.Windows.Forms.Label
+    Friend WithEvents txtIrsaliyeSeri As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtIslemTipi As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBelgeSeri As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtEvrakTipi As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtIrsaliyeTarihi As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtBelgeTarihi As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents txtKurEX As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOK3 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtOK2 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtOK1 As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtParaBirimi As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPersonelAdi As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtKasa As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents txtSube As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class IF_frmStokBelge
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtIrsaliyeNo As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtBelgeNo As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCariKodu As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtCariAdi As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents BelgeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents İşlemlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AraçlarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BilgiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BelgeKopyalaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BelgeAyarlarıToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BelgeYazdırToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BelgeyiİptalEtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CariDüzenleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StokDüzenleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AltBelgelerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GörünümToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BelgeKalemleriDüzenleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GörünümüKaydetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SeçiliSatırlarıSilToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeçiliDeğeriYayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiyatDeğiştirToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiyatUygulaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiyatUygulaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiyatUygulaToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlışFiyatıUygulaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HesapMakinesiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnKAPAT As System.Windows.Forms.Button
+    Friend WithEvents AltBelgelerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KarZararAnaliziToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FiyatAnaliziToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnvanterBilgisiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DövizKurlarıToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ÖdemeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FaturaKapatmaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents StokKartDetaylarıToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SeçiliDeğeriYayToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class

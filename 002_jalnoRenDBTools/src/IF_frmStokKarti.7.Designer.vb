@@ -1,0 +1,70 @@
+Partial Class IF_frmStokKarti
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl28 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnStokKoduUret As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BTN_IPTAL As DevExpress.XtraEditors.SimpleButton
+
+    Friend WithEvents LBL_SECILENSEHIR As System.Windows.Forms.Label
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents SSONSERINO As System.Windows.Forms.Label
+    Friend WithEvents SONSERINO As System.Windows.Forms.Label
+    Friend WithEvents ILCEKODU As System.Windows.Forms.Label
+    Friend WithEvents SEHIRKODU As System.Windows.Forms.Label
+    Friend WithEvents CARITIPIKODU As System.Windows.Forms.Label
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl15 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl14 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl13 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl18 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl16 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl20 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TXT_PRIM As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TXT_TEMINSURESI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TXT_GARANTI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TXT_OPSIYON As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TXT_RAFOMRU As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl25 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl21 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl28 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl27 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl29 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TEMINEDILENFIRMAGD As DevExpress.XtraGrid.GridControl
+    Friend WithEvents TEMINEDILENFIRMAGW As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GroupControl30 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents BTN_TEFSIL As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents BTN_TEFEKLE As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl23 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents AKTARGD As DevExpress.XtraGrid.GridControl
+    Friend WithEvents AKTARGW As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents KATARIHI As System.Windows.Forms.Label
+    Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents BirimDüzenleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VarsayılanBirimOlarakSeçToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TXT_KDVDEPARTMANI As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents TXT_KATEGORI As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents TXT_MARKA As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton8 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton9 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents URUNKATEGORIGD As DevExpress.XtraGrid.GridControl
+    Friend WithEvents URUNKATEGORIGW As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents BENZERURUNGD As DevExpress.XtraGrid.GridControl
+    Friend WithEvents BENZERURUNGW As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GroupControl42 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SimpleButton10 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnUrunEkle As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnUrunSil As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton15 As DevExpress.XtraEditors.SimpleButton
+End Class
