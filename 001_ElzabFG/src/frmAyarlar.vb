@@ -1,7 +1,8 @@
 Imports System.Text.RegularExpressions
 Public Class frmAyarlar
     Private Sub frmAyarlar_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-
+        OleHelper.UDLFile = "Data\connection.udl"
+        yenile()
     End Sub
 
     Sub yenile()

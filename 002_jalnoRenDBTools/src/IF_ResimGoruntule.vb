@@ -1,4 +1,4 @@
-Public Class IF_ResimGoruntule
+Partial Public Class IF_ResimGoruntule
 
     Private Sub RESIM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()

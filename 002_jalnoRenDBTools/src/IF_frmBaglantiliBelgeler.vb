@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports DevExpress.XtraGrid.Views.Grid
 
-Public Class IF_frmBaglantiliBelgeler
+Partial Public Class IF_frmBaglantiliBelgeler
 
     Private Sub GörünümüDüzenleToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GörünümüDüzenleToolStripMenuItem.Click
         BaglantiliBelgelerGW.ShowCustomization()

@@ -1,5 +1,5 @@
 Imports System.Data.OleDb
-Public Class IF_frmBarkodUretSablon
+Partial Public Class IF_frmBarkodUretSablon
     Private Shared Function GetCn() As OleDb.OleDbConnection
         Dim con As New OleDb.OleDbConnection("File Name = " + OleHelper.UDLFile)
         Dim cmd As New OleDbCommand

@@ -1,7 +1,7 @@
 Imports DevExpress.XtraBars
 Imports DevExpress.XtraBars.Navigation
 Imports System.Data.OleDb
-Public Class IF_frmBelgeKopyala
+Partial Public Class IF_frmBelgeKopyala
     Private Sub frmBelgeKopyala_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Every close, including İptal and the window's close box, reports OK to the caller, so
         ' the caller cannot tell from DialogResult whether a copy was made.

@@ -6,7 +6,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' Edits one credit card line of a customer slip, keyed by IND, and its row in
 ''' TBLKREDIKARTIHAREKETLERI.
 ''' </summary>
-Public Class IF_frmBordroKrediKartDuzenle
+Partial Public Class IF_frmBordroKrediKartDuzenle
     Dim cn As OleDbConnection = New OleDbConnection("File Name = " & OleHelper.UDLFile) : Dim cmd As New OleDbCommand
     Dim dr As OleDbDataReader : Dim com As OleDbCommand
 

@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports System.Windows.Forms.MessageBox
 
-Public Class IF_frmBordroSenetDuzenle
+Partial Public Class IF_frmBordroSenetDuzenle
 
     Dim cn As New OleDbConnection("File Name = " & OleHelper.UDLFile)
     Dim cmd As New OleDbCommand

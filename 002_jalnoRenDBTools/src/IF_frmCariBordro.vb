@@ -15,8 +15,6 @@ Partial Public Class IF_frmCariBordro
     ''' </summary>
     Private components As System.ComponentModel.IContainer
 
-    Friend WithEvents BelgeyiİptalEtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents İşlemlerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents txtIrsaliyeTarihi As DevExpress.XtraEditors.DateEdit
     Friend WithEvents txtBelgeTarihi As DevExpress.XtraEditors.DateEdit
     Friend WithEvents txtKurEX As DevExpress.XtraEditors.TextEdit

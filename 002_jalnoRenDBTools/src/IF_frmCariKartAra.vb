@@ -1,6 +1,6 @@
 Imports DevExpress.Utils
 Imports System.Data.OleDb
-Public Class IF_frmCariKartAra
+Partial Public Class IF_frmCariKartAra
 
     ''' <summary>
     ''' These are filled only by the "Belge Kopyala" and "E-Dönüşüm Cari Kart Seç" branches. Every

@@ -1,7 +1,7 @@
 Imports System.ServiceModel
 Imports System.Data.OleDb
 Imports Microsoft.Win32
-Public Class IF_frmCariVirman
+Partial Public Class IF_frmCariVirman
     ''' <summary>
     ''' This holds "EVET" once the voucher has been stored or deleted in this session.
     ''' </summary>

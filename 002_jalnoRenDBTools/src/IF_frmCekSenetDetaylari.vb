@@ -1,7 +1,7 @@
 Imports System.Data.OleDb
 Imports DevExpress.XtraEditors
 
-Public Class IF_frmCekSenetDetaylari
+Partial Public Class IF_frmCekSenetDetaylari
     Private KAYITTIPI As String
     ''' <summary>
     ''' Builds a connection from the UDL file named by OleHelper.UDLFile. It is returned unopened,

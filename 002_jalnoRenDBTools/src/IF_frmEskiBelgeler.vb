@@ -1,4 +1,4 @@
-Public Class IF_frmEskiBelgeler
+Partial Public Class IF_frmEskiBelgeler
 
     Private Sub btnKapat_Click(sender As Object, e As EventArgs) Handles btnKapat.Click
         Me.Close()

@@ -1,6 +1,6 @@
 Imports DevExpress.XtraSplashScreen
 
-Public Class IF_frmExcelBelgeImport
+Partial Public Class IF_frmExcelBelgeImport
     ''' <summary>
     ''' This one connection is shared by every command below. Each Open is paired with a Close on
     ''' both the success and the catch path, because opening a connection that is already open

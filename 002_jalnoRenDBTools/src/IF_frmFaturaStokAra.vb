@@ -8,7 +8,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 ''' ISLEMTIPI, CARIIND and CARIISK1-3 before searching. The search methods and STOKEKLE read their
 ''' context only from these labels.
 ''' </summary>
-Public Class IF_frmFaturaStokAra
+Partial Public Class IF_frmFaturaStokAra
     ''' <summary>
     ''' These Secilen fields are filled only in the "E-Dönüşüm Stok Kart Seç" mode of STOKEKLE. In
     ''' every other mode they keep their defaults.

@@ -5,7 +5,7 @@ Imports Microsoft.Win32
 ''' Lists the movements of the item in STOKIND, newest document date first. The filter choices are
 ''' stored per user under HKEY_CURRENT_USER, while the grid layout is a single file.
 ''' </summary>
-Public Class IF_frmFiyatAnalizi
+Partial Public Class IF_frmFiyatAnalizi
 
     ''' <summary>
     ''' The caller opens and closes the returned connection.

@@ -1,4 +1,4 @@
-Public Class IF_frmMuadilBarkodEkle
+Partial Public Class IF_frmMuadilBarkodEkle
     Dim DOGRUBARKOD As String
 
     ''' <summary>

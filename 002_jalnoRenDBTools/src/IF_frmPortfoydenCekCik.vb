@@ -1,6 +1,6 @@
 Imports System.Data.Oledb
 
-Public Class IF_frmPortfoydenCekCik
+Partial Public Class IF_frmPortfoydenCekCik
 
     ''' <summary>
     ''' Set by the caller. Written as CARIIND on both new rows.

@@ -15,7 +15,7 @@ Imports DevExpress.Data.Filtering
 ''' Lists notes still in the portfolio and endorses the checked ones to voucher IND of customer
 ''' CARIIND.
 ''' </summary>
-Public Class IF_frmPortfoydenSenetCik
+Partial Public Class IF_frmPortfoydenSenetCik
     ''' <summary>
     ''' The caller must set CARIIND and IND before confirming. Both default to "0" and are written
     ''' unchanged into every row this form inserts.

@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 ''' Shows one stock item's option values. Every grid edit, insert and delete goes to the database
 ''' straight away, so Kaydet and İptal only close the form.
 ''' </summary>
-Public Class IF_frmSecenekDegerleri
+Partial Public Class IF_frmSecenekDegerleri
     ''' <summary>
     ''' Holds the last option type name picked in the combo.
     ''' </summary>

@@ -4,7 +4,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraEditors.Repository
 Imports DevExpress.XtraEditors
 
-Public Class IF_frmSecenekTipiTanimlari
+Partial Public Class IF_frmSecenekTipiTanimlari
 
 
     ''' <summary>

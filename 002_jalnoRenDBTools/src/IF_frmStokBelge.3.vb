@@ -39,7 +39,7 @@ Partial Public Class IF_frmStokBelge
                                                               "GERCEKTOPLAM-((GERCEKTOPLAM*(SELECT TOP 1 ALTISKORAN FROM TBLFATBASLIK WHERE IND = HR.BELGEIND))/100) AS ENGERCEKTOPLAM," &
                                                               "((GERCEKTOPLAM-((GERCEKTOPLAM*(SELECT TOP 1 ALTISKORAN FROM TBLFATBASLIK WHERE IND = HR.BELGEIND))/100))*KDV)/100 AS KDVTUTAR," &
                                                               "(GERCEKTOPLAM-((GERCEKTOPLAM*(SELECT TOP 1 ALTISKORAN FROM TBLFATBASLIK WHERE IND = HR.BELGEIND))/100))+(((GERCEKTOPLAM-((GERCEKTOPLAM*(SELECT TOP 1 ALTISKORAN FROM TBLFATBASLIK WHERE IND = HR.BELGEIND))/100))*KDV)/100) AS KDVDAHILTUTAR " &
-                                                              "FROM TBL" & BelgeTipi_TABLO(Me.Text) & "HAREKET AS HR WHERE BELGEIND = '" & IND.Text & "'", "Tablo")
+                                                              "FROM TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "HAREKET AS HR WHERE BELGEIND = '" & IND.Text & "'", "Tablo")
             Try
                 FATURAGRIDVIEW.RestoreLayoutFromXml("View/Layout/" & Me.Text.ToLower.Replace("ü", "u").Replace("ğ", "g").Replace("ı", "i").Replace("ş", "s").Replace("ö", "o").Replace("ç", "c").Replace(" ", "") & ".idll")
             Catch ex As Exception
@@ -86,7 +86,7 @@ Partial Public Class IF_frmStokBelge
         'GERİYE DÖN
         Dim STOKSAYISI As Integer = 0
         Try
-            STOKSAYISI = Convert.ToInt32(OleHelper.GetDataValue("SELECT COUNT(STOKIND) AS SAYI FROM TBL" & BelgeTipi_TABLO(Me.Text) & "HAREKET WHERE BELGEIND = '" & Me.IND.Text & "'"))
+            STOKSAYISI = Convert.ToInt32(OleHelper.GetDataValue("SELECT COUNT(STOKIND) AS SAYI FROM TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "HAREKET WHERE BELGEIND = '" & Me.IND.Text & "'"))
         Catch ex As Exception
             STOKSAYISI = 0
         End Try
@@ -134,7 +134,7 @@ Partial Public Class IF_frmStokBelge
 #End Region
 
 #Region "StokHareket"
-                Dim GirenMi As Boolean = BelgeTipi_ALIS(Me.Text)
+                Dim GirenMi As Boolean = Belge.BelgeTipi_ALIS(Me.Text)
                 Me.FATURAGRIDVIEW.SelectAll()
                 Dim SELECTEDROWS() As Integer = Me.FATURAGRIDVIEW.GetSelectedRows
                 For Each rowHandle As Integer In SELECTEDROWS
@@ -211,7 +211,7 @@ Partial Public Class IF_frmStokBelge
 #End Region
 
 #Region "StokHareket"
-                Dim GirenMi As Boolean = BelgeTipi_ALIS(Me.Text)
+                Dim GirenMi As Boolean = Belge.BelgeTipi_ALIS(Me.Text)
                 Me.FATURAGRIDVIEW.SelectAll()
                 Dim SELECTEDROWS() As Integer = Me.FATURAGRIDVIEW.GetSelectedRows
                 For Each rowHandle As Integer In SELECTEDROWS
@@ -254,12 +254,12 @@ Partial Public Class IF_frmStokBelge
 
     Public Sub BelgeSil_SQL(_BelgeIND As Integer, _BelgeTipi As String)
         Try
-            OleHelper.ExecSQL("DELETE FROM TBL" & BelgeTipi_TABLO(Me.Text) & "BASLIK WHERE IND = '" & _BelgeIND & "'")
+            OleHelper.ExecSQL("DELETE FROM TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "BASLIK WHERE IND = '" & _BelgeIND & "'")
         Catch ex As Exception
 
         End Try
         Try
-            OleHelper.ExecSQL("DELETE FROM TBL" & BelgeTipi_TABLO(Me.Text) & "HAREKET WHERE BELGEIND = '" & _BelgeIND & "'")
+            OleHelper.ExecSQL("DELETE FROM TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "HAREKET WHERE BELGEIND = '" & _BelgeIND & "'")
         Catch ex As Exception
 
         End Try

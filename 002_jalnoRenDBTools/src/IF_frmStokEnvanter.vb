@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Caller sets STOKIND.Text (hidden) and MALINCINSI, then calls BILGILERIGETIR to fill the grid.
 ''' </summary>
-Public Class IF_frmStokEnvanter
+Partial Public Class IF_frmStokEnvanter
 
     Private Shared Function GetCn() As OleDb.OleDbConnection
 

@@ -1,4 +1,4 @@
-Public Class IF_frmStokTeminFirmaEkle
+Partial Public Class IF_frmStokTeminFirmaEkle
     Dim sql As String
     Dim sql2 As String
     Dim FIRMAKOD As String

@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 
-Public Class IF_frmTumBirimler
+Partial Public Class IF_frmTumBirimler
 
     ''' <summary>
     ''' Returns an unopened connection; the caller opens and closes it.

@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 Imports DevExpress.XtraPrinting.BarCode
-Public Class IF_frmYeniBirim
+Partial Public Class IF_frmYeniBirim
 
     Private DOGRUBARKOD As String
     ''' <summary>

@@ -89,6 +89,13 @@ Public Class OleHelper
     End Sub
 
     ''' <summary>
+    ''' A new connection through UDLFile, returned unopened.
+    ''' </summary>
+    Public Shared Function GetCn() As OleDbConnection
+        Return New OleDbConnection("File Name = " & UDLFile)
+    End Function
+
+    ''' <summary>
     ''' Each call opens and closes its own connection. Unlike ExecSQL and GetDataValue, nothing is
     ''' written to TBLLOG here.
     ''' </summary>

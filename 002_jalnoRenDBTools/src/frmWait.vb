@@ -1,0 +1,5 @@
+' Wait form shown by DevExpress SplashScreenManager.ShowForm(GetType(frmWait)) while long work runs.
+Partial Public Class frmWait
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
