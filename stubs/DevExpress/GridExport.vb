@@ -85,9 +85,9 @@ Namespace DevExpress.XtraGrid
             Dim parts As New Dictionary(Of String, String) From {
                 {"[Content_Types].xml", "<Types xmlns=""" & pkg & "content-types""><Default Extension=""rels"" ContentType=""application/vnd.openxmlformats-package.relationships+xml""/><Default Extension=""xml"" ContentType=""application/xml""/><Override PartName=""/xl/workbook.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.sheet.main+xml""/><Override PartName=""/xl/worksheets/sheet1.xml"" ContentType=""application/vnd.openxmlformats-officedocument.spreadsheetml.worksheet+xml""/></Types>"},
                 {"_rels/.rels", "<Relationships xmlns=""" & pkg & "relationships""><Relationship Id=""rId1"" Type=""" & rel & "/officeDocument"" Target=""xl/workbook.xml""/></Relationships>"},
-                {"xl/workbook.xml", New XElement(m + "workbook", New XAttribute(XNamespace.Xmlns + "r", rel), New XElement(m + "sheets", New XElement(m + "sheet", New XAttribute("name", sheetName), New XAttribute("sheetId", 1), New XAttribute(XName.Get("id", rel), "rId1")))).ToString()},
+                {"xl/workbook.xml", New XElement(m + "workbook", New XAttribute(XNamespace.Xmlns + "r", rel), New XElement(m + "sheets", New XElement(m + "sheet", New XAttribute("name", sheetName), New XAttribute("sheetId", 1), New XAttribute(XName.Get("id", rel), "rId1")))).ToString(SaveOptions.DisableFormatting)},
                 {"xl/_rels/workbook.xml.rels", "<Relationships xmlns=""" & pkg & "relationships""><Relationship Id=""rId1"" Type=""" & rel & "/worksheet"" Target=""worksheets/sheet1.xml""/></Relationships>"},
-                {"xl/worksheets/sheet1.xml", New XElement(m + "worksheet", rows).ToString()}}
+                {"xl/worksheets/sheet1.xml", New XElement(m + "worksheet", rows).ToString(SaveOptions.DisableFormatting)}}
             Using fs = File.Create(path), zip As New ZipArchive(fs, ZipArchiveMode.Create)
                 For Each p In parts
                     Using w As New StreamWriter(zip.CreateEntry(p.Key).Open(), New UTF8Encoding(False))

@@ -151,11 +151,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private _gen As Integer
         Private ReadOnly _selected As New HashSet(Of DataRow)
         Private _find As String = ""
+        Private _findShown As Boolean
         Private _editor As BaseEdit
         Private _editCol As GridColumn
         Private _editOld As String
         Private _custForm As XtraForm
-        Private _uiBusy As Boolean
+        Private _uiBusy, _inMouse, _uiPending As Boolean
         Protected _behavior As ColumnViewOptionsBehavior
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property OptionsFind As New ColumnViewOptionsFind
@@ -372,7 +373,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             CloseEditor()
             Dim gen = _gen
             Dim target = RowOf(rowHandle)
-            If (_focused = NewItemRowHandle AndAlso _newRow IsNot Nothing) OrElse (_dirty AndAlso RowOf(_focused) IsNot Nothing) Then
+            If _focused = NewItemRowHandle AndAlso Not _dirty AndAlso _newRow IsNot Nothing Then _newRow = Nothing : RefreshUI() ' an untouched new row is dropped
+            If _dirty AndAlso RowOf(_focused) IsNot Nothing Then
                 _dirty = False
                 RaiseEvent ValidateRow(Me, New ValidateRowEventArgs(_focused, RowOf(_focused)))
                 If gen <> _gen Then Return
@@ -467,15 +469,16 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub RemoveRows(rows As IEnumerable(Of DataRow))
             Dim list = rows.ToList()
             If list.Count = 0 Then Return
-            Dim wasFocused = _focused
+            Dim prev = _focused, keep = RowOf(_focused)
             For Each r In list
                 _selected.Remove(r)
                 _rows.Remove(r)
                 _table.Rows.Remove(r)
             Next
-            If wasFocused >= 0 Then _dirty = False : _focused = InvalidRowHandle
+            If list.Contains(keep) Then _dirty = False
+            _focused = If(keep IsNot Nothing AndAlso Not list.Contains(keep), HandleOf(keep), Normalize(prev))
             RefreshUI()
-            If wasFocused >= 0 Then SetFocusedCore(Normalize(wasFocused))
+            If _focused <> prev OrElse list.Contains(keep) Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
             RaiseEvent RowCountChanged(Me, EventArgs.Empty)
         End Sub
 
@@ -510,18 +513,20 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         ' ---- find panel ----
         Public Sub ShowFindPanel()
+            _findShown = True
             If GridControl Is Nothing Then Return
             GridControl.FindBox.Visible = True
             GridControl.FindBox.Focus()
         End Sub
 
         Public Sub HideFindPanel()
+            _findShown = False
             If GridControl IsNot Nothing Then GridControl.FindBox.Visible = False
         End Sub
 
         Public ReadOnly Property IsFindPanelVisible As Boolean
             Get
-                Return GridControl IsNot Nothing AndAlso GridControl.FindBox.Visible
+                Return _findShown
             End Get
         End Property
 
@@ -580,20 +585,26 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub ShowEditor(firstChar As String)
             Dim c = _focusedCol
             If _editor IsNot Nothing OrElse Not CanEdit(c) OrElse Box Is Nothing Then Return
-            Dim ed = GridEditors.Create(c.ColumnEdit)
-            If ed Is Nothing Then Return
-            Dim v = GetRowCellValue(_focused, c.FieldName)
-            ed.EditValue = If(v Is DBNull.Value, Nothing, v)
-            Dim ro = c.OptionsColumn.ReadOnly OrElse _behavior.ReadOnly
-            If ro Then GridEditors.SetReadOnly(ed)
-            _editOld = If(ed.EditValue, "").ToString()
-            If firstChar IsNot Nothing AndAlso Not ro Then ed.EditValue = firstChar
-            _editor = ed : _editCol = c
-            GridEditors.Hook(ed, c.ColumnEdit)
-            AddHandler ed.Leave, Sub(s, e) If _editor Is ed Then CloseEditor()
-            Dim ci = Box.Columns.IndexOf(Box.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) x.Tag Is c))
+            Dim ci = Box.Columns.Cast(Of DataGridViewColumn).Where(Function(x) x.Tag Is c).Select(Function(x) x.Index).DefaultIfEmpty(-1).First()
             Dim ri = UiIndex(_focused)
             If ci < 0 OrElse ri < 0 Then Return
+            Dim ed = TryCast(If(c.ColumnEdit, New RepositoryItemTextEdit).CreateEditor(), BaseEdit)
+            If ed Is Nothing Then Return
+            Dim v = GetRowCellValue(_focused, c.FieldName)
+            ' the cell's value goes in without raising the item's EditValueChanged, as in the real grid
+            Dim ev = GetType(RepositoryItem).GetField("EditValueChangedEvent", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim handlers = ev.GetValue(ed.Properties)
+            ev.SetValue(ed.Properties, Nothing)
+            Try
+                ed.EditValue = If(v Is DBNull.Value, Nothing, v)
+            Finally
+                ev.SetValue(ed.Properties, handlers)
+            End Try
+            _editOld = If(ed.EditValue, "").ToString()
+            If firstChar IsNot Nothing Then ed.EditValue = firstChar
+            _editor = ed : _editCol = c
+            ' leaving posts the value; button editors keep it open for their popups and dialogs
+            If Not TypeOf ed Is ButtonEdit Then AddHandler ed.Leave, Sub(s, e) If _editor Is ed Then CloseEditor()
             ed.Bounds = Box.GetCellDisplayRectangle(ci, ri, False)
             Box.Controls.Add(ed)
             ed.Focus()
@@ -733,7 +744,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler b.CellClick, AddressOf Box_CellClick
             AddHandler b.DoubleClick, Sub(s, e) RaiseDoubleClick()
             AddHandler b.KeyPress, AddressOf Box_KeyPress
-            AddHandler b.Scroll, Sub(s, e) HideEditor()
+            AddHandler b.Scroll, Sub(s, e) CloseEditor()
             AddHandler grid.FindBox.TextChanged, Sub(s, e) FindFilterText = grid.FindBox.Text
             RefreshUI()
         End Sub
@@ -750,6 +761,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         Private Sub RefreshUI()
             Dim b = Box
             If b Is Nothing OrElse b.View IsNot Me OrElse _initializing Then Return
+            If _inMouse Then ' inside the grid's own mouse handling: rebuild right after it
+                If Not _uiPending AndAlso b.IsHandleCreated Then
+                    _uiPending = True
+                    b.BeginInvoke(New MethodInvoker(AddressOf PendingRefresh))
+                End If
+                Return
+            End If
             _uiBusy = True
             Try
                 b.Rows.Clear()
@@ -767,6 +785,11 @@ Namespace DevExpress.XtraGrid.Views.Base
                 _uiBusy = False
             End Try
             SyncFocusUI()
+        End Sub
+
+        Private Sub PendingRefresh()
+            _uiPending = False
+            RefreshUI()
         End Sub
 
         Private Function RowCells(rowHandle As Integer) As Object()
@@ -818,6 +841,15 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Box_CellMouseDown(sender As Object, e As DataGridViewCellMouseEventArgs)
             If e.RowIndex < 0 OrElse _uiBusy OrElse e.Button <> MouseButtons.Left Then Return
+            _inMouse = True
+            Try
+                MouseDownCore(e)
+            Finally
+                _inMouse = False
+            End Try
+        End Sub
+
+        Private Sub MouseDownCore(e As DataGridViewCellMouseEventArgs)
             Dim h = HandleOfUi(e.RowIndex)
             Dim c = ColumnOfUi(e.ColumnIndex)
             If c Is Nothing AndAlso e.ColumnIndex >= 0 Then
@@ -833,11 +865,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub Box_CellClick(sender As Object, e As DataGridViewCellEventArgs)
-            If e.RowIndex < 0 OrElse _uiBusy Then Return
+            If e.RowIndex < 0 OrElse _uiBusy OrElse _uiPending Then Return
             Dim c = ColumnOfUi(e.ColumnIndex)
             If c Is Nothing OrElse c IsNot _focusedCol OrElse UiIndex(_focused) <> e.RowIndex Then Return
             If TypeOf c.ColumnEdit Is RepositoryItemHyperLinkEdit Then
-                GridEditors.RaiseClick(c.ColumnEdit, Box)
+                c.ColumnEdit.RaiseClick(Box, EventArgs.Empty)
             Else
                 ShowEditor(Nothing)
             End If
@@ -858,7 +890,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _editor IsNot Nothing Then
                 If key <> Keys.Enter AndAlso key <> Keys.Escape AndAlso key <> Keys.Tab AndAlso key <> Keys.Up AndAlso key <> Keys.Down Then Return False
                 Dim ed = _editor
-                GridEditors.RaiseKeyDown(_editCol.ColumnEdit, ed, e)
+                If _editCol.ColumnEdit IsNot Nothing Then _editCol.ColumnEdit.RaiseKeyDown(ed, e)
                 If e.Handled OrElse _editor IsNot ed Then Return True
                 If key = Keys.Escape Then HideEditor() Else CloseEditor()
                 If key = Keys.Up OrElse key = Keys.Down OrElse key = Keys.Tab Then Navigate(key)

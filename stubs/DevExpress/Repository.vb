@@ -69,8 +69,8 @@ Namespace DevExpress.XtraEditors.Controls
     Public Class ComboBoxItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of Object)
         Friend Event Changed As EventHandler
-        Public Sub AddRange(items As Object())
-            For Each i In items : Items.Add(i) : Next
+        Public Sub AddRange(values As Object())
+            For Each v In values : Items.Add(v) : Next
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
         Protected Overrides Sub InsertItem(index As Integer, item As Object)
@@ -158,7 +158,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         ' An editor control that uses this item as its Properties (for in-grid editing).
         Public Overridable Function CreateEditor() As Control
-            Return New TextEdit(Me)
+            Return New TextEdit()
         End Function
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -181,6 +181,9 @@ Namespace DevExpress.XtraEditors.Repository
                 _maxLength = value : OnChanged()
             End Set
         End Property
+        Public Overrides Function CreateEditor() As Control
+            Return New TextEdit(Me)
+        End Function
     End Class
 
     Public Class RepositoryItemMemoEdit
@@ -193,7 +196,15 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
         Public ReadOnly Property Buttons As New EditorButtonCollection
+        Private _style As TextEditStyles
         Public Property TextEditStyle As TextEditStyles
+            Get
+                Return _style
+            End Get
+            Set(value As TextEditStyles)
+                _style = value : OnChanged()
+            End Set
+        End Property
         Public Event ButtonClick As ButtonPressedEventHandler
         Friend Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
             RaiseEvent ButtonClick(sender, e)
