@@ -289,7 +289,10 @@ Namespace DevExpress.XtraEditors
         Friend Sub New(item As RepositoryItemButtonEdit)
             MyBase.New(New TextBox, item)
             Controls.Add(_button)
-            AddHandler _button.Click, Sub() OnButtonPressed()
+            AddHandler _button.Click, Sub(s, e)
+                                          OnClick(e)
+                                          OnButtonPressed()
+                                      End Sub
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemButtonEdit
             Get
@@ -318,6 +321,7 @@ Namespace DevExpress.XtraEditors
 
         ' Shows a control in a drop-down below the editor.
         Protected Sub ShowPopup(content As Control)
+            content.Font = Font
             Dim dd As New ToolStripDropDown With {.Padding = Padding.Empty}
             dd.Items.Add(New ToolStripControlHost(content) With {.Margin = Padding.Empty, .Padding = Padding.Empty})
             dd.Show(Me, New Point(0, Height))
@@ -336,6 +340,7 @@ Namespace DevExpress.XtraEditors
         Friend Sub New(item As RepositoryItemComboBox)
             MyBase.New(item)
             ButtonText = "▼"
+            AddHandler Box.Click, Sub() If Properties.TextEditStyle <> TextEditStyles.Standard Then OnButtonPressed()
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemComboBox
             Get
@@ -373,7 +378,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnButtonPressed()
             MyBase.OnButtonPressed()
             If Properties.ReadOnly Then Return
-            Dim list As New ListBox With {.Width = Math.Max(Width, 80), .IntegralHeight = False}
+            Dim list As New ListBox With {.Width = Math.Max(Width, 80), .IntegralHeight = False, .Font = Font}
             For Each i In Properties.Items : list.Items.Add(i) : Next
             list.Height = Math.Min(200, Math.Max(1, list.Items.Count) * list.ItemHeight + 4)
             list.SelectedIndex = SelectedIndex
@@ -382,11 +387,6 @@ Namespace DevExpress.XtraEditors
                                        CType(list.Parent, ToolStripDropDown)?.Close()
                                    End Sub
             ShowPopup(list)
-        End Sub
-
-        Protected Overrides Sub OnClick(e As EventArgs)
-            MyBase.OnClick(e)
-            If Properties.TextEditStyle <> TextEditStyles.Standard Then OnButtonPressed()
         End Sub
     End Class
 
