@@ -38,6 +38,7 @@ Public Class Kullanici
             Dim dt As New DataTable
             da.Fill(dt)
             dt.TableName = "Sonuclar"
+            cn.Close()
             Return dt
 
         Catch ex As Exception
