@@ -1,11 +1,11 @@
 ''' <summary>
-''' A plain INI file of [section] lines and key=value lines.
+''' A plain INI file of [section] lines and key=value lines; the path's Windows separators become the system's.
 ''' </summary>
 Public Class iniDosyasi
     Private dosya As String
 
     Public Sub New(dosyaYolu As String)
-        dosya = dosyaYolu
+        dosya = dosyaYolu.Replace("\"c, IO.Path.DirectorySeparatorChar)
     End Sub
 
     ''' <summary>
