@@ -12,19 +12,14 @@ Namespace DevExpress.XtraEditors
         [Default]
         TopCenter
         TopLeft
-        TopRight
         MiddleCenter
         MiddleLeft
         MiddleRight
-        BottomCenter
-        BottomLeft
-        BottomRight
     End Enum
     Public Enum LabelAutoSizeMode
         [Default]
         None
         Horizontal
-        Vertical
     End Enum
     Public Enum FindMode
         [Default]
@@ -33,9 +28,7 @@ Namespace DevExpress.XtraEditors
     End Enum
     Public Enum FormBorderEffect
         [Default]
-        None
         Shadow
-        Glow
     End Enum
     Public Enum WaitAnimationOptions
         [Default]
@@ -156,7 +149,8 @@ Namespace DevExpress.XtraEditors
             AddHandler inner.TextChanged, Sub(s, e) OnTextChanged(e)
             AddHandler inner.KeyDown, Sub(s, e) OnKeyDown(e)
             AddHandler inner.Click, Sub(s, e) OnClick(e)
-            AddHandler inner.HandleCreated, Sub() BeginInvoke(New MethodInvoker(AddressOf PerformLayout))
+            ' Mono keeps a multiline TextBox at one line's height until laid out again after its handle exists.
+            AddHandler inner.HandleCreated, Sub() BeginInvoke(New MethodInvoker(Sub() If Not IsDisposed Then PerformLayout()))
             AddHandler item.Changed, Sub() ApplyProperties()
         End Sub
 
@@ -253,7 +247,7 @@ Namespace DevExpress.XtraEditors
         Private Sub SetValue(value As Object)
             If Object.Equals(value, _value) Then Return
             _value = value
-            OnEditValueChanged(EventArgs.Empty)
+            If Not Item.IsLoading Then OnEditValueChanged(EventArgs.Empty)
         End Sub
 
         Protected Overrides Sub OnTextChanged(e As EventArgs)
@@ -440,7 +434,7 @@ Namespace DevExpress.XtraEditors
         End Sub
         Friend Sub New(item As RepositoryItemCheckEdit)
             MyBase.New(New CheckBox, item)
-            AddHandler Box.CheckedChanged, Sub(s, e) OnCheckedChanged(e)
+            AddHandler Box.CheckedChanged, Sub(s, e) If Not Item.IsLoading Then OnCheckedChanged(e)
             ApplyProperties()
         End Sub
         Public Shadows ReadOnly Property Properties As RepositoryItemCheckEdit

@@ -14,7 +14,7 @@ Namespace DevExpress.XtraGrid
         Inherits UserControl
         Implements ISupportInitialize
         Public Const NewItemRowHandle As Integer = -2147483647
-        Public Const InvalidRowHandle As Integer = -2147483648
+        Friend Const InvalidRowHandle As Integer = -2147483648
         Friend ReadOnly Grid As New GridBox With {.Dock = DockStyle.Fill}
         Friend ReadOnly FindBox As New TextBox With {.Dock = DockStyle.Top, .Visible = False}
         Private _view As BaseView
@@ -96,31 +96,21 @@ Namespace DevExpress.XtraGrid
         End Function
     End Class
 
+    ' Summaries are looks only: nothing reads them back.
     Public MustInherit Class GridSummaryItem
-        Public Property SummaryType As Data.SummaryItemType
-        Public Property FieldName As String
-        Public Property DisplayFormat As String
-
-        Protected Sub New(type As Data.SummaryItemType, field As String, format As String)
-            SummaryType = type : FieldName = field : DisplayFormat = format
-        End Sub
     End Class
 
     Public Class GridColumnSummaryItem
         Inherits GridSummaryItem
 
         Public Sub New(type As Data.SummaryItemType, field As String, format As String)
-            MyBase.New(type, field, format)
         End Sub
     End Class
 
     Public Class GridGroupSummaryItem
         Inherits GridSummaryItem
-        Public Property ShowInGroupColumnFooter As Columns.GridColumn
 
         Public Sub New(type As Data.SummaryItemType, field As String, column As Columns.GridColumn, format As String)
-            MyBase.New(type, field, format)
-            ShowInGroupColumnFooter = column
         End Sub
     End Class
 

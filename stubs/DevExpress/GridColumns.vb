@@ -61,12 +61,6 @@ Namespace DevExpress.XtraGrid.Columns
             End Get
         End Property
 
-        Public ReadOnly Property View As ColumnView
-            Get
-                Return _view
-            End Get
-        End Property
-
         Public Property Visible As Boolean
             Get
                 Return _visible

@@ -27,33 +27,18 @@ Namespace DevExpress.XtraGrid.Views.Base
         Inherits EventArgs
         Public ReadOnly Property RowHandle As Integer
         Public ReadOnly Property Column As GridColumn
-        Public ReadOnly Property Value As Object
 
-        Public Sub New(rowHandle As Integer, column As GridColumn, value As Object)
-            Me.RowHandle = rowHandle : Me.Column = column : Me.Value = value
+        Friend Sub New(rowHandle As Integer, column As GridColumn)
+            Me.RowHandle = rowHandle : Me.Column = column
         End Sub
     End Class
 
     Public Class FocusedRowChangedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property PrevFocusedRowHandle As Integer
-        Public ReadOnly Property FocusedRowHandle As Integer
-
-        Public Sub New(prev As Integer, focused As Integer)
-            PrevFocusedRowHandle = prev : FocusedRowHandle = focused
-        End Sub
     End Class
 
     Public Class ValidateRowEventArgs
         Inherits EventArgs
-        Public ReadOnly Property RowHandle As Integer
-        Public ReadOnly Property Row As Object
-        Public Property Valid As Boolean = True
-        Public Property ErrorText As String = ""
-
-        Public Sub New(rowHandle As Integer, row As Object)
-            Me.RowHandle = rowHandle : Me.Row = row
-        End Sub
     End Class
 
     Public Class ColumnViewOptionsBehavior
@@ -140,8 +125,8 @@ Namespace DevExpress.XtraGrid.Views.Base
 
     Public Class ColumnView
         Inherits BaseView
-        Public Const NewItemRowHandle As Integer = GridControl.NewItemRowHandle
-        Public Const InvalidRowHandle As Integer = GridControl.InvalidRowHandle
+        Private Const NewItemRowHandle As Integer = GridControl.NewItemRowHandle
+        Private Const InvalidRowHandle As Integer = GridControl.InvalidRowHandle
         Private _table As DataTable
         Private ReadOnly _rows As New List(Of DataRow)
         Private _newRow As DataRow
@@ -211,11 +196,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             _selected.Clear()
             If _table IsNot Nothing AndAlso (Columns.Count = 0 OrElse Columns.Cast(Of GridColumn).All(Function(c) c._auto)) Then PopulateColumns()
             LoadRows()
-            If _focusedCol Is Nothing OrElse Not _focusedCol.Visible Then _focusedCol = VisibleColumns.FirstOrDefault()
-            Dim prev = _focused
+            If _focusedCol Is Nothing OrElse _focusedCol._view IsNot Me OrElse Not _focusedCol.Visible Then _focusedCol = VisibleColumns.FirstOrDefault()
             _focused = Normalize(0)
             RefreshUI()
-            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs())
             RaiseEvent RowCountChanged(Me, EventArgs.Empty)
         End Sub
 
@@ -298,7 +282,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetRowCellValue(_focused, column)
         End Function
 
-        Public Function GetRowCellDisplayText(rowHandle As Integer, fieldName As String) As String
+        Private Function GetRowCellDisplayText(rowHandle As Integer, fieldName As String) As String
             Dim r = RowOf(rowHandle)
             If r Is Nothing OrElse Not _table.Columns.Contains(fieldName) Then Return ""
             Return DisplayText(r, If(Columns(fieldName), New GridColumn With {.FieldName = fieldName}))
@@ -342,7 +326,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If rowHandle = _focused Then _dirty = True
             UpdateRowUI(rowHandle)
             Dim col = Columns(fieldName)
-            If col IsNot Nothing Then RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, col, value))
+            If col IsNot Nothing Then RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, col))
         End Sub
 
         Public Sub SetRowCellValue(rowHandle As Integer, column As GridColumn, value As Object)
@@ -376,7 +360,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If _focused = NewItemRowHandle AndAlso Not _dirty AndAlso _newRow IsNot Nothing Then _newRow = Nothing : RefreshUI() ' an untouched new row is dropped
             If _dirty AndAlso RowOf(_focused) IsNot Nothing Then
                 _dirty = False
-                RaiseEvent ValidateRow(Me, New ValidateRowEventArgs(_focused, RowOf(_focused)))
+                RaiseEvent ValidateRow(Me, New ValidateRowEventArgs())
                 If gen <> _gen Then Return
                 If _focused = NewItemRowHandle AndAlso _newRow IsNot Nothing Then
                     _table.Rows.Add(_newRow)
@@ -394,14 +378,13 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Private Sub SetFocusedCore(rowHandle As Integer)
-            Dim prev = _focused
             _focused = rowHandle : _dirty = False
             If IsMultiSelect AndAlso Not IsCheckBoxSelect Then
                 _selected.Clear()
                 If RowOf(rowHandle) IsNot Nothing Then _selected.Add(RowOf(rowHandle))
             End If
             SyncFocusUI()
-            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, rowHandle))
+            RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs())
         End Sub
 
         Public Property FocusedColumn As GridColumn
@@ -478,7 +461,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             If list.Contains(keep) Then _dirty = False
             _focused = If(keep IsNot Nothing AndAlso Not list.Contains(keep), HandleOf(keep), Normalize(prev))
             RefreshUI()
-            If _focused <> prev OrElse list.Contains(keep) Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
+            If _focused <> prev OrElse list.Contains(keep) Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs())
             RaiseEvent RowCountChanged(Me, EventArgs.Empty)
         End Sub
 
@@ -577,7 +560,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return RowOf(_focused) IsNot Nothing OrElse (_focused = NewItemRowHandle AndAlso ShowsNewItemRow)
         End Function
 
-        ''' <summary>Opens the focused column's editor (its ColumnEdit item's kind) over the focused cell.</summary>
+        ''' <summary>Opens the focused column's editor (its ColumnEdit item's kind) over the focused cell, as a click or a typed key does.</summary>
         Public Sub ShowEditor()
             ShowEditor(Nothing)
         End Sub
@@ -608,6 +591,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             ed.Bounds = Box.GetCellDisplayRectangle(ci, ri, False)
             Box.Controls.Add(ed)
             ed.Focus()
+            Dim tb = TryCast(ed.Controls(0), TextBox)
+            If tb IsNot Nothing Then tb.Select(tb.TextLength, 0)
         End Sub
 
         ''' <summary>Posts the editor's value to the cell (raising CellValueChanged when it differs) and closes it.</summary>
@@ -625,7 +610,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Try
         End Sub
 
-        Public Sub HideEditor()
+        Private Sub HideEditor()
             Dim ed = _editor
             If ed Is Nothing Then Return
             _editor = Nothing : _editCol = Nothing
@@ -675,10 +660,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             AddHandler f.FormClosed, Sub(s, e) _custForm = Nothing
             _custForm = f
             f.Show(If(GridControl Is Nothing, Nothing, GridControl.FindForm()))
-        End Sub
-
-        Public Sub HideCustomization()
-            If _custForm IsNot Nothing Then _custForm.Close()
         End Sub
 
         Public ReadOnly Property CustomizationForm As XtraForm

@@ -24,7 +24,7 @@ Namespace DevExpress.XtraPrinting.BarCode
         Inherits BarCodeGeneratorBase
         Protected MustOverride ReadOnly Property DataLength As Integer
         Public Overrides Function GetFinalText(text As String) As String
-            If text Is Nothing OrElse Not text.All(AddressOf Char.IsDigit) Then Return text
+            If String.IsNullOrEmpty(text) OrElse Not text.All(AddressOf Char.IsDigit) Then Return text
             Dim data = If(text.Length > DataLength, text.Substring(0, DataLength), text.PadLeft(DataLength, "0"c))
             Dim sum = 0
             For i = 0 To data.Length - 1

@@ -18,9 +18,8 @@ Namespace DevExpress.XtraEditors.Controls
         NoBorder
     End Enum
     Public Enum ButtonPredefines
-        Glyph
-        Combo
         Ellipsis
+        Combo
     End Enum
     Public Enum TextEditStyles
         Standard
@@ -29,16 +28,10 @@ Namespace DevExpress.XtraEditors.Controls
     End Enum
     Public Enum CheckStyles
         Standard
-        Radio
-        Style1
         Style2
-        Style3
-        Style4
     End Enum
     Public Enum StyleIndeterminate
         Grayed
-        Unchecked
-        Inactive
     End Enum
 
     Public Class EditorButton
@@ -92,13 +85,8 @@ End Namespace
 Namespace DevExpress.XtraEditors.Mask
     Public Enum MaskType
         None
-        DateTime
-        DateTimeAdvancingCaret
         Numeric
         RegEx
-        Regular
-        Simple
-        Custom
     End Enum
     Public Class MaskProperties
         Public Property EditMask As String = ""
@@ -113,7 +101,6 @@ Namespace DevExpress.XtraEditors.Repository
         [Default]
         Classic
         Vista
-        TouchUI
     End Enum
 
     Public Class RepositoryItem
@@ -161,9 +148,18 @@ Namespace DevExpress.XtraEditors.Repository
             Return New TextEdit()
         End Function
 
+        ' Between BeginInit and EndInit (the designer's InitializeComponent) editors raise no change events.
+        Private _init As Integer
+        Friend ReadOnly Property IsLoading As Boolean
+            Get
+                Return _init > 0
+            End Get
+        End Property
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _init += 1
         End Sub
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _init -= 1
         End Sub
     End Class
 

@@ -7,14 +7,11 @@ Namespace DevExpress.XtraTab
 
     Public Enum TabHeaderLocation
         Top
-        Bottom
-        Left
         Right
     End Enum
     Public Enum TabOrientation
         [Default]
         Horizontal
-        Vertical
     End Enum
 
     Public Class PageAppearance

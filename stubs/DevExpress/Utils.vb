@@ -12,15 +12,12 @@ Namespace DevExpress.Utils
     End Enum
     Public Enum HorzAlignment
         [Default]
-        Near
         Center
         Far
     End Enum
     Public Enum VertAlignment
         [Default]
-        Top
         Center
-        Bottom
     End Enum
     Public Enum FormatType
         None
@@ -31,7 +28,6 @@ Namespace DevExpress.Utils
     Public Enum GroupStyle
         [Default]
         Title
-        Inherited
         Light
         Card
     End Enum
@@ -40,11 +36,9 @@ Namespace DevExpress.Utils
         Left
         Top
         Right
-        Bottom
     End Enum
     Public Enum GroupElementLocation
         [Default]
-        BeforeText
         AfterText
     End Enum
 
@@ -114,20 +108,10 @@ End Namespace
 Namespace DevExpress.Data
     Public Enum SummaryItemType
         Sum
-        Min
-        Max
         Count
-        Average
-        Custom
-        None
     End Enum
     Public Enum UnboundColumnType
         Bound
-        [Integer]
-        [Decimal]
-        DateTime
         [String]
-        [Boolean]
-        [Object]
     End Enum
 End Namespace
