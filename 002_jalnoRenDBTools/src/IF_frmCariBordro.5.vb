@@ -101,6 +101,7 @@ Partial Public Class IF_frmCariBordro
                 txtCariKodu.Text = dr("CARIKODU")
                 txtCariAdi.Text = dr("CARIADI")
                 txtSube.Text = dr("SUBE")
+                txtKasa.Text = dr("KASA")
                 txtPersonelAdi.Text = dr("PERSONEL")
                 txtOK1.Text = dr("OK1")
                 txtOK2.Text = dr("OK2")

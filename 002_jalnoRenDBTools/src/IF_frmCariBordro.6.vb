@@ -83,12 +83,12 @@ Partial Public Class IF_frmCariBordro
             BELGEINDGUNCELLE.Parameters.AddWithValue("TARIH", BELGETARIHI)
             BELGEINDGUNCELLE.Parameters.AddWithValue("KUR", BELGEKURU)
             ' The direction depends on the caption: a Giriş slip credits the account and a Çıkış
-            ' slip debits it. For a total of 1500, Giriş writes BORC 0 and ALACAK 1500, and Çıkış
-            ' writes BORC 1500 and ALACAK 0.
-            If Me.Text = "Cari Giriş Bordrosu" Then
+            ' slip debits it, and their returns (İade) are reversed. For a total of 1500, Giriş writes
+            ' BORC 0 and ALACAK 1500, and Çıkış writes BORC 1500 and ALACAK 0.
+            If Me.Text = "Cari Giriş Bordrosu" Or Me.Text = "Cari Çıkış Bordrosu (İade)" Then
                 BELGEINDGUNCELLE.Parameters.AddWithValue("BORC", 0)
                 BELGEINDGUNCELLE.Parameters.AddWithValue("ALACAK", GENELTOPLAM)
-            ElseIf Me.Text = "Cari Çıkış Bordrosu" Then
+            ElseIf Me.Text = "Cari Çıkış Bordrosu" Or Me.Text = "Cari Giriş Bordrosu (İade)" Then
                 BELGEINDGUNCELLE.Parameters.AddWithValue("BORC", GENELTOPLAM)
                 BELGEINDGUNCELLE.Parameters.AddWithValue("ALACAK", 0)
             End If

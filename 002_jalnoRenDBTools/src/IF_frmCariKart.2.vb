@@ -362,7 +362,7 @@ Partial Public Class IF_frmCariKart
         End If
     End Sub
 
-    Private Sub YeniCariKart_Load(sender As Object, e As EventArgs)
+    Private Sub YeniCariKart_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim proc As Process = Process.GetCurrentProcess()
         ' This raises the priority of the whole process, not just this form, and it stays High
         ' after the form closes.
@@ -385,8 +385,8 @@ Partial Public Class IF_frmCariKart
             TXT_CARITIPI.Properties.Items.Add(dr("CARITIPI"))
         End While
         cn.Close()
-        ' The string "0" is converted to index 0, so the first card type is preselected.
-        TXT_CARITIPI.SelectedIndex = "0"
+        ' "0" is converted to index 0: a new card gets the first type, a loaded card keeps its own.
+        If IND.Text = "" Or IND.Text = "0" Then TXT_CARITIPI.SelectedIndex = "0"
         cn.Open()
         Dim cmkart2 As New OleDbCommand("select * from TBLSEHIRLER", cn)
         Dim dr2 As OleDbDataReader = cmkart2.ExecuteReader
@@ -424,10 +424,10 @@ Partial Public Class IF_frmCariKart
         cn.Close()
         SEHIRLERKODURETLISTESI()
         TXT_CARITIPI.Focus()
-        ' TL is the default currency. Any failure while selecting it is ignored, and the currency
-        ' is left as it is.
+        ' TL is the default currency of a new card. Any failure while selecting it is ignored, and
+        ' the currency is left as it is.
         Try
-            TXT_PARABIRIMI.SelectedItem = "TL"
+            If IND.Text = "" Or IND.Text = "0" Then TXT_PARABIRIMI.SelectedItem = "TL"
         Catch ex As Exception
 
         End Try

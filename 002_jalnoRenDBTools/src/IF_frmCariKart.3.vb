@@ -235,7 +235,7 @@ Partial Public Class IF_frmCariKart
         efaturaSISTEMDENSORGULA()
     End Sub
 
-    Private Sub IF_frmCariKart_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub IF_frmCariKart_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 

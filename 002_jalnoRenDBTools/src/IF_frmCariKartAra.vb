@@ -129,11 +129,12 @@ Partial Public Class IF_frmCariKartAra
                 ' An empty selection makes Selrow(0) throw IndexOutOfRangeException, which lands
                 ' in the Catch message.
                 Dim Selrow() As Integer = Me.CARIKARTARAGW.GetSelectedRows()
-                Dim Virman As New IF_frmCariVirman
+                ' Opened from a transfer, the choice goes back to that transfer; otherwise a new one opens.
+                Dim Virman As IF_frmCariVirman = If(TryCast(Owner, IF_frmCariVirman), New IF_frmCariVirman)
                 ' The IND must be set before CIKIS_CARIBILGILERI, which is called right after it.
                 Virman.CIKIS_CARIIND.Text = CARIKARTARAGW.GetRowCellValue(Selrow(0), "IND").ToString().Trim()
                 Virman.CIKIS_CARIBILGILERI()
-                Virman.ShowDialog(Me)
+                If Virman IsNot Owner Then Virman.ShowDialog(Me)
                 Close()
             Catch ex As Exception
                 MessageBox.Show("Cari Kart Seçmeden Belge Oluşturamazsınız!", "Hata!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -141,10 +142,10 @@ Partial Public Class IF_frmCariKartAra
         ElseIf BELGETIPI.Text = "Cari Virman Giriş Carisi" Then
             Try
                 Dim Selrow() As Integer = Me.CARIKARTARAGW.GetSelectedRows()
-                Dim Virman As New IF_frmCariVirman
+                Dim Virman As IF_frmCariVirman = If(TryCast(Owner, IF_frmCariVirman), New IF_frmCariVirman)
                 Virman.GIRIS_CARIIND.Text = CARIKARTARAGW.GetRowCellValue(Selrow(0), "IND").ToString().Trim()
                 Virman.GIRIS_CARIBILGILERI()
-                Virman.ShowDialog(Me)
+                If Virman IsNot Owner Then Virman.ShowDialog(Me)
                 Close()
             Catch ex As Exception
                 MessageBox.Show("Cari Kart Seçmeden Belge Oluşturamazsınız!", "Hata!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

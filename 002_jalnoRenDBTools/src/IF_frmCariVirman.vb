@@ -204,6 +204,9 @@ Partial Public Class IF_frmCariVirman
             MessageBox.Show(ex.Message)
         End Try
     End Sub
+    Private Sub frmYeniCariVirmanBordrosu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        If IND.Text = "0" Then YENIBELGE() Else ESKIBELGE()
+    End Sub
     Private Sub frmYeniCariVirmanBordrosu_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If txtGirisCariAdi.Text = "" Or txtGirisCariKodu.Text = "" Or txtCikisCariAdi.Text = "" Or txtCikisCariKodu.Text = "" Or txtNakitTutar.Text <= "0" Then
             e.Cancel = False

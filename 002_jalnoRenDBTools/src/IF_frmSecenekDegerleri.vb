@@ -204,7 +204,7 @@ Partial Public Class IF_frmSecenekDegerleri
                 Cn3.Open()
                 Cm3 = New OleDbCommand("INSERT INTO TBLSTOKSECENEKDEGER (STOKIND,BIRIMIND,SECENEKIND,SECENEKDEGERI,MIKTARLI,FIYAT) VALUES (?,?,?,?,?,?)", Cn3)
                 Cm3.Parameters.AddWithValue("STOKIND", STOKIND.Text)
-                Cm3.Parameters.AddWithValue("BIRIMIND", STOKIND.Text)
+                Cm3.Parameters.AddWithValue("BIRIMIND", BIRIMIND.Text)
                 Cm3.Parameters.AddWithValue("SECENEKIND", SECENEKIND)
                 Cm3.Parameters.AddWithValue("SECENEKDEGERI", If(SECENEKDEGERI, ""))
                 Cm3.Parameters.AddWithValue("MIKTARLI", If(MIKTARLI, ""))

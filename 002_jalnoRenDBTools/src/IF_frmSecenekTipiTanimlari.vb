@@ -47,9 +47,9 @@ Partial Public Class IF_frmSecenekTipiTanimlari
         Dim frm As New IF_frmSecenekTipiDuzenle
         Try
             Dim secilenler() As Integer = KARGOSABLONUGW.GetSelectedRows
-            frm.ShowDialog(Me)
             frm.IND.Text = KARGOSABLONUGW.GetRowCellValue(secilenler(0), "IND").ToString.Trim
             frm.KAYITGOSTER()
+            frm.ShowDialog(Me)
             BILGILERIGOSTER()
         Catch ex As Exception
             frm.Close()
@@ -60,8 +60,8 @@ Partial Public Class IF_frmSecenekTipiTanimlari
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles SimpleButton2.Click
 
         Dim frm As New IF_frmSecenekTipiDuzenle
-        frm.ShowDialog(Me)
         frm.IND.Text = "0"
+        frm.ShowDialog(Me)
         BILGILERIGOSTER()
 
 

@@ -19,7 +19,7 @@ Partial Public Class IF_frmStokKarti
     ''' The close is cancelled only while KAPATMA is "EVET". Any other value, including an empty
     ''' one, lets the form close.
     ''' </summary>
-    Private Sub IF_frmStokKarti_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub IF_frmStokKarti_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If KAPATMA = "EVET" Then
             e.Cancel = True
         Else
@@ -247,6 +247,12 @@ Partial Public Class IF_frmStokKarti
                 TXT_TEMINSURESI.Text = okuyucu("TEMINSURESI")
                 TXT_PRIM.Text = okuyucu("PRIM")
                 TXT_STOKDURUMU.Text = okuyucu("DURUM")
+                TXT_URUNALTBASLIK.Text = okuyucu("URUNALTBASLIK")
+                TXT_MARKA.Text = okuyucu("MARKA")
+                txtN11Urunu.Checked = okuyucu("ET_N11")
+                txtGittiGidiyorUrunu.Checked = okuyucu("ET_GG")
+                txtHepsiBuradaUrunu.Checked = okuyucu("ET_HB")
+                txtAmazonUrunu.Checked = okuyucu("ET_EPTT")
                 CHCK_SIPVERILMESIN.Checked = okuyucu("SIPARISVERILMESIN")
                 CHCK_SIPALINMASIN.Checked = okuyucu("SIPARISALINMASIN")
                 Me.Text = okuyucu("STOKKODU") & " - Stok Kart Düzenle"
@@ -302,6 +308,8 @@ Partial Public Class IF_frmStokKarti
                 TXT_SATISFIYATI3PB.Text = okuyucu("SATISFIYATI3PB")
                 TXT_BARKODSTD.Text = okuyucu("BARKODSTD")
                 TXT_BARKOD.Text = okuyucu("BARKOD")
+                ' Set after the barcode: the flag refuses a card without one.
+                txtETicaretUrunu.Checked = ETICARETURUNU
 
                 TXT_YUKSEKLIK.Text = okuyucu("YUKSEKLIK")
                 TXT_EN.Text = okuyucu("EN")
@@ -348,7 +356,7 @@ Partial Public Class IF_frmStokKarti
         End If
 
     End Sub
-    Private Sub IF_frmStokKarti_Load(sender As Object, e As EventArgs)
+    Private Sub IF_frmStokKarti_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 

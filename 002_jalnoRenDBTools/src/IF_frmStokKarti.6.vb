@@ -313,7 +313,6 @@ Partial Public Class IF_frmStokKarti
     Private Sub RESIMLERGW_DoubleClick(sender As Object, e As EventArgs) Handles RESIMLERGW.DoubleClick
         Try
             Dim MEMO As String
-            Dim DRR As Byte = ""
             Dim SELRES As Integer() = RESIMLERGW.GetSelectedRows
             MEMO = RESIMLERGW.GetRowCellValue(SELRES(0), "IND").ToString
             Dim CN As OleDbConnection = GetCn()
@@ -513,6 +512,7 @@ Partial Public Class IF_frmStokKarti
     End Sub
     Private Sub ŞablonaGöreÜretToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ŞablonaGöreÜretToolStripMenuItem.Click
         Dim FORM As New IF_frmBarkodUretSablon
+        FORM.YENILE()
         FORM.ShowDialog(Me)
     End Sub
 
@@ -588,7 +588,6 @@ Partial Public Class IF_frmStokKarti
     Private Sub RESIMLERGD_DoubleClick(sender As Object, e As EventArgs) Handles RESIMLERGD.DoubleClick
         Try
             Dim MEMO As String
-            Dim DRR As Byte = ""
             Dim SELRES As Integer() = RESIMLERGW.GetSelectedRows
             MEMO = RESIMLERGW.GetRowCellValue(SELRES(0), "IND").ToString
             Dim CN As OleDbConnection = GetCn()
@@ -645,9 +644,9 @@ Partial Public Class IF_frmStokKarti
                 Exit Sub
             End If
             Dim FORM As New IF_frmSecenekDegerleri
-            FORM.ShowDialog(Me)
             FORM.STOKIND.Text = IND.Text
             FORM.BILGILERIGETIR()
+            FORM.ShowDialog(Me)
 
         Catch ex As Exception
         End Try

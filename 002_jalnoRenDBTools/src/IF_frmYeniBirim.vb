@@ -272,8 +272,8 @@ Partial Public Class IF_frmYeniBirim
     End Sub
 
     ''' <summary>
-    ''' The lists must be filled before SelectedIndex is set, and the registry defaults come last so
-    ''' they override the first-item selections.
+    ''' The lists must be filled before SelectedIndex is set, and the registry defaults come after
+    ''' them so they override the first-item selections. An edited unit is read again last.
     ''' </summary>
     Private Sub frmStokYeniBirimEkle_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'ComboBox Fiyat Tanımlarında Fiyat Adlarını Listeleme Bölümü
@@ -328,6 +328,7 @@ Partial Public Class IF_frmYeniBirim
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        If BIRIMIND.Text <> "0" Then ESKIBILGILERIGETIR()
     End Sub
 
     Sub ALANHACIMHESAPLA()
