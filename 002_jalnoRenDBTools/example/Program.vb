@@ -20,9 +20,19 @@ Module Program
         OleHelper.FirmaBilgileriniAl()
         OleHelper.UserName = arg(1, "ADMIN")
         OleHelper.UserIND = kullaniciIND
+        ' The host's settings keys; a value the user has not saved yet gets the seed's default, since the
+        ' dialogs read them without checking (IF_frmBelgeAyarlari saves BelgeAyarlari).
         Dim ilkdesk = Registry.CurrentUser.CreateSubKey("ILKDESK")
-        For Each anahtar In {"BelgeAyarlari", "StokAyar", "Settings", "Tools"}
-            ilkdesk.CreateSubKey(anahtar).Close()
+        Dim ayarlar = {"BelgeAyarlari", "DEFPB=TL;DEFSUBE=MERKEZ;DEFISLEMTIPI=Toptan;DEFKASA=MERKEZ;FATSERI=FAT;IRSSERI=IRS;FISSERI=FIS;SIPSERI=SIP;TEKSERI=TEK;CRBSERI=CRB",
+                       "StokAyar", "BIRIM=ADET;SF1PB=TL;SF2PB=TL;SF3PB=TL;ALISKDVORANI=18;SATISKDVORANI=18;KDVDAHIL=False;FIYATADI=Toptan",
+                       "Settings", "KurusSeviyesi=n2",
+                       "Tools", "FYTANALIZ_SECILICARI=False;FYTANALIZ_HAREKET=Tümü"}
+        For i = 0 To ayarlar.Length - 1 Step 2
+            Dim anahtar = ilkdesk.CreateSubKey(ayarlar(i))
+            For Each deger In ayarlar(i + 1).Split(";"c).Select(Function(d) d.Split("="c))
+                If anahtar.GetValue(deger(0)) Is Nothing Then anahtar.SetValue(deger(0), deger(1))
+            Next
+            anahtar.Close()
         Next
         Belge.BelgeSeriBilgileri(If(ilkdesk.OpenSubKey("BelgeAyarlari").GetValue("DEFSUBE"), "MERKEZ").ToString)
 
@@ -46,8 +56,9 @@ Module Program
                 DirectCast(bilgi, FieldInfo).SetValue(frm, Convert.ChangeType(deger, DirectCast(bilgi, FieldInfo).FieldType))
             End If
         Next
-        ' Dialogs their callers open with Show (named as an argument) run as the main window.
-        If frm.Visible Then Application.Run(frm) Else frm.ShowDialog()
+        ' Dialogs their callers open with Show (named as an argument) run as the main window; a dialog that
+        ' closed itself while loading (as the callers' Try allows) is not shown.
+        If frm.Visible Then Application.Run(frm) Else If Not frm.IsDisposed Then frm.ShowDialog()
         Return 0
     End Function
 
