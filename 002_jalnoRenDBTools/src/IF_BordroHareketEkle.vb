@@ -155,11 +155,12 @@ Partial Public Class IF_BordroHareketEkle
                     hrk.Parameters.AddWithValue("PARABIRIMI", BORDROIND.Text)
                     hrk.Parameters.AddWithValue("EDTUSER", OleHelper.UserName)
                 Case "EFT/Havale"
-                    ' The voucher deletes its bank rows by the type 'EFT/Havale Giriş'.
+                    ' The voucher deletes its bank rows by the type 'EFT/Havale Giriş', so every line's
+                    ' row carries it; BORC or ALACAK gives the direction.
                     hrk = New OleDb.OleDbCommand("INSERT INTO TBLBANKAHAREKETLERI (BELGEIND,SATIRIND,BELGETIPI,ACIKLAMA,BORC,ALACAK,PARABIRIMI) VALUES (?,?,?,?,?,?,(SELECT PARABIRIMI FROM TBLBORDROBASLIK WHERE IND = ?))", cn)
                     hrk.Parameters.AddWithValue("BELGEIND", BORDROIND.Text)
                     hrk.Parameters.AddWithValue("SATIRIND", SATIRIND)
-                    hrk.Parameters.AddWithValue("BELGETIPI", If(GIRISMI(), "EFT/Havale Giriş", "EFT/Havale Çıkış"))
+                    hrk.Parameters.AddWithValue("BELGETIPI", "EFT/Havale Giriş")
                     hrk.Parameters.AddWithValue("ACIKLAMA", ACIKLAMA)
                     hrk.Parameters.AddWithValue("BORC", If(GIRISMI(), TUTAR, 0D))
                     hrk.Parameters.AddWithValue("ALACAK", If(GIRISMI(), 0D, TUTAR))

@@ -35,9 +35,10 @@ Partial Public Class IF_frmCariBordro
         If Selection = Windows.Forms.DialogResult.Yes Then
             Try
                 ' Row handles are taken once, before any delete, and the grid is reloaded after
-                ' each row inside the loop.
+                ' each row inside the loop, so they are visited from the last: a reload then leaves
+                ' the handles still to visit on the same rows.
                 Dim gosterVerileri() As Integer = FATURAGRIDVIEW.GetSelectedRows
-                For Each itemAdedi In gosterVerileri
+                For Each itemAdedi In gosterVerileri.Reverse()
                     satirBORDROIND = FATURAGRIDVIEW.GetRowCellValue(itemAdedi, FATURAGRIDVIEW.Columns.Item("IND").ToString)
                     ISLEMTIPI = FATURAGRIDVIEW.GetRowCellValue(itemAdedi, FATURAGRIDVIEW.Columns.Item("ISLEMTIPI").ToString)
                     ' The type text must match exactly; any other spelling falls to the card, cash

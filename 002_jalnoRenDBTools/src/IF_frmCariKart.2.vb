@@ -354,10 +354,10 @@ Partial Public Class IF_frmCariKart
         cn.Close()
 
         ' The card with IND "1" is loaded first and then refused: a message is shown and the form
-        ' closes.
+        ' closes, on its Load when the caller loads it before showing it.
         If IND.Text = "1" Then
             MessageBox.Show("PEŞİN Cari Kartı Düzenlenemez!", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.Close()
+            If Visible Then Me.Close() Else AddHandler Load, Sub() Close()
         Else
         End If
     End Sub

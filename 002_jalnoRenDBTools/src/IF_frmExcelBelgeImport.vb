@@ -28,8 +28,9 @@ Partial Public Class IF_frmExcelBelgeImport
 
             adaptor.Fill(dt)
 
-            ' ReadExcel only counts rows and remembers the path. The rows themselves are read in
-            ' EXCELSTOKAKTAR.
+            ' ReadExcel shows the rows, counts them and remembers the path. The rows are read
+            ' again in EXCELSTOKAKTAR.
+            EXCELGD.DataSource = dt
             Dim rowCount As Integer = dt.Rows.Count
             lblToplamKayitSayisi1.Text = dt.Rows.Count.ToString
             lblAktarimDurumu.Text = "0/" + dt.Rows.Count.ToString + " Kayıt"

@@ -569,6 +569,7 @@ Partial Public Class IF_frmStokBelge
                 If (e.KeyCode = Keys.Insert) Then
                     Dim _IF_frmFaturaStokAra As IF_frmFaturaStokAra = New IF_frmFaturaStokAra()
                     _IF_frmFaturaStokAra.BELGETIPI.Text = Me.Text
+                    _IF_frmFaturaStokAra.BELGEIND.Text = IND.Text
                     _IF_frmFaturaStokAra.ISLEMTIPI.Text = txtIslemTipi.Text
                     _IF_frmFaturaStokAra.YENISTOKAC()
                     _IF_frmFaturaStokAra.ShowDialog(Me)

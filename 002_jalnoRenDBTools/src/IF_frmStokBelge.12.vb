@@ -232,6 +232,7 @@ Partial Public Class IF_frmStokBelge
                                     ' source date as yyyy-MM-dd. A failure here is ignored, and
                                     ' the new IND is still returned.
                                     OleHelper.ExecSQL("UPDATE TBL" & jalnoRen.DBTools.Belge.BelgeTipi_TABLO(_OlusturulacakBelge) & "BASLIK SET KILIT = 1, ALTBELGEIND = '" & Me.IND.Text.Replace("'", "''") & "',ALTBELGENO = '" & Me.txtBelgeSeri.Text.Replace("'", "''") & Me.txtBelgeNo.Text.Replace("'", "''") & "', ALTBELGETARIHI = '" & Convert.ToDateTime(Me.txtBelgeTarihi.Text).ToString("yyyy-MM-dd") & "' WHERE IND = '" & BELGEIND & "' AND FATURATIPI = '" & _OlusturulacakBelge.Replace("'", "''") & "'")
+                                    SQLCalistir("UPDATE TBL" & jalnoRen.DBTools.Belge.BelgeTipi_TABLO(_OlusturulacakBelge) & "BASLIK SET ALTBELGETIPI = ? WHERE IND = ?", Me.Text, CStr(BELGEIND))
                                 Catch ex As Exception
 
                                 End Try

@@ -133,8 +133,8 @@ Partial Public Class IF_frmStokBelge
                 ' These columns have no guard. A NULL in any of them ends the header load at that
                 ' field, and the outer handler shows no message.
                 CARIIND.Text = RECORD("CARIIND")
+                FATURATIPI = RECORD("FATURATIPI")
                 txtEvrakTipi.Text = RECORD("EVRAKTIPI")
-                BELGETIPI = RECORD("FATURATIPI")
                 txtBelgeTarihi.Text = RECORD("BELGETARIHI")
                 txtBelgeSeri.Text = RECORD("BELGESERI")
                 txtBelgeNo.Text = RECORD("BELGESERINO")

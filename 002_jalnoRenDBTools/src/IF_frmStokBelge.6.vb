@@ -338,7 +338,7 @@ Partial Public Class IF_frmStokBelge
             ' and spaces removed. For example, "Satış Faturası" gives Plugins\satisfaturasi. The
             ' path is relative to the working directory, and a missing folder throws, so no plugin
             ' items are added.
-            Dim arrSubFolders As String() = System.IO.Directory.GetFiles("Plugins\" + ((Me.Text.ToLower.Replace("ü", "u").Replace("ğ", "g").Replace("ı", "i").Replace("ş", "s").Replace("ö", "o").Replace("ç", "c")).Replace(" ", "") + ""))
+            Dim arrSubFolders As String() = System.IO.Directory.GetFiles("Plugins" & System.IO.Path.DirectorySeparatorChar + ((Me.Text.ToLower.Replace("ü", "u").Replace("ğ", "g").Replace("ı", "i").Replace("ş", "s").Replace("ö", "o").Replace("ç", "c")).Replace(" ", "") + ""))
             Dim folderName As String
             For Each folderName In arrSubFolders
                 ' Contains matches ".idll" anywhere in the path, not only as the extension.
@@ -347,7 +347,7 @@ Partial Public Class IF_frmStokBelge
 
                     ' The icon is read from disk for every item. If it is missing, the exception
                     ' ends the loop and later plugins are not listed.
-                    Dim MyToolStripItem As ToolStripMenuItem = New ToolStripMenuItem(System.IO.Path.GetFileName(folderName), Image.FromFile("Object\modules\plugins.png"))
+                    Dim MyToolStripItem As ToolStripMenuItem = New ToolStripMenuItem(System.IO.Path.GetFileName(folderName), Image.FromFile("Object\modules\plugins.png".Replace("\"c, System.IO.Path.DirectorySeparatorChar)))
                     AddHandler MyToolStripItem.Click, AddressOf MenuItemClicked
                     AddHandler MyToolStripItem.MouseDown, AddressOf MenuItemRightClicked
                     EklentilerToolStripMenuItem.DropDownItems.Add(MyToolStripItem)

@@ -426,6 +426,9 @@ Partial Public Class IF_frmStokBelge
             End If
         End If
 
+        If BELGETIPISTR.Text = "Peşin Satış Faturası" Or BELGETIPISTR.Text = "Peşin İade Faturası" Then
+            FATURATIPI = BELGETIPISTR.Text
+        End If
 
 
         ' The form title holds the document type, and Belge.BelgeTipi_TABLO(Me.Text) picks the

@@ -534,7 +534,6 @@ Partial Class IF_frmYeniBirim
         'btnHesapla
         '
         Me.btnHesapla.ButtonStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
-        Me.btnHesapla.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.btnHesapla.ImageOptions.Image = CType(resources.GetObject("btnHesapla.ImageOptions.Image"), System.Drawing.Image)
         Me.btnHesapla.Location = New System.Drawing.Point(491, 157)
         Me.btnHesapla.Name = "btnHesapla"
@@ -916,7 +915,6 @@ Partial Class IF_frmYeniBirim
         '
         'SimpleButton1
         '
-        Me.SimpleButton1.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.SimpleButton1.ImageOptions.Image = CType(resources.GetObject("SimpleButton1.ImageOptions.Image"), System.Drawing.Image)
         Me.SimpleButton1.Location = New System.Drawing.Point(475, 12)
         Me.SimpleButton1.Name = "SimpleButton1"

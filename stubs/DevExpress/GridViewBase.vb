@@ -897,7 +897,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim i = UiIndex(_focused)
             Select Case key
                 Case Keys.Up : If i > 0 Then MoveFocus(HandleOfUi(i - 1))
-                Case Keys.Down : If i >= 0 AndAlso i < RowCount - 1 Then MoveFocus(HandleOfUi(i + 1))
+                Case Keys.Down : If i >= 0 AndAlso i < RowCount - 1 Then MoveFocus(HandleOfUi(i + 1)) Else If _dirty AndAlso _focused = NewItemRowHandle Then MoveFocus(0) ' posts an edited new item row
                 Case Keys.Home : If _rows.Count > 0 Then MoveFocus(0)
                 Case Keys.End : If _rows.Count > 0 Then MoveFocus(_rows.Count - 1)
                 Case Keys.Left : If ci > 0 Then FocusedColumn = cols(ci - 1)
