@@ -1,10 +1,6 @@
 ' Stand-in for DevExpress WinForms (DevExpress.XtraEditors), written for this project: forms, buttons, labels, panels
 ' and editors built on the WinForms controls. EditValue/Text, change events, items and check state are real;
 ' appearance, look-and-feel, borders, images and masks are accepted and ignored.
-Imports System.ComponentModel
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors.Controls
-Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraEditors
 

@@ -1,7 +1,5 @@
 ' Stand-in for DevExpress WinForms (XtraGrid control and summaries), written for this project: only the members its files call.
 ' The control hosts a DataGridView that shows the rows of its main view; the view (Views.Base.ColumnView) keeps the data.
-Imports System.ComponentModel
-Imports DevExpress.XtraGrid.Views.Base
 
 Namespace DevExpress.XtraGrid
 

@@ -1,6 +1,4 @@
 ' Stand-in for DevExpress WinForms (XtraGrid columns), written for this project: only the members its files call.
-Imports System.ComponentModel
-Imports DevExpress.XtraGrid.Views.Base
 
 Namespace DevExpress.XtraGrid.Columns
 

@@ -1,10 +1,5 @@
 ' Stand-in for DevExpress WinForms (XtraGrid export), written for this project: ExportToHtml/Pdf/Xlsx write the view's
 ' visible columns and rows as a plain HTML table, a minimal text PDF and a minimal one-sheet workbook.
-Imports System.IO
-Imports System.IO.Compression
-Imports System.Text
-Imports System.Xml.Linq
-Imports DevExpress.XtraGrid.Views.Base
 
 Namespace DevExpress.XtraGrid
 

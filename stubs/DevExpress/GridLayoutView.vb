@@ -1,7 +1,5 @@
 ' Stand-in for DevExpress WinForms (XtraGrid LayoutView), written for this project: only the members its files call.
 ' Cards are looks: the rows are shown like a grid's; data, selection and DoubleClick come from Views.Base.ColumnView.
-Imports System.ComponentModel
-Imports DevExpress.XtraGrid.Views.Base
 
 Namespace DevExpress.XtraGrid.Views.Layout
 

@@ -1,7 +1,5 @@
 ' Stand-in for DevExpress WinForms (XtraGrid GridView), written for this project: only the members its files call.
 ' The data work is in Views.Base.ColumnView; here are the grid's options (most only style) and its enums.
-Imports DevExpress.Utils
-Imports DevExpress.XtraGrid.Views.Base
 
 Namespace DevExpress.XtraGrid.Views.Grid
 

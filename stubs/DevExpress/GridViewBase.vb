@@ -1,12 +1,6 @@
 ' Stand-in for DevExpress WinForms (XtraGrid base views), written for this project: only the members its files call.
 ' ColumnView keeps the bound DataTable's rows and does the real work: reading and writing cells, focus, selection,
 ' the new item row, in-place editors, find text, layout files and exports. Row handles are indexes into the shown rows.
-Imports System.ComponentModel
-Imports System.IO
-Imports System.Xml.Linq
-Imports DevExpress.XtraGrid.Columns
-Imports DevExpress.XtraEditors
-Imports DevExpress.XtraEditors.Repository
 
 Namespace DevExpress.XtraGrid.Views.Base
 

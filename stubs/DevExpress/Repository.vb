@@ -1,9 +1,6 @@
 ' Stand-in for DevExpress WinForms (DevExpress.XtraEditors.Repository, .Controls, .Mask), written for this project.
 ' A RepositoryItem holds an editor's settings (editor.Properties) or an in-grid column's editor (GridColumn.ColumnEdit);
 ' editors raise its events too, so handlers on an item work for editors made by CreateEditor. Looks are ignored.
-Imports System.ComponentModel
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors.Controls
 
 Namespace DevExpress.XtraEditors.Controls
 

@@ -1,7 +1,5 @@
 ' Stand-in for DevExpress WinForms (DevExpress.XtraSplashScreen, DevExpress.XtraWaitForm), written for this project:
 ' a wait form shown non-modally and closed again, and a progress panel that shows its caption.
-Imports DevExpress.Utils
-Imports DevExpress.XtraEditors.Controls
 
 Namespace DevExpress.XtraSplashScreen
     Public Class SplashScreenManager

@@ -1,7 +1,5 @@
 ' Stand-in for DevExpress WinForms (DevExpress.XtraTab), written for this project: real tabs on TabControl/TabPage.
 ' Header looks are accepted and ignored.
-Imports System.ComponentModel
-Imports DevExpress.Utils
 
 Namespace DevExpress.XtraTab
 

@@ -1,7 +1,5 @@
 ' Stand-in for DevExpress WinForms (DevExpress.Utils, DevExpress.Data), written for this project:
 ' enums, format-info and appearance objects shared by editors and grid. Appearance is accepted and ignored.
-Imports System.ComponentModel
-Imports System.Drawing.Drawing2D
 
 Namespace DevExpress.Utils
 
