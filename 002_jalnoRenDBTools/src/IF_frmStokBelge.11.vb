@@ -572,7 +572,7 @@ Partial Public Class IF_frmStokBelge
                     _IF_frmFaturaStokAra.BELGEIND.Text = IND.Text
                     _IF_frmFaturaStokAra.ISLEMTIPI.Text = txtIslemTipi.Text
                     _IF_frmFaturaStokAra.YENISTOKAC()
-                    _IF_frmFaturaStokAra.ShowDialog(Me)
+                    If Not _IF_frmFaturaStokAra.IsDisposed Then _IF_frmFaturaStokAra.ShowDialog(Me)
                     If _IF_frmFaturaStokAra.DialogResult = System.Windows.Forms.DialogResult.OK Then
                         BELGEKALEMLERIYENILE(True)
                     End If

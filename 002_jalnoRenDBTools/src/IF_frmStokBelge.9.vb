@@ -167,7 +167,7 @@ Partial Public Class IF_frmStokBelge
                     x.MALINCINSIILEARA(BARKODLBL.Text)
                 End If
 
-                x.ShowDialog(Me)
+                If Not x.IsDisposed Then x.ShowDialog(Me) ' a hit added at once has closed it; Mono would disable this form showing it
                 If x.DialogResult = Windows.Forms.DialogResult.OK Then
                 End If
             Catch ex As Exception
