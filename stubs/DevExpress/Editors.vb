@@ -270,7 +270,10 @@ Namespace DevExpress.XtraEditors
     ' TextEdit with a small button at its right edge that raises ButtonClick.
     Public Class ButtonEdit
         Inherits TextEdit
-        Private ReadOnly _button As New Button With {.Dock = DockStyle.Right, .Width = 20, .Text = "…", .TabStop = False, .Font = New Font(SystemFonts.DefaultFont.FontFamily, 6)}
+        ' One font for every such button: fonts left to the finalizer are freed by libgdiplus on its thread,
+        ' which can crash Mono while the window thread draws.
+        Private Shared ReadOnly buttonFont As New Font(SystemFonts.DefaultFont.FontFamily, 6)
+        Private ReadOnly _button As New Button With {.Dock = DockStyle.Right, .Width = 20, .Text = "…", .TabStop = False, .Font = buttonFont}
         Public Event ButtonClick As ButtonPressedEventHandler
 
         Public Sub New()
