@@ -6,7 +6,6 @@
 ''' </summary>
 Public Class BelgeIslemTests
     Implements IDisposable
-    Private Const BF = Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
     Private ReadOnly eskiAyar As New List(Of Tuple(Of String, Object))
     Private ReadOnly eskiKlasor As String = Environment.CurrentDirectory
     Private ReadOnly klasor As String = IO.Path.Combine(TestDb.Klasor, "belge" & Guid.NewGuid().ToString("N"))
@@ -56,25 +55,6 @@ Public Class BelgeIslemTests
     End Sub
 
     ' ---- helpers ----
-    Private Shared Function C(o As Object, ad As String) As Object
-        Dim p = o.GetType().GetProperty(ad, BF)
-        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(ad, BF).GetValue(o))
-    End Function
-
-    ''' <summary>Runs a Sub by name; a handler gets (Nothing, EventArgs.Empty) unless arguments are given.</summary>
-    Private Shared Sub Cagir(o As Object, ad As String, ParamArray a() As Object)
-        Dim m = o.GetType().GetMethod(ad, BF)
-        m.Invoke(o, If(a.Length = 0 AndAlso m.GetParameters().Length = 2, New Object() {Nothing, EventArgs.Empty}, a))
-    End Sub
-
-    Private Shared Sub Bekle(ms As Integer)
-        Dim t = Date.Now.AddMilliseconds(ms)
-        Do While Date.Now < t
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
     ''' <summary>The Text of the named controls (the forms' controls are Friend), joined by spaces.</summary>
     Private Shared Function X(f As Object, ParamArray adlar() As String) As String
         Return String.Join(" ", adlar.Select(Function(a) CStr(C(f, a).Text)))

@@ -52,11 +52,6 @@ Public MustInherit Class CariTestTemeli
         Next
     End Sub
 
-    Protected Shared Function C(o As Object, ad As String) As Object
-        Dim p = o.GetType().GetProperty(ad, BF)
-        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(ad, BF).GetValue(o))
-    End Function
-
     ' Clicks a button or a menu item by name.
     Protected Shared Sub Tikla(f As Object, ad As String)
         Dim o = C(f, ad)
@@ -87,15 +82,6 @@ Public MustInherit Class CariTestTemeli
     Protected Shared Function Gosterilen(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().LastOrDefault()
     End Function
-
-    ' Lets the message loop (and the forms' timers) run for ms milliseconds.
-    Protected Shared Sub Bekle(Optional ms As Integer = 300)
-        Dim son = Date.Now.AddMilliseconds(ms)
-        Do While Date.Now < son
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
 
     ' islem runs on each modal window of type T as it opens; a failure is kept and closes it.
     Protected Sub Ac(Of T As Form)(islem As Action(Of T))

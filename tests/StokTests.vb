@@ -34,26 +34,7 @@ Public Class StokKartTests
         Next
     End Sub
 
-    ' ---- helpers: members by name (the forms' controls and handlers are Friend or Private) ----
-    Private Shared Function C(o As Object, ad As String) As Object
-        Dim p = o.GetType().GetProperty(ad, BF)
-        Return If(p IsNot Nothing, p.GetValue(o), o.GetType().GetField(ad, BF).GetValue(o))
-    End Function
-
-    ''' <summary>Runs a Sub by name; a handler gets (Nothing, EventArgs.Empty) unless arguments are given.</summary>
-    Private Shared Sub Cagir(o As Object, ad As String, ParamArray a() As Object)
-        Dim m = o.GetType().GetMethod(ad, BF)
-        m.Invoke(o, If(a.Length = 0 AndAlso m.GetParameters().Length = 2, New Object() {Nothing, EventArgs.Empty}, a))
-    End Sub
-
-    Private Shared Sub Bekle(ms As Integer)
-        Dim t = Date.Now.AddMilliseconds(ms)
-        Do While Date.Now < t
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Loop
-    End Sub
-
+    ' ---- helpers ----
     Private Shared Function V(sql As String) As Object
         Return OleHelper.GetDataValue(sql)
     End Function
