@@ -135,6 +135,15 @@ Public Class BelgeIslemTests
         Return Belge.StokBelgeOlustur(list, tip, Date.Today, cari, "", "MERKEZ", False)
     End Function
 
+    ''' <summary>Types text into a line cell of the focused column and presses Enter, which searches the stock by that column.</summary>
+    Private Shared Sub StokAra(f As IF_frmStokBelge, alan As String, metin As String)
+        Dim gw = C(f, "FATURAGRIDVIEW")
+        gw.FocusedColumn = gw.Columns(alan)
+        gw.ShowEditor()
+        gw.EditingValue = metin
+        Cagir(f, "btnStokSec_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
+    End Sub
+
     ' ---- 1. new and existing documents, 4. closing them ----
     <Fact>
     Public Sub YeniBelgeListelerCariSeriVeBaslik()
@@ -169,13 +178,28 @@ Public Class BelgeIslemTests
     Public Sub IadeBelgesiKapanistaCariVeStokHareketiAlir()
         Dim ind As Integer
         Using iz As New FormIzleyici
-            ind = Olustur("Satış Faturası (İade)", 2, 2, 3, 10)
+            ' Opened as the host does: the customer picker for the İade type, a card chosen, Tamam; a line added.
+            Ac(Of IF_frmStokBelge)(iz, Sub(f)
+                                           Bekle(100)
+                                           StokAra(f, "BARKOD", "8690000000012")
+                                           ind = CInt(X(f, "IND"))
+                                           f.Close()
+                                       End Sub)
+            Ac(Of IF_frmCariKartAra)(iz, Sub(k)
+                                             Dim gw = C(k, "CARIKARTARAGW")
+                                             gw.FocusedRowHandle = Enumerable.Range(0, gw.RowCount).First(Function(i) gw.GetRowCellValue(i, "IND").ToString() = "2")
+                                             C(k, "btnTamam").PerformClick()
+                                         End Sub)
+            Dim secici As New IF_frmCariKartAra
+            secici.ShowList("Satış Faturası (İade)")
+            secici.ShowDialog()
             Assert.Empty(iz.Mesajlar)
         End Using
+        Assert.True(hatalar.Count = 0, String.Join(vbLf, hatalar))
         Assert.Equal({"Satış Faturası (İade) İade"}, S("SELECT FATURATIPI, EVRAKTIPI FROM TBLFATBASLIK WHERE IND = " & ind))
-        ' A sales return credits the customer and brings the stock in.
-        Assert.Equal({"0 35,4"}, S("SELECT BORC, ALACAK FROM TBLCARIHAREKETLERI WHERE BELGETIPI = 'Satış Faturası (İade)' AND BELGEIND = " & ind))
-        Assert.Equal({"2 3 0"}, S("SELECT STOKIND, GIREN, CIKAN FROM TBLSTOKHAREKETLERI WHERE BELGETIPI = 'Satış Faturası (İade)' AND BELGEIND = " & ind))
+        ' A sales return credits the customer (at the purchase price, 8 + 18 % KDV) and brings the stock in.
+        Assert.Equal({"0 9,44"}, S("SELECT BORC, ALACAK FROM TBLCARIHAREKETLERI WHERE BELGETIPI = 'Satış Faturası (İade)' AND BELGEIND = " & ind))
+        Assert.Equal({"2 1 0"}, S("SELECT STOKIND, GIREN, CIKAN FROM TBLSTOKHAREKETLERI WHERE BELGETIPI = 'Satış Faturası (İade)' AND BELGEIND = " & ind))
     End Sub
 
     <Fact>
@@ -204,13 +228,7 @@ Public Class BelgeIslemTests
             Belgede(iz, "Satış Faturası", 0, 2, Sub(f)
                 Dim gw = C(f, "FATURAGRIDVIEW")
                 ' Typed into a cell, Enter searches the focused column: one barcode hit is added at once.
-                Dim ara = Sub(alan As String, metin As String)
-                              gw.FocusedColumn = gw.Columns(alan)
-                              gw.ShowEditor()
-                              gw.EditingValue = metin
-                              Cagir(f, "btnStokSec_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
-                          End Sub
-                ara("BARKOD", "8690000000012")
+                StokAra(f, "BARKOD", "8690000000012")
                 ' Two units match "arm": the box is checked and added with Tamam.
                 Ac(Of IF_frmFaturaStokAra)(iz, Sub(x)
                                                    Dim sw = C(x, "STOKARAGRIDVIEW")
@@ -218,13 +236,13 @@ Public Class BelgeIslemTests
                                                    sw.FocusedRowHandle = If(sw.GetRowCellValue(0, "BIRIMADI") = "KOLI", 0, 1)
                                                    C(x, "BTN_TAMAM").PerformClick()
                                                End Sub)
-                ara("MALINCINSI", "arm")
+                StokAra(f, "MALINCINSI", "arm")
                 ' No hit offers a new card (answered No); the list stays empty.
                 Ac(Of IF_frmFaturaStokAra)(iz, Sub(x)
                                                    Assert.Equal(0, CInt(C(x, "STOKARAGRIDVIEW").RowCount))
                                                    x.Close()
                                                End Sub)
-                ara("STOKKODU", "YOK")
+                StokAra(f, "STOKKODU", "YOK")
                 Assert.Equal({"YOK Stoğu Bulunamadı! Yeni Stok Kartı Açılsın mı ?"}, iz.Mesajlar)
                 Assert.Equal(2, CInt(gw.DataRowCount))
                 ' Lines carry the sale price and the customer's discounts; stock leaves in base units.
@@ -296,11 +314,15 @@ Public Class BelgeIslemTests
                 gw.FocusedRowHandle = 1
                 Cagir(f, "btnBirimSec_ButtonClick", Nothing, Nothing)
                 Assert.Equal({"ARM 4 KOLI 60 12"}, S("SELECT STOKKODU, BIRIMIND, BIRIM, BIRIMFIYAT, BIRIMMIKTAR FROM TBLFATHAREKET WHERE STOKIND = 3"))
-                ' The focused cell's value spreads to every line.
+                ' The focused cell's value (a discount edited on the second line) spreads to every line, and the
+                ' line totals, the document's totals and its ledger row follow.
                 gw.FocusedRowHandle = 1
-                gw.FocusedColumn = gw.Columns("KDV")
+                gw.SetRowCellValue(1, "ISK2", 5)
+                gw.FocusedColumn = gw.Columns("ISK2")
                 C(f, "SeçiliDeğeriYayToolStripMenuItem").PerformClick()
-                Assert.Equal({"8", "8"}, S("SELECT KDV FROM TBLFATHAREKET ORDER BY IND"))
+                Assert.Equal({"5 25,65", "5 114"}, S("SELECT ISK2, GERCEKTOPLAM FROM TBLFATHAREKET ORDER BY IND"))
+                Assert.Equal({"139,65 13,74 153,39"}, S("SELECT ARATOPLAM, TOPLAMKDV, GENELTOPLAM FROM TBLFATBASLIK"))
+                Assert.Equal({"153,39"}, S("SELECT BORC FROM TBLCARIHAREKETLERI"))
                 ' The first sale price stored on each line (the box line keeps its old unit's) goes to the selected lines.
                 C(f, "TümSatırlarıSeçToolStripMenuItem").PerformClick()
                 C(f, "FiyatUygulaToolStripMenuItem").PerformClick()
@@ -426,24 +448,49 @@ Public Class BelgeIslemTests
 
     <Fact>
     Public Sub BaglantiliBelgeListelenirVeAcilir()
-        Dim ind = Olustur("Satış Faturası", 2, 2, 1, 10)
-        OleHelper.ExecSQL("INSERT INTO TBLBORDROBASLIK (IND, CARIIND, BELGETIPI, BELGETARIHI, BELGENO, PARABIRIMI, SUBE, KASA, GENELTOPLAM, ALTBELGEIND) VALUES (7, 2, 'Cari Giriş Bordrosu', '2024-05-01', 'CRB1', 'TL', 'MERKEZ', 'MERKEZ', 11.8, " & ind & ")")
-        Dim bordro As String = ""
-        Using iz As New FormIzleyici
-            Belgede(iz, "Satış Faturası", ind, 2, Sub(f)
-                Ac(Of IF_frmCariBordro)(iz, Sub(b)
-                                                bordro = b.Text
-                                                b.Close()
-                                            End Sub)
-                Ac(Of IF_frmBaglantiliBelgeler)(iz, Sub(b)
-                                                        Dim gw = C(b, "BaglantiliBelgelerGW")
-                                                        Assert.Equal("7 Cari Giriş Bordrosu CRB1", String.Join(" ", gw.GetRowCellValue(0, "BELGEIND"), gw.GetRowCellValue(0, "BELGETIPI"), gw.GetRowCellValue(0, "BELGENO")))
-                                                        C(b, "SimpleButton1").PerformClick()
-                                                    End Sub)
-                C(f, "AltBelgelerToolStripMenuItem1").PerformClick()
-            End Sub)
+        ' An unrelated waybill first, so that no document shares its IND with a linked one by chance.
+        Olustur("Satış İrsaliyesi", 2, 2, 1, 10)
+        Dim sip = Olustur("Alınan Sipariş", 2, 2, 1, 10), tek = Olustur("Verilen Teklif", 2, 2, 1, 10)
+        Dim acilan As String = ""
+        Using iz As New FormIzleyici(DialogResult.Yes)
+            ' Converted through the menus: each new document is made minimized (it closes itself), then shown and closed here.
+            ' A waybill made from a quote opens locked, which hides its Faturalaştır item; its click is run all the same.
+            Dim donustur = Sub(tip As String, ind As Integer, menu As String)
+                               Belgede(iz, tip, ind, 2, Sub(f)
+                                                            Ac(Of IF_frmStokBelge)(iz, Sub(g) If g.WindowState <> FormWindowState.Minimized Then g.Close())
+                                                            C(f, menu & "ToolStripMenuItem").PerformClick()
+                                                        End Sub)
+                           End Sub
+            donustur("Alınan Sipariş", sip, "İrsaliyeleştir")
+            donustur("Verilen Teklif", tek, "İrsaliyeleştir")
+            Dim irsSip = CInt(V("SELECT IND FROM TBLIRSBASLIK WHERE ALTBELGETIPI = 'Alınan Sipariş'")), irsTek = CInt(V("SELECT IND FROM TBLIRSBASLIK WHERE ALTBELGETIPI = 'Verilen Teklif'"))
+            donustur("Satış İrsaliyesi", irsTek, "Faturalaştır")
+            Dim fat = CInt(V("SELECT IND FROM TBLFATBASLIK WHERE ALTBELGEIND = " & irsTek))
+            ' A voucher that closed the invoice.
+            OleHelper.ExecSQL("INSERT INTO TBLBORDROBASLIK (IND, CARIIND, BELGETIPI, BELGETARIHI, BELGENO, PARABIRIMI, SUBE, KASA, GENELTOPLAM, ALTBELGEIND) VALUES (7, 2, 'Cari Giriş Bordrosu', '2024-05-01', 'CRB1', 'TL', 'MERKEZ', 'MERKEZ', 11.8, " & fat & ")")
+            ' Each document's list (BELGETIPI and BELGEIND of its rows); on the invoice's, Düzenle opens the waybill.
+            Dim liste = Function(tip As String, ind As Integer) As String
+                            Dim satirlar As String = ""
+                            Belgede(iz, tip, ind, 2, Sub(f)
+                                                         Ac(Of IF_frmStokBelge)(iz, Sub(g)
+                                                                                        acilan = g.Text & " " & X(g, "IND")
+                                                                                        g.Close()
+                                                                                    End Sub)
+                                                         Ac(Of IF_frmBaglantiliBelgeler)(iz, Sub(b)
+                                                                                                 Dim gw = C(b, "BaglantiliBelgelerGW")
+                                                                                                 satirlar = String.Join("|", Enumerable.Range(0, gw.RowCount).Select(Function(i) gw.GetRowCellValue(i, "BELGETIPI") & " " & gw.GetRowCellValue(i, "BELGEIND")))
+                                                                                                 gw.FocusedRowHandle = Enumerable.Range(0, gw.RowCount).FirstOrDefault(Function(i) gw.GetRowCellValue(i, "BELGETIPI") = "Satış İrsaliyesi")
+                                                                                                 If tip = "Satış Faturası" Then C(b, "SimpleButton1").PerformClick() Else b.Close()
+                                                                                             End Sub)
+                                                         C(f, "AltBelgelerToolStripMenuItem1").PerformClick()
+                                                     End Sub)
+                            Return satirlar
+                        End Function
+            Assert.Equal("Cari Giriş Bordrosu 7|Satış İrsaliyesi " & irsTek, liste("Satış Faturası", fat))
+            Assert.Equal("Satış Faturası " & fat & "|Verilen Teklif " & tek, liste("Satış İrsaliyesi", irsTek))
+            Assert.Equal("Satış İrsaliyesi " & irsSip, liste("Alınan Sipariş", sip))
         End Using
-        Assert.Contains("Cari Giriş Bordrosu", bordro)
+        Assert.Equal("Satış İrsaliyesi " & V("SELECT IND FROM TBLIRSBASLIK WHERE ALTBELGETIPI = 'Verilen Teklif'"), acilan)
     End Sub
 
     <Fact>
@@ -470,10 +517,9 @@ Public Class BelgeIslemTests
         Dim ind = Olustur("Satış Faturası", 2, 2, 1, 10)
         IO.File.WriteAllText("Design/satisfaturasi/Fatura.frx", "<Report/>")
         IO.File.WriteAllText("Plugins/satisfaturasi/Etiket.idll", "<Report/>")
+        ' The plugin menu's icon, as the example host ships it beside the program.
         IO.Directory.CreateDirectory("Object/modules")
-        Using b As New Drawing.Bitmap(16, 16)
-            b.Save("Object/modules/plugins.png", Drawing.Imaging.ImageFormat.Png)
-        End Using
+        IO.File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Object", "modules", "plugins.png"), "Object/modules/plugins.png")
         Dim pencereler = Function() Application.OpenForms.Cast(Of Form).Where(Function(x) x.Text.StartsWith("Rapor ")).Select(Function(x) x.Text.Replace("\", "/")).ToArray()
         Using iz As New FormIzleyici(DialogResult.No)
             Belgede(iz, "Satış Faturası", ind, 2, Sub(f)
@@ -522,13 +568,20 @@ Public Class BelgeIslemTests
     ' ---- 8. profit and loss ----
     <Fact>
     Public Sub KarZararGosterilirAktarilirYazdirilir()
-        Dim ind = Olustur("Satış Faturası", 2, 2, 3, 10, 3, 2, 5)
         IO.Directory.CreateDirectory("Design/kz")
         IO.File.WriteAllText("Design/kz/KarZarar.frx", "<Report/>")
         Ayarla("SATISKARZARARDIZAYN=Design/kz")
         Dim yollar = {"pdf", "xlsx", "html"}.Select(Function(u) IO.Path.Combine(klasor, "kz." & u)).ToArray()
         Using iz As New FormIzleyici
-            Belgede(iz, "Satış Faturası", ind, 2, Sub(f)
+            Belgede(iz, "Satış Faturası", 0, 1, Sub(f)
+                ' Lines added through the stock search, their quantities edited in the cell: the cost is their unit's.
+                StokAra(f, "BARKOD", "8690000000012")
+                StokAra(f, "BARKOD", "8690000000029")
+                Dim fw = C(f, "FATURAGRIDVIEW")
+                For i = 0 To 1
+                    fw.FocusedRowHandle = i
+                    fw.SetRowCellValue(i, "MIKTAR", 3 - i)
+                Next
                 Ac(Of IF_frmBelgeKarZarar)(iz, Sub(k)
                                                    Dim gw = C(k, "KARZARARANALIZGW")
                                                    Assert.Equal("ELM 3 10 7 9|ARM 2 5 3 4", String.Join("|", Enumerable.Range(0, gw.RowCount).Select(Function(i) String.Join(" ", {"STOKKODU", "MIKTAR", "NETFIYAT", "MALIYET", "KARZARAR"}.Select(Function(a) gw.GetRowCellValue(i, a))))))

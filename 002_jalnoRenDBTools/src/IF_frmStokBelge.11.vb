@@ -104,9 +104,9 @@ Partial Public Class IF_frmStokBelge
                     Dim OPSIYON As Decimal
                     Dim MASRAF As Decimal
 
-                    ' With no rows this is -1, so the loop is skipped and only the recalculation
-                    ' runs.
-                    Dim SATIRSAYISIson As Int32 = FATURAGRIDVIEW.RowCount - 1
+                    ' The data rows only (RowCount also counts the new item row). With no rows
+                    ' this is -1, so the loop is skipped and only the recalculation runs.
+                    Dim SATIRSAYISIson As Int32 = FATURAGRIDVIEW.DataRowCount - 1
 
                     ' A failed UPDATE only shows its message, and the loop goes on to the next
                     ' row. A cell that does not convert to Decimal throws outside that handler,
@@ -219,24 +219,28 @@ Partial Public Class IF_frmStokBelge
             ' Contains matches the title as a substring, so both sale and purchase invoices take
             ' this branch. A title that matches none shows an empty table.
             If Me.Text.Contains("Fatura") Then
-                ' The first part matches ALTBELGEIND and the other three match IND. All four still
-                ' take the same two values.
+                ' The first part lists the vouchers that closed this invoice (their ALTBELGEIND); the
+                ' other three the document it was made from (this header's ALTBELGEIND and
+                ' ALTBELGETIPI). All four take the same two values.
                 BAGLANTILIBELGELERDT = BaglantiliBelgeTablosu("SELECT IND AS BELGEIND,CARIIND,BELGETIPI AS BELGETIPI,BELGETARIHI AS TARIH,BELGENO,PARABIRIMI,SUBE,KASA," &
                 "OK1,OK2,OK3,GENELTOPLAM FROM TBLBORDROBASLIK WHERE ALTBELGEIND = ? AND CARIIND = ? " &
                 "UNION ALL SELECT IND AS BELGEIND,CARIIND,FATURATIPI AS BELGETIPI,BELGETARIHI AS TARIH,BELGENO,PARABIRIMI,SUBE,KASA," &
-                "OK1,OK2,OK3,GENELTOPLAM FROM TBLIRSBASLIK WHERE IND = ? AND CARIIND = ? " &
+                "OK1,OK2,OK3,GENELTOPLAM FROM TBLIRSBASLIK WHERE IND IN (SELECT ALTBELGEIND FROM TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "BASLIK WHERE IND = ? AND ALTBELGETIPI = TBLIRSBASLIK.FATURATIPI) AND CARIIND = ? " &
                 "UNION ALL SELECT IND AS BELGEIND,CARIIND,FATURATIPI AS BELGETIPI,BELGETARIHI AS TARIH,BELGENO,PARABIRIMI,SUBE,KASA," &
-                "OK1,OK2,OK3,GENELTOPLAM FROM TBLSIPBASLIK WHERE IND = ? AND CARIIND = ? " &
+                "OK1,OK2,OK3,GENELTOPLAM FROM TBLSIPBASLIK WHERE IND IN (SELECT ALTBELGEIND FROM TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "BASLIK WHERE IND = ? AND ALTBELGETIPI = TBLSIPBASLIK.FATURATIPI) AND CARIIND = ? " &
                 "UNION ALL SELECT IND AS BELGEIND,CARIIND,FATURATIPI AS BELGETIPI,BELGETARIHI AS TARIH,BELGENO,PARABIRIMI,SUBE,KASA," &
-                "OK1,OK2,OK3,GENELTOPLAM FROM TBLTEKBASLIK WHERE IND = ? AND CARIIND = ?", 4)
+                "OK1,OK2,OK3,GENELTOPLAM FROM TBLTEKBASLIK WHERE IND IN (SELECT ALTBELGEIND FROM TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "BASLIK WHERE IND = ? AND ALTBELGETIPI = TBLTEKBASLIK.FATURATIPI) AND CARIIND = ?", 4)
             ElseIf Me.Text.Contains("İrsaliye") Then
+                ' The invoice made from this waybill (its ALTBELGEIND and ALTBELGETIPI name this
+                ' one), then the quote it was made from.
                 BAGLANTILIBELGELERDT = BaglantiliBelgeTablosu("SELECT IND AS BELGEIND,CARIIND,FATURATIPI AS BELGETIPI,BELGETARIHI AS TARIH,BELGENO,PARABIRIMI,SUBE,KASA," &
-                "OK1,OK2,OK3,GENELTOPLAM FROM TBLFATBASLIK WHERE IND = ? AND CARIIND = ? " &
+                "OK1,OK2,OK3,GENELTOPLAM FROM TBLFATBASLIK WHERE ALTBELGEIND = ? AND ALTBELGETIPI = (SELECT FATURATIPI FROM TBLIRSBASLIK WHERE IND = TBLFATBASLIK.ALTBELGEIND) AND CARIIND = ? " &
                 "UNION ALL SELECT IND AS BELGEIND,CARIIND,FATURATIPI AS BELGETIPI,BELGETARIHI AS TARIH,BELGENO,PARABIRIMI,SUBE,KASA," &
-                "OK1,OK2,OK3,GENELTOPLAM FROM TBLTEKBASLIK WHERE IND = ? AND CARIIND = ?", 2)
+                "OK1,OK2,OK3,GENELTOPLAM FROM TBLTEKBASLIK WHERE IND IN (SELECT ALTBELGEIND FROM TBLIRSBASLIK WHERE IND = ? AND ALTBELGETIPI = TBLTEKBASLIK.FATURATIPI) AND CARIIND = ?", 2)
             ElseIf Me.Text.Contains("Sipariş") Then
+                ' The waybill made from this order.
                 BAGLANTILIBELGELERDT = BaglantiliBelgeTablosu("SELECT IND AS BELGEIND,CARIIND,FATURATIPI AS BELGETIPI,BELGETARIHI AS TARIH,BELGENO,PARABIRIMI,SUBE,KASA," &
-                "OK1,OK2,OK3,GENELTOPLAM FROM TBLIRSBASLIK WHERE IND = ? AND CARIIND = ?", 1)
+                "OK1,OK2,OK3,GENELTOPLAM FROM TBLIRSBASLIK WHERE ALTBELGEIND = ? AND ALTBELGETIPI = (SELECT FATURATIPI FROM TBLSIPBASLIK WHERE IND = TBLIRSBASLIK.ALTBELGEIND) AND CARIIND = ?", 1)
             End If
 
             Dim BaglantiliBelgeler As New IF_frmBaglantiliBelgeler

@@ -273,6 +273,10 @@ Partial Public Class IF_frmStokBelge
             txtKurORJ.Text = "1,0000"
         End If
 
+        ' An İade type opens as an İade document (as Belge.StokBelgeOlustur makes it); the box's change
+        ' runs BELGETIPIBUL, which keeps a FATURATIPI that already names an İade type.
+        FATURATIPI = Me.Text
+        If Me.Text.Contains("İade") Then txtEvrakTipi.Text = "İade"
         BELGETIPIBUL()
 
         BELGETIPI = Me.Text
