@@ -454,7 +454,6 @@ Public Class BelgeIslemTests
         Dim acilan As String = ""
         Using iz As New FormIzleyici(DialogResult.Yes)
             ' Converted through the menus: each new document is made minimized (it closes itself), then shown and closed here.
-            ' A waybill made from a quote opens locked, which hides its Faturalaştır item; its click is run all the same.
             Dim donustur = Sub(tip As String, ind As Integer, menu As String)
                                Belgede(iz, tip, ind, 2, Sub(f)
                                                             Ac(Of IF_frmStokBelge)(iz, Sub(g) If g.WindowState <> FormWindowState.Minimized Then g.Close())
