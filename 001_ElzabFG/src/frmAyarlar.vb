@@ -222,7 +222,7 @@ Public Class frmAyarlar
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Try
-            Process.Start(Application.StartupPath + "\SQL\")
+            Process.Start((Application.StartupPath + "\SQL\").Replace("\"c, IO.Path.DirectorySeparatorChar))
         Catch ex As Exception
 
         End Try
@@ -240,7 +240,7 @@ Public Class frmAyarlar
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Try
-            Process.Start(Application.StartupPath + "\SQL\")
+            Process.Start((Application.StartupPath + "\SQL\").Replace("\"c, IO.Path.DirectorySeparatorChar))
         Catch ex As Exception
 
         End Try
