@@ -12,6 +12,14 @@ Public Class Belge
         Return deger.Replace("'", "''")
     End Function
 
+    Private Shared Function BelgeAyariOku(ad As String) As String
+        Using ilk As RegistryKey = Registry.CurrentUser.OpenSubKey("ILKDESK")
+            Using ayar As RegistryKey = ilk.OpenSubKey("BelgeAyarlari")
+                Return ayar.GetValue(ad).ToString
+            End Using
+        End Using
+    End Function
+
     Public Shared Sub ShowBelge(_BelgeTipi As String, Optional _BelgeIND As Integer = 0, Optional _CariIND As Integer = 1, Optional _BelgeYenile As Boolean = False)
         Try
             GC.Collect()
@@ -20,6 +28,7 @@ Public Class Belge
                 With New IF_frmCariBordro
                     .ShowBelge(_BelgeIND, _BelgeTipi, _CariIND)
                     .ShowDialog()
+                    .Dispose()
                 End With
             End If
 
@@ -33,6 +42,7 @@ Public Class Belge
 
                     End Try
 
+                    .Dispose()
                 End With
             End If
             GC.WaitForPendingFinalizers()
@@ -134,7 +144,7 @@ Public Class Belge
 
             If _EFATURAMI = False Then
                 If _BelgeTipi = "Satış Faturası" Or _BelgeTipi = "Alış Faturası" Or _BelgeTipi = "Satış Faturası (İade)" Or _BelgeTipi = "Alış Faturası (İade)" Then
-                    Return Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("FATSERI").ToString
+                    Return BelgeAyariOku("FATSERI")
                 End If
 
             Else
@@ -158,33 +168,33 @@ Public Class Belge
 
 
             If _BelgeTipi = "Alış Faturası" Or _BelgeTipi = "Alış Faturası (İade)" Then
-                Return Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("FATSERI").ToString
+                Return BelgeAyariOku("FATSERI")
             End If
 
 
 
             If _BelgeTipi = "Satış İrsaliyesi" Or _BelgeTipi = "Alış İrsaliyesi" Or _BelgeTipi = "Satış İrsaliyesi (İade)" Or _BelgeTipi = "Alış İrsaliyesi (İade)" Then
-                Return Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("IRSSERI").ToString
+                Return BelgeAyariOku("IRSSERI")
             End If
 
             If _BelgeTipi = "Çıkış Fişi" Or _BelgeTipi = "Giriş Fişi" Or _BelgeTipi = "Çıkış Fişi (İade)" Or _BelgeTipi = "Giriş Fişi (İade)" Then
-                Return Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("FISSERI").ToString
+                Return BelgeAyariOku("FISSERI")
             End If
 
             If _BelgeTipi = "Alınan Sipariş" Or _BelgeTipi = "Verilen Sipariş" Then
-                Return Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("SIPSERI").ToString
+                Return BelgeAyariOku("SIPSERI")
             End If
 
             If _BelgeTipi = "Alınan Teklif" Or _BelgeTipi = "Verilen Teklif" Then
-                Return Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("TEKSERI").ToString
+                Return BelgeAyariOku("TEKSERI")
             End If
 
             If _BelgeTipi = "Peşin Satış Faturası" Or _BelgeTipi = "Peşin İade Faturası" Then
-                Return Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("FISSERI").ToString
+                Return BelgeAyariOku("FISSERI")
             End If
 
         Catch ex As Exception
-            Return "Hata - " & ex.Message.ToString
+            Return ""
         End Try
         Return Nothing
     End Function
