@@ -4,8 +4,8 @@ Imports jalnoRen.DBTools.HizliService
 
 Public Class Cari
     ''' <summary>
-    ''' Shared by every call of this class. Each insert opens and closes it, and the Finally block
-    ''' below closes it again if an error left it open.
+    ''' Shared field of this class. Each insert opens and closes its own connection built the same
+    ''' way, and the Finally block below closes that one again if an error left it open.
     ''' </summary>
     Public Shared cn As OleDb.OleDbConnection = New OleDb.OleDbConnection("File Name = " & DBTools.OleHelper.UDLFile)
 
@@ -37,6 +37,7 @@ Public Class Cari
                                        Optional ByVal ULKE As String = "TÜRKİYE") As String
 
         Dim CARIID As String = "0"
+        Dim cn As New OleDb.OleDbConnection("File Name = " & DBTools.OleHelper.UDLFile)
         Try
             Try
                 ' A missing district falls back to the city, so only SEHIR must be given. VB
@@ -130,8 +131,9 @@ Public Class Cari
     ''' true the second argument is "PK", otherwise "GB".
     ''' </summary>
     Public Shared Function CariEFaturaMukellefSorgula(ByVal username As String, ByVal password As String, ByVal TIP As Integer, ByVal PK As Boolean, ByVal VERGINO As String) As DataTable
+        Dim hizlibsr As HizliService.HizliServiceClient = Nothing
         Try
-            Dim hizlibsr As New HizliService.HizliServiceClient()
+            hizlibsr = New HizliService.HizliServiceClient()
             ' The header reaches only calls made inside this scope, so it must be attached before
             ' GetGibUserList is called.
             Using (New OperationContextScope(CType(hizlibsr.InnerChannel, IContextChannel)))
@@ -195,6 +197,18 @@ Public Class Cari
             DT.Rows.Add("Portala Bağlantı Başarısız!" & vbCrLf & vbCrLf & ex.Message.ToString)
             DT.TableName = "Sonuclar"
             Return DT
+        Finally
+            If hizlibsr IsNot Nothing Then
+                If hizlibsr.State = CommunicationState.Faulted Then
+                    hizlibsr.Abort()
+                Else
+                    Try
+                        hizlibsr.Close()
+                    Catch ex As Exception
+                        hizlibsr.Abort()
+                    End Try
+                End If
+            End If
         End Try
     End Function
 End Class
