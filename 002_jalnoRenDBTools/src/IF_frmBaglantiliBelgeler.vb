@@ -9,10 +9,11 @@ Partial Public Class IF_frmBaglantiliBelgeler
 
     Private Sub GörünümüKaydetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GörünümüKaydetToolStripMenuItem.Click
         Try
-            ' Failures are swallowed, so nothing is shown when saving fails.
+            ' Failures are reported to the user with an error message.
             BaglantiliBelgelerGW.SaveLayoutToXml("View/Layout/BaglantiliBelgeler.idll")
             MessageBox.Show("Görünüm Kayıt Edildi!", "Bilgi!", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Hata!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -43,10 +44,11 @@ Partial Public Class IF_frmBaglantiliBelgeler
             BelgeTipi = CStr(BaglantiliBelgelerGW.GetFocusedRowCellValue("BELGETIPI"))
             CariIndeksi = CStr(BaglantiliBelgelerGW.GetFocusedRowCellValue("CARIIND"))
             ' The dialog closes only after ShowBelge returns; a conversion or ShowBelge failure is
-            ' swallowed and leaves it open.
+            ' reported and leaves it open.
             Belge.ShowBelge(BelgeTipi, Convert.ToInt32(BelgeIndeksi), Convert.ToInt32(CariIndeksi), False)
             Me.Close()
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Hata!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
