@@ -29,6 +29,7 @@ Partial Public Class IF_frmBarkodUretSablon
         Catch ex As Exception
             ' On any load failure the grid keeps its previous data.
             Con.Close()
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub GörünümüKaydetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GörünümüKaydetToolStripMenuItem.Click
