@@ -72,7 +72,11 @@ Partial Public Class IF_frmBelgeKarZarar
                 ' OpenSubKey returns Nothing when ILKDESK or BelgeAyarlari is missing, so this
                 ' chain throws. The catch leaves DIZAYNYOLU with whatever text it already had, and
                 ' the empty check below decides what happens.
-                frmYazdir.DIZAYNYOLU.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("ALISKARZARARDIZAYN").ToString
+                Using ilkdesk As RegistryKey = Registry.CurrentUser.OpenSubKey("ILKDESK")
+                    Using ayarlar As RegistryKey = ilkdesk.OpenSubKey("BelgeAyarlari")
+                        frmYazdir.DIZAYNYOLU.Text = ayarlar.GetValue("ALISKARZARARDIZAYN").ToString
+                    End Using
+                End Using
             Catch ex As Exception
 
             End Try
@@ -96,7 +100,11 @@ Partial Public Class IF_frmBelgeKarZarar
             End If
 
             Try
-                frmYazdir.DIZAYNYOLU.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("BelgeAyarlari").GetValue("SATISKARZARARDIZAYN").ToString
+                Using ilkdesk As RegistryKey = Registry.CurrentUser.OpenSubKey("ILKDESK")
+                    Using ayarlar As RegistryKey = ilkdesk.OpenSubKey("BelgeAyarlari")
+                        frmYazdir.DIZAYNYOLU.Text = ayarlar.GetValue("SATISKARZARARDIZAYN").ToString
+                    End Using
+                End Using
             Catch ex As Exception
 
             End Try
