@@ -83,8 +83,8 @@ Partial Public Class IF_frmBordroKrediKartDuzenle
             Try
                 Dim tutar As Decimal = Decimal.Zero
                 tutar = Convert.ToDecimal(txtKKTutar.Text.ToString)
-                ' A non-numeric amount or unparseable date throws here, and the outer Catch ends
-                ' the click with no message while the dialog stays open.
+                ' A non-numeric amount or unparseable date throws here, and the outer Catch shows
+                ' its message while the dialog stays open.
                 Dim bordrotarih As Date = Convert.ToDateTime(txtKKIslemTarihi.Text).ToString
                 '------------------------------
                 If tutar = Decimal.Zero Or txtKKBankaAdi.Text = "" Or txtKKKartAdi.Text = "" Or txtKKTaksit.Text = "" Then
@@ -116,12 +116,12 @@ Partial Public Class IF_frmBordroKrediKartDuzenle
                     '------------------------------
                     cmd.CommandText = SORGU
                     ' Each update opens and closes the shared connection on its own, with no
-                    ' transaction; if this one fails, its message is shown and the card update
-                    ' below still runs.
+                    ' transaction; if this one fails, its message is shown and the click ends
+                    ' without the card update below.
                     cmd.ExecuteNonQuery()
                     '------------------------------
                     cn.Close()
-                Catch ex As Exception : MessageBox.Show(ex.Message) : cn.Close() : End Try
+                Catch ex As Exception : MessageBox.Show(ex.Message) : cn.Close() : Exit Sub : End Try
                 '------------------------------
                 Dim TAKSIT As Decimal = Decimal.Zero : Dim TAKSITTUTARI As Decimal = Decimal.Zero
                 ' "Tek Çekim" is saved as 1 instalment; BILGILERIGETIR turns a stored "1" back
@@ -160,7 +160,7 @@ Partial Public Class IF_frmBordroKrediKartDuzenle
                 '------------------------------
                 Me.Close()
                 '------------------------------
-            Catch ex2 As Exception : End Try
+            Catch ex2 As Exception : MessageBox.Show(ex2.Message) : End Try
         ElseIf NERDENGELDI.Text = "Cari Çıkış Bordrosu" Then
             ' Same steps as the entry slip branch; keep both in step.
             Try
@@ -194,7 +194,7 @@ Partial Public Class IF_frmBordroKrediKartDuzenle
                     cmd.ExecuteNonQuery()
                     '------------------------------
                     cn.Close()
-                Catch ex As Exception : MessageBox.Show(ex.Message) : cn.Close() : End Try
+                Catch ex As Exception : MessageBox.Show(ex.Message) : cn.Close() : Exit Sub : End Try
                 '------------------------------
                 Dim TAKSIT As Decimal = Decimal.Zero : Dim TAKSITTUTARI As Decimal = Decimal.Zero
                 If txtKKTaksit.Text = "Tek Çekim" Then : TAKSIT = "1" : Else : TAKSIT = Convert.ToDecimal(txtKKTaksit.Text).ToString : End If
@@ -226,7 +226,7 @@ Partial Public Class IF_frmBordroKrediKartDuzenle
                 '------------------------------
                 Me.Close()
                 '------------------------------
-            Catch ex2 As Exception : End Try
+            Catch ex2 As Exception : MessageBox.Show(ex2.Message) : End Try
         Else
         End If
     End Sub
