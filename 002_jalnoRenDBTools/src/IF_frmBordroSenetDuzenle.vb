@@ -42,21 +42,21 @@ Partial Public Class IF_frmBordroSenetDuzenle
             ' designer values and KILIT and DURUM keep whatever they held before.
             While oku.Read
 
-                ' A DBNull in any of these columns throws, and the outer Catch swallows it, so the
-                ' fields after it are left unfilled.
-                txtSenetKesideEden.Text = oku.Item("KESIDEEDEN")
-                txtSenetVergiDairesi.Text = oku.Item("VERGIDAIRESI")
-                txtSenetVergiNo.Text = oku.Item("VERGINO")
-                txtSenetSehir.Text = oku.Item("SEHIR")
-                txtSenetAdres1.Text = oku.Item("ADRES1")
-                txtSenetAdres2.Text = oku.Item("ADRES2")
+                ' Text columns are read with ToString, so a DBNull gives an empty field. A DBNull
+                ' in TUTAR throws, and the outer Catch swallows it, so the fields after it are left unfilled.
+                txtSenetKesideEden.Text = oku.Item("KESIDEEDEN").ToString
+                txtSenetVergiDairesi.Text = oku.Item("VERGIDAIRESI").ToString
+                txtSenetVergiNo.Text = oku.Item("VERGINO").ToString
+                txtSenetSehir.Text = oku.Item("SEHIR").ToString
+                txtSenetAdres1.Text = oku.Item("ADRES1").ToString
+                txtSenetAdres2.Text = oku.Item("ADRES2").ToString
                 Try
                     txtSenetVade.Text = Convert.ToDateTime(oku.Item("VADE")).ToString("dd.MM.yyyy")
                 Catch ex As Exception
 
                 End Try
                 txtSenetTutar.Text = Convert.ToDecimal(oku.Item("TUTAR")).ToString
-                txtSenetNot.Text = oku.Item("NOT")
+                txtSenetNot.Text = oku.Item("NOT").ToString
                 Try
                     ' ToString on a boolean column gives "True" or "False", which is what the
                     ' check below compares against.
@@ -118,8 +118,8 @@ Partial Public Class IF_frmBordroSenetDuzenle
 
                 '---------------------------------------------------------------------------------------------------------------
                 TUTAR = Convert.ToDecimal(txtSenetTutar.Text.ToString)
-                ' An empty or unparsable amount or date throws here, and the outer Catch swallows
-                ' it, so nothing is saved, no message is shown and the dialog stays open.
+                ' An empty or unparsable amount or date throws here, and the outer Catch shows its
+                ' message, so nothing is saved and the dialog stays open.
                 VADE = CDate(Convert.ToDateTime(txtSenetVade.Text).ToString)
                 '---------------------------------------------------------------------------------------------------------------
                 If TUTAR = 0 Or txtSenetKesideEden.Text = "" Or txtSenetVergiDairesi.Text = "" Or txtSenetVergiNo.Text = "" Or txtSenetSehir.Text = "" Or txtSenetVade.Text = "" Then
@@ -196,6 +196,7 @@ Partial Public Class IF_frmBordroSenetDuzenle
                 End If
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
             '-------------------------------------------------------------------------------------------------------------------------------------------------------------------
         ElseIf NERDENGELDI.Text = "Cari Çıkış Bordrosu" Then
@@ -273,6 +274,7 @@ Partial Public Class IF_frmBordroSenetDuzenle
                 End If
 
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
 
