@@ -36,13 +36,14 @@ Partial Public Class IF_frmCariBordro
         Dim topla As Decimal = 0
         Dim tTutar As Decimal = 0
         Dim kalan As Decimal = 0
-        ' One Try covers the whole loop, so an empty or unparsable TUTAR ends the sum at that row:
-        ' earlier rows stay counted, later ones are left out, and no error is shown. An empty grid
-        ' gives 0.00.
+        ' A row whose TUTAR is empty or unparsable adds nothing; the other rows are still summed.
+        ' An empty grid gives 0.00.
         Try
             For s = 0 To FATURAGRIDVIEW.RowCount - 1
-                ' Decimal.Parse uses the current culture's separators.
-                topla = topla + Decimal.Parse(FATURAGRIDVIEW.GetRowCellValue(s, "TUTAR").ToString)
+                ' Decimal.TryParse uses the current culture's separators.
+                Dim hucre As Object = FATURAGRIDVIEW.GetRowCellValue(s, "TUTAR")
+                Dim deger As Decimal
+                If hucre IsNot Nothing AndAlso Decimal.TryParse(hucre.ToString, deger) Then topla = topla + deger
             Next
 
         Catch ex As Exception
@@ -60,7 +61,7 @@ Partial Public Class IF_frmCariBordro
             kalan = Decimal.Subtract(tTutar, topla).ToString("n2")
             txtKalanTutar.Text = kalan.ToString("n2")
         End If
-        ' Runs on every call, including when the sum loop stopped early.
+        ' Runs on every call.
         BELGEBASLIKGUNCELLE()
 
     End Sub
