@@ -17,7 +17,7 @@ Partial Public Class IF_frmCariBordro
         ' DialogResult is set before any check, so every path returns OK. Only e.Cancel keeps the
         ' form open.
         Me.DialogResult = System.Windows.Forms.DialogResult.OK
-        ' Starts as "0", so if the count query fails the slip is treated as empty and deleted.
+        ' Starts as "0". If the count query fails, the handler stops and the slip is kept.
         Dim sayi As String = "0"
         Try
             cn.Open()
@@ -31,6 +31,7 @@ Partial Public Class IF_frmCariBordro
         Catch ex As Exception
             cn.Close()
             MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         'BURASI SATIR OLMADIĞI İÇİN EĞER BELGE İLK AÇILDIĞI GİBİYSE BELGE SİLİNİR
@@ -65,11 +66,11 @@ Partial Public Class IF_frmCariBordro
         Else
             Dim cariHarket As Integer = 0
             Try
-                ' Any error while counting is treated as zero, which leads to inserting a new
-                ' entry.
+                ' An error while counting is shown and no new entry is inserted.
                 cariHarket = Convert.ToInt32(OleHelper.GetDataValue("SELECT COUNT(IND) FROM TBLCARIHAREKETLERI WHERE BELGEIND = '" & Me.IND.Text & "' AND BELGETIPI = '" & Me.Text & "'"))
-            Catch
-                cariHarket = 0
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+                cariHarket = -1
             End Try
 
             'BURADA EĞER TBLCARIHAREKETLERINE EKLENMEDIYSE EKLIYOR. EKLENDIYSE ZATEN MALIYET GÜNCELLE VERISINE GEÇER.
@@ -432,8 +433,9 @@ Partial Public Class IF_frmCariBordro
             MessageBox.Show(ex.Message)
         End Try
 
-        ' This block is outside any Try, so a connection or query failure propagates to the
+        ' This block has no Catch, so a connection or query failure propagates to the
         ' caller.
+        Try
         cn.Open()
         ' The LEFT JOIN keeps lines without a cheque, with CEKNO set to an empty string. GROUP BY
         ' collapses duplicate join rows. ACIKLAMA is grouped through its VARCHAR(250) conversion,
@@ -445,7 +447,9 @@ Partial Public Class IF_frmCariBordro
         dbgrid.Fill(dt)
         Me.FATURAGRIDCONTROL.DataSource = dt
         komutgrid.Dispose()
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         Try
             ' A missing or unreadable layout file is ignored, and the grid keeps its default
