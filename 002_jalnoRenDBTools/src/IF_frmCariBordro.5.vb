@@ -121,6 +121,7 @@ Partial Public Class IF_frmCariBordro
             CN.Close()
         Catch EX As Exception
             CN.Close()
+            MessageBox.Show(EX.Message)
         End Try
         Try
             CN.Open()
