@@ -201,6 +201,7 @@ Partial Public Class IF_frmCariBordro
             Catch ex As Exception
                 connect.Close()
                 MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
             Try
                 connect.Open()
@@ -215,6 +216,7 @@ Partial Public Class IF_frmCariBordro
             Catch ex As Exception
                 connect.Close()
                 MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
 
             ' Deletion goes ahead only when both counts read back as "0", meaning no cheque or
@@ -320,9 +322,9 @@ Partial Public Class IF_frmCariBordro
                 Try
                     connect.Open()
                     ' Runs after the deletes above, so the subquery sees only this slip's cheque
-                    ' rows that were not removed. If none remain it yields NULL, the comparison
-                    ' matches no row and no cheque is unlocked.
-                    Dim PORTFOYDAKÇEKSENETLERİGÜNCELLE As OleDb.OleDbCommand = New OleDb.OleDbCommand("UPDATE TBLCEKHAREKETLERI SET KILIT = 'False' WHERE DURUM = 'Portföye Girdi' AND PORTFOYNO = (SELECT PORTFOYNO FROM TBLCEKHAREKETLERI WHERE BELGEIND = ?)", connect)
+                    ' rows that were not removed. If none remain the subquery is empty, the
+                    ' comparison matches no row and no cheque is unlocked.
+                    Dim PORTFOYDAKÇEKSENETLERİGÜNCELLE As OleDb.OleDbCommand = New OleDb.OleDbCommand("UPDATE TBLCEKHAREKETLERI SET KILIT = 'False' WHERE DURUM = 'Portföye Girdi' AND PORTFOYNO IN (SELECT PORTFOYNO FROM TBLCEKHAREKETLERI WHERE BELGEIND = ?)", connect)
                     PORTFOYDAKÇEKSENETLERİGÜNCELLE.Parameters.AddWithValue("BELGEIND", IND.Text)
                     PORTFOYDAKÇEKSENETLERİGÜNCELLE.ExecuteNonQuery()
                     connect.Close()
@@ -335,7 +337,7 @@ Partial Public Class IF_frmCariBordro
                     connect.Open()
                     ' Same pattern for notes: the subquery reads TBLSENETHAREKETLERI after this
                     ' slip's unlocked note rows are gone.
-                    Dim PORTFOYDAKÇEKSENETLERİGÜNCELLE As OleDb.OleDbCommand = New OleDb.OleDbCommand("UPDATE TBLSENETHAREKETLERI SET KILIT = 'False' WHERE DURUM = 'Portföye Girdi' AND PORTFOYNO = (SELECT PORTFOYNO FROM TBLSENETHAREKETLERI WHERE BELGEIND = ?)", connect)
+                    Dim PORTFOYDAKÇEKSENETLERİGÜNCELLE As OleDb.OleDbCommand = New OleDb.OleDbCommand("UPDATE TBLSENETHAREKETLERI SET KILIT = 'False' WHERE DURUM = 'Portföye Girdi' AND PORTFOYNO IN (SELECT PORTFOYNO FROM TBLSENETHAREKETLERI WHERE BELGEIND = ?)", connect)
                     PORTFOYDAKÇEKSENETLERİGÜNCELLE.Parameters.AddWithValue("BELGEIND", IND.Text)
                     PORTFOYDAKÇEKSENETLERİGÜNCELLE.ExecuteNonQuery()
                     connect.Close()
