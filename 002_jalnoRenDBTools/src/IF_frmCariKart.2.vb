@@ -7,6 +7,7 @@ Partial Public Class IF_frmCariKart
         Dim cn As OleDbConnection = GetCn()
         Dim kayit, kayit2 As String
         Dim olecmd As New OleDbCommand
+        Dim tr As OleDbTransaction = Nothing
 
         ' These are the same five required fields that the KAYDETBUTONU timer checks to enable the
         ' save button, so keep both lists in step.
@@ -80,15 +81,19 @@ Partial Public Class IF_frmCariKart
                     olecmd2.Parameters.AddWithValue("SEHIRKODU", SEHIRKODU.Text)
                     olecmd2.Parameters.AddWithValue("ILCEKODU", ILCEKODU.Text)
                     olecmd2.Parameters.AddWithValue("SONSERINO", SSONSERINO.Text)
-                    ' Both inserts run on one connection with no transaction. If the second insert
-                    ' fails, the TBLCARI row stays written.
+                    ' Both inserts run on one connection in one transaction. If the second insert
+                    ' fails, the TBLCARI row is rolled back.
                     cn.Open()
+                    tr = cn.BeginTransaction()
+                    kmt_.Transaction = tr
+                    olecmd2.Transaction = tr
 
                     kmt_.CommandText = kayit
                     kmt_.ExecuteNonQuery()
                     olecmd2.CommandText = kayit2
 
                     olecmd2.ExecuteNonQuery()
+                    tr.Commit()
                     cn.Close()
 
 
@@ -98,6 +103,8 @@ Partial Public Class IF_frmCariKart
                     Exit Sub
 
                 Catch ex As Exception
+                    If tr IsNot Nothing AndAlso tr.Connection IsNot Nothing Then tr.Rollback()
+                    cn.Close()
                     MsgBox(ex.ToString)
                 End Try
 
@@ -161,6 +168,7 @@ Partial Public Class IF_frmCariKart
                     Exit Sub
 
                 Catch ex As Exception
+                    cn.Close()
                     MsgBox(ex.ToString)
                 End Try
             End If
@@ -284,6 +292,7 @@ Partial Public Class IF_frmCariKart
     Public Sub ESKIBILGILERIGETIR()
         Dim cn As OleDbConnection = GetCn()
         cn.Open()
+        Try
         Dim cmkart As New OleDbCommand("select * from TBLCARI WHERE IND = ?", cn)
         cmkart.Parameters.AddWithValue("IND", IND.Text)
         Dim dr As OleDbDataReader = cmkart.ExecuteReader
@@ -351,7 +360,9 @@ Partial Public Class IF_frmCariKart
             ' The window title shows the company title of the loaded card.
             Text = dr("FIRMAUNVANI") & " - Cari Kart Düzenle"
         End While
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
 
         ' The card with IND "1" is loaded first and then refused: a message is shown and the form
         ' closes, on its Load when the caller loads it before showing it.

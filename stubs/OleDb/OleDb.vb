@@ -46,6 +46,10 @@ Namespace Global.System.Data.OleDb
             Close()
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction With {.Connection = Me, .Tx = Db.BeginTransaction()}
+        End Function
+
         Private Shared Function Part(s As String, key As String) As String
             For Each kv In s.Split(";"c)
                 Dim p = kv.IndexOf("="c)
@@ -63,6 +67,7 @@ Namespace Global.System.Data.OleDb
         Implements IDisposable
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection()
 
         Public Sub New()
@@ -140,6 +145,22 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+    End Class
+
+    ' SQLite runs every command of the connection inside its open transaction; Connection is Nothing once it ended.
+    Public Class OleDbTransaction
+        Public Property Connection As OleDbConnection
+        Friend Tx As Mono.Data.Sqlite.SqliteTransaction
+
+        Public Sub Commit()
+            Tx.Commit()
+            Connection = Nothing
+        End Sub
+
+        Public Sub Rollback()
+            Tx.Rollback()
+            Connection = Nothing
         End Sub
     End Class
 
