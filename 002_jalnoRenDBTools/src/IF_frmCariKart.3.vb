@@ -30,9 +30,9 @@ Partial Public Class IF_frmCariKart
         Dim FIRMATIPIKODU As String = CARITIPIKODU.Text
         Dim SEHIRKODUSTR As String = Me.SEHIRKODU.Text
         Dim ILCEKODUSTR As String = Me.ILCEKODU.Text
-        ' The timer builds a first code from the lookup tables only when all three labels hold
-        ' these values.
-        If FIRMATIPIKODU = "Label5" And SEHIRKODUSTR = "00" And ILCEKODUSTR = "00" Then
+        ' The timer builds a first code from the lookup tables when no series row matched or all
+        ' three labels hold these values.
+        If SONRAKISERINO Is Nothing OrElse (FIRMATIPIKODU = "Label5" And SEHIRKODUSTR = "00" And ILCEKODUSTR = "00") Then
             KODYOKISE.Start()
         Else
 
@@ -74,7 +74,7 @@ Partial Public Class IF_frmCariKart
         Dim FIRMATIPIKODU As String = CARITIPIKODU.Text
         Dim SEHIRKODUSTR As String = Me.SEHIRKODU.Text
         Dim ILCEKODUSTR As String = Me.ILCEKODU.Text
-        If FIRMATIPIKODU = "Label5" Or SEHIRKODUSTR = "00" Or ILCEKODUSTR = "00" Then
+        If SONRAKISERINO Is Nothing OrElse FIRMATIPIKODU = "Label5" Or SEHIRKODUSTR = "00" Or ILCEKODUSTR = "00" Then
             KODYOKISE.Start()
         Else
 
@@ -94,6 +94,7 @@ Partial Public Class IF_frmCariKart
     Private Sub KODYOKISE_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles KODYOKISE.Tick
         Dim kn As OleDb.OleDbConnection
         kn = GetCn()
+        Try
         Dim okucaritipi As OleDb.OleDbDataReader
         Dim sorgucaritipi As New OleDb.OleDbCommand("select * from TBLCARITIPLERI WHERE CARITIPI = ?", kn)
         sorgucaritipi.Parameters.AddWithValue("?", TXT_CARITIPI.Text)
@@ -136,6 +137,9 @@ Partial Public Class IF_frmCariKart
             End If
         End While
         kn.Close()
+        Finally
+            kn.Close()
+        End Try
 
         SONSERINO.Text = "0001"
         TXT_FIRMAKODU.Text = CARITIPIKODU.Text & "." & SEHIRKODU.Text & ILCEKODU.Text & "." & SONSERINO.Text
