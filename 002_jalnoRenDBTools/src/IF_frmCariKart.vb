@@ -37,6 +37,7 @@ Partial Public Class IF_frmCariKart
         KS1.Parameters.AddWithValue("@CARITIPI", TXT_CARITIPI.Text)
 
 
+        Try
         CN.Open()
         Rd = KS1.ExecuteReader
 
@@ -99,6 +100,9 @@ Partial Public Class IF_frmCariKart
         End While
 
         Cn.Close()
+        Finally
+            Cn.Close()
+        End Try
 
 
         ' The serial always starts at "0001" here; SSONSERINO is set to the same value below.
