@@ -38,7 +38,7 @@ Partial Public Class IF_frmCariKartAra
         CARIKARTARAYENILE()
     End Sub
     ''' <summary>
-    ''' Lists only rows with DURUM = 'Aktif'. On any failure the grid keeps its previous data and no
+    ''' Lists only rows with DURUM = 'Aktif'. On any failure the grid keeps its previous data and a
     ''' message is shown.
     ''' </summary>
     Sub CARIKARTARAYENILE()
@@ -56,6 +56,7 @@ Partial Public Class IF_frmCariKartAra
             Try : CARIKARTARAGW.RestoreLayoutFromXml("View/Layout/CariKartAra.idll") : Catch ex As Exception : End Try
         Catch ex As Exception
             Conn.Close()
+            MessageBox.Show(ex.Message, "Hata!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Sub YENICARIKART()
