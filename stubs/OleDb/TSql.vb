@@ -44,6 +44,7 @@ Namespace Global.System.Data.OleDb
                     Case "ISNULL" : t(i) = "IFNULL"
                     Case "LEN" : t(i) = "LENGTH"
                     Case "SCOPE_IDENTITY" : t(i) = "LAST_INSERT_ROWID"
+                    Case "@@IDENTITY" : t(i) = "LAST_INSERT_ROWID()"
                     Case "GETDATE", "SYSDATETIME"
                         t(i) = Now
                         t.RemoveRange(nx, Scan(t, nx + 1) - nx + 1)
