@@ -27,13 +27,13 @@ Partial Public Class IF_frmEskiBelgeler
                     ' Single quotes are doubled so the text stays inside the SQL literal.
                     ESKIBELGEGD.DataSource = OleHelper.GetDataTable("SELECT * FROM TBL" + Belge.BelgeTipi_TABLO(BELGETIPI.Text) + "BASLIK WHERE BELGETIPI LIKE ('%" + BELGETIPI.Text.Replace("'", "''") + "%')", "Tablo")
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
                 End Try
             Else
                 Try
                     ESKIBELGEGD.DataSource = OleHelper.GetDataTable("SELECT * FROM TBL" + Belge.BelgeTipi_TABLO(BELGETIPI.Text) + "BASLIK WHERE FATURATIPI LIKE ('%" + BELGETIPI.Text.Replace("'", "''") + "%')", "Tablo")
                 Catch ex As Exception
-
+                    MessageBox.Show(ex.Message)
                 End Try
             End If
 
@@ -159,13 +159,14 @@ Partial Public Class IF_frmEskiBelgeler
 
                 End Try
                 Try
-                    Dim mustVal As New IF_frmCariBordro
+                    Using mustVal As New IF_frmCariBordro
                     mustVal.ShowBelge(Convert.ToInt32(BelgeID), _BelgeTipi, 0)
                     mustVal.ShowDialog(Me)
                     ' The list is reloaded only when the editor closes with OK.
                     If mustVal.DialogResult = DialogResult.OK Then
                         yenile_BELGELER()
                     End If
+                    End Using
                 Catch ex As Exception
 
                 End Try
@@ -176,12 +177,13 @@ Partial Public Class IF_frmEskiBelgeler
 
                 End Try
                 Try
-                    Dim mustVal As New IF_frmStokBelge
+                    Using mustVal As New IF_frmStokBelge
                     mustVal.ShowBelge(Convert.ToInt32(BelgeID), _BelgeTipi, 0, False)
                     mustVal.ShowDialog(Me)
                     If mustVal.DialogResult = DialogResult.OK Then
                         yenile_BELGELER()
                     End If
+                    End Using
                 Catch ex As Exception
 
                 End Try
