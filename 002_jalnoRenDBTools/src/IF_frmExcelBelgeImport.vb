@@ -130,8 +130,8 @@ Partial Public Class IF_frmExcelBelgeImport
                     ' Written to BIRIMMIKTAR. It stays 1 unless a matched unit row has a CARPAN
                     ' that converts to Decimal.
                     Dim CARPAN As Decimal = 1
-                    Dim STOKIND As String
-                    Dim BIRIMIND As String
+                    Dim STOKIND As String = Nothing
+                    Dim BIRIMIND As String = Nothing
 
                     Try
                         TARIH = _Tarih
@@ -299,13 +299,18 @@ Partial Public Class IF_frmExcelBelgeImport
                     ' STOK_IND is still "0" when no row matched and also when the lookup threw. In
                     ' both cases the line is treated as a new item and a stock card is created.
                     If STOK_IND = "0" Then
+                        Dim frm As New IF_frmStokKarti
                         Try
-                            Dim frm As New IF_frmStokKarti
                             frm.IND.Text = "0"
                             frm.Show()
                             STOK_IND = Stok.YeniStokKart("Ticari Mal", STOKKODU, STOKADI, BARKOD, ALISFIYATI, "TL", KDV, KDV, PERAKENDE, SATISFIYATI1, "TL", SATISFIYATI2, "TL", SATISFIYATI3, "TL", 1, BIRIM, "Ana Birim", "", "", "", "", "", "", "", False)
+                            ' YeniStokKart gives its error as "0 - " and the message instead of throwing.
+                            If STOK_IND.StartsWith("0 - ") Then Throw New Exception(STOK_IND)
                         Catch ex As Exception
-
+                            MessageBox.Show(ex.Message)
+                            Continue For
+                        Finally
+                            frm.Close()
                         End Try
 
                         'Birim boş olabilir
