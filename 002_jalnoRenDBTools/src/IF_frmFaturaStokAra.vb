@@ -278,7 +278,7 @@ Partial Public Class IF_frmFaturaStokAra
 
                         End Try
                         ' If the line insert fails, this stays 0. The stock movement below is
-                        ' still attempted with SATIRIND 0.
+                        ' then skipped for that row.
                         Dim YENIINDEX As Integer = 0
 
                         Try
@@ -320,6 +320,7 @@ Partial Public Class IF_frmFaturaStokAra
                         Catch ex As Exception
                             cn.Close()
                             MessageBox.Show("Belge Harekete Yazma Hatası" & vbCrLf & vbCrLf & ex.Message)
+                            Continue For
                         End Try
                         ' Only these document types move stock. Contains also matches captions
                         ' that merely include one of these names.
@@ -640,6 +641,7 @@ Partial Public Class IF_frmFaturaStokAra
             IF_Dialog.MALINCINSI.Text = STOKARAGRIDVIEW.GetFocusedRowCellDisplayText("MALINCINSI")
             If IF_Dialog.STOKIND.Text = "" Then
                 IF_Dialog.Close()
+                Exit Sub
             End If
             IF_Dialog.BILGILERIGETIR()
             IF_Dialog.ShowDialog(Me)
