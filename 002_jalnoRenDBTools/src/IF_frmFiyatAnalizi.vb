@@ -21,10 +21,11 @@ Partial Public Class IF_frmFiyatAnalizi
 
         ' Assigning the stored value raises CheckedChanged when it differs from the current state.
         ' That handler saves the value again and reloads the grid before this method goes on.
-        chckCariHareketleri.Checked = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("Tools").GetValue("FYTANALIZ_SECILICARI")
-        txtHareketTipi.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("Tools").GetValue("FYTANALIZ_HAREKET")
+        chckCariHareketleri.Checked = Registry.GetValue("HKEY_CURRENT_USER\ILKDESK\Tools", "FYTANALIZ_SECILICARI", Nothing)
+        txtHareketTipi.Text = Registry.GetValue("HKEY_CURRENT_USER\ILKDESK\Tools", "FYTANALIZ_HAREKET", Nothing)
 
         Dim CN As OleDbConnection = GetCn()
+        FIYATANALIZGD.DataSource = Nothing
 
 
         If chckCariHareketleri.Checked = "True" Then
@@ -55,8 +56,9 @@ Partial Public Class IF_frmFiyatAnalizi
                     FIYATANALIZGW.RestoreLayoutFromXml("View/Layout/FiyatAnalizi.idll")
 
                 Catch ex As Exception
-                    ' On any failure the grid keeps its previous data source and layout, and
-                    ' nothing is shown to the user.
+                    ' A failure before the bind leaves the grid empty and shows the error. A
+                    ' failed layout restore is not reported.
+                    If FIYATANALIZGD.DataSource Is Nothing Then MsgBox(ex.Message)
                     CN.Close()
                 End Try
 
@@ -77,6 +79,7 @@ Partial Public Class IF_frmFiyatAnalizi
                     FIYATANALIZGW.RestoreLayoutFromXml("View/Layout/FiyatAnalizi.idll")
 
                 Catch ex As Exception
+                    If FIYATANALIZGD.DataSource Is Nothing Then MsgBox(ex.Message)
                     CN.Close()
                 End Try
 
@@ -99,6 +102,7 @@ Partial Public Class IF_frmFiyatAnalizi
                     FIYATANALIZGW.RestoreLayoutFromXml("View/Layout/FiyatAnalizi.idll")
 
                 Catch ex As Exception
+                    If FIYATANALIZGD.DataSource Is Nothing Then MsgBox(ex.Message)
                     CN.Close()
                 End Try
 
@@ -124,6 +128,7 @@ Partial Public Class IF_frmFiyatAnalizi
                     FIYATANALIZGW.RestoreLayoutFromXml("View/Layout/FiyatAnalizi.idll")
 
                 Catch ex As Exception
+                    If FIYATANALIZGD.DataSource Is Nothing Then MsgBox(ex.Message)
                     CN.Close()
                 End Try
 
@@ -143,6 +148,7 @@ Partial Public Class IF_frmFiyatAnalizi
                     FIYATANALIZGW.RestoreLayoutFromXml("View/Layout/FiyatAnalizi.idll")
 
                 Catch ex As Exception
+                    If FIYATANALIZGD.DataSource Is Nothing Then MsgBox(ex.Message)
                     CN.Close()
                 End Try
 
@@ -162,6 +168,7 @@ Partial Public Class IF_frmFiyatAnalizi
                     FIYATANALIZGW.RestoreLayoutFromXml("View/Layout/FiyatAnalizi.idll")
 
                 Catch ex As Exception
+                    If FIYATANALIZGD.DataSource Is Nothing Then MsgBox(ex.Message)
                     CN.Close()
                 End Try
 
