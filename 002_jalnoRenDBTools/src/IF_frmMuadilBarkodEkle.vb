@@ -31,7 +31,9 @@ Partial Public Class IF_frmMuadilBarkodEkle
 
             ' Later checks overwrite earlier ones, and the length string is compared numerically.
             ' Lengths 0-7 and over 13 give Code 128, 8 gives EAN-8, 10 gives UPC and 13 gives
-            ' EAN-13. Lengths 9, 11 and 12 keep whatever standard the previous keystroke set.
+            ' EAN-13. Lengths 9, 11 and 12 also give Code 128.
+            TXT_BARKODSTD.Text = "Code 128"
+            BarkodResim.Symbology = New DevExpress.XtraPrinting.BarCode.Code128Generator
             If TXT_BARKOD.Text.Length.ToString = "13" Then
                 TXT_BARKODSTD.Text = "Ean 13"
                 BarkodResim.Symbology = New DevExpress.XtraPrinting.BarCode.EAN13Generator
@@ -58,12 +60,16 @@ Partial Public Class IF_frmMuadilBarkodEkle
         End Try
 
         Try
+            Dim eskiResim As Image = BarkodStatus.BackgroundImage
             If BarkodResim.Text = TXT_BARKOD.Text Then
                 ' The image paths are relative to the working directory; a missing file is
                 ' silently ignored.
                 BarkodStatus.BackgroundImage = Image.FromFile("Object\images\barcodecheck.png")
             Else
                 BarkodStatus.BackgroundImage = Image.FromFile("Object\images\barcodenotcheck.png")
+            End If
+            If eskiResim IsNot Nothing AndAlso eskiResim IsNot BarkodStatus.BackgroundImage Then
+                eskiResim.Dispose()
             End If
         Catch ex As Exception
 
@@ -98,9 +104,9 @@ Partial Public Class IF_frmMuadilBarkodEkle
             Catch ex As Exception
                 VT.Close()
                 MessageBox.Show(ex.Message)
+                Exit Sub
             End Try
-            ' If the count query failed, SAYI is still Nothing, which does not equal "0", so the
-            ' duplicate warning follows the error message.
+            ' If the count query failed, the sub has already left after the error message.
             If SAYI = "0" Then
                 Try
 
