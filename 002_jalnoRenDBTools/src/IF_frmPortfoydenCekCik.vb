@@ -94,7 +94,8 @@ Partial Public Class IF_frmPortfoydenCekCik
     ''' <summary>
     ''' For each selected row this re-reads the cheque, adds a slip line, finds that line's IND,
     ''' sets its PORTFOYNO, records a 'Ciro Edildi' movement and locks the original cheque. Each
-    ''' step has its own Try, so a failed step shows a message and the later steps still run.
+    ''' step has its own Try, so a failed step shows a message and the later steps still run,
+    ''' except that a failed slip line insert skips the rest of that cheque.
     ''' </summary>
     Private Sub btnTahsilEt_Click(sender As Object, e As EventArgs) Handles btnTahsilEt.Click
 
@@ -116,7 +117,7 @@ Partial Public Class IF_frmPortfoydenCekCik
                 Dim rceknumarasi As String
                 Dim rkesideeden As String
                 Dim rkesideyeri As String
-                Dim rsatirind As String
+                Dim rsatirind As String = Nothing
                 Dim rmasraf As Decimal = 0.00
                 Dim rnot As String = ""
                 Dim rvade As Date
@@ -144,11 +145,11 @@ Partial Public Class IF_frmPortfoydenCekCik
 
                     Try
                         ' Formatting to "dd.MM.yyyy" and assigning back to a Date drops the time
-                        ' of day. A null or bad VADE is swallowed and rvade keeps whatever value
-                        ' it had.
+                        ' of day. A null or bad VADE goes to the outer handler, which skips the
+                        ' whole cheque.
                         rvade = Convert.ToDateTime(I_DBRd.Item("VADE")).ToString("dd.MM.yyyy")
                     Catch ex As Exception
-
+                        Throw
                     End Try
 
                     Try
@@ -186,19 +187,22 @@ Partial Public Class IF_frmPortfoydenCekCik
                     Catch ex As Exception
 
                         MessageBox.Show(ex.Message)
+                        Continue While
 
                     End Try
 
                     Try
 
-                        ' Finds the slip line just inserted by type, BELGEIND, VADE and TUTAR. If
-                        ' several lines match, the last one read wins. If none match, rsatirind
-                        ' stays Nothing and "" is used.
+                        ' Finds the slip line just inserted by type, BELGEIND, PORTFOYNO (still the
+                        ' cheque number), VADE and TUTAR. If several lines match, the last one read
+                        ' wins. If none match, rsatirind stays Nothing and "" is used.
                         Dim I_DBCm3 As New OleDbCommand("SELECT * FROM TBLBORDROHAREKET " &
                                                         "WHERE ISLEMTIPI = 'Çek' AND BELGEIND = ? AND " &
+                                                        "PORTFOYNO = ? AND " &
                                                         "VADE = ? AND " &
                                                         "TUTAR = ?", I_DBCn)
                         I_DBCm3.Parameters.AddWithValue("BELGEIND", If(rbelgeind, ""))
+                        I_DBCm3.Parameters.AddWithValue("PORTFOYNO", rceknumarasi)
                         I_DBCm3.Parameters.AddWithValue("VADE", rvade)
                         I_DBCm3.Parameters.AddWithValue("TUTAR", rmasraf)
                         Dim I_DBRd3 As OleDbDataReader = I_DBCm3.ExecuteReader
