@@ -97,7 +97,7 @@ Partial Public Class IF_frmPortfoydenSenetCik
                     ' Going through text drops the time of day and rounds the amount to two
                     ' decimals, for example 1234.567 becomes 1234.57. The line lookup below
                     ' matches on these values.
-                    Try : VADE = Convert.ToDateTime(rdr0.Item("VADE")).ToString("dd.MM.yyyy") : Catch ex As Exception : End Try
+                    Try : VADE = Convert.ToDateTime(rdr0.Item("VADE")).ToString("dd.MM.yyyy") : Catch ex As Exception : Throw : End Try
                     Try : TUTAR = Convert.ToDecimal(rdr0.Item("TUTAR")).ToString("n2") : Catch ex As Exception : End Try
                     ' Parameters are positional, so their order must match the ? marks. PORTFOYNO
                     ' starts empty and is filled once the new line's IND is known.
@@ -115,12 +115,13 @@ Partial Public Class IF_frmPortfoydenSenetCik
                         cmdCARIHAREKET.ExecuteNonQuery()
                     Catch ex As Exception
                         MessageBox.Show(ex.Message)
+                        Continue While
                     End Try
-                    Dim bSATIRIND As String
+                    Dim bSATIRIND As String = Nothing
                     Try
-                        ' The new line is found by voucher, due date and amount. If several lines
-                        ' match, the last one read is used.
-                        Dim cmdSATIRIND As OleDb.OleDbCommand = New OleDb.OleDbCommand("SELECT * FROM TBLBORDROHAREKET WHERE ISLEMTIPI = 'Senet' AND BELGEIND = ? AND VADE = ? AND TUTAR = ?", cn)
+                        ' The new line is found by voucher, due date, amount and an empty portfolio
+                        ' number. If several lines match, the last one read is used.
+                        Dim cmdSATIRIND As OleDb.OleDbCommand = New OleDb.OleDbCommand("SELECT * FROM TBLBORDROHAREKET WHERE ISLEMTIPI = 'Senet' AND BELGEIND = ? AND VADE = ? AND TUTAR = ? AND PORTFOYNO = ''", cn)
                         Dim prmBELGEIND As OleDb.OleDbParameter = cmdSATIRIND.Parameters.AddWithValue("BELGEIND", If(IND, ""))
                         Dim prmVADE As OleDb.OleDbParameter = cmdSATIRIND.Parameters.AddWithValue("VADE", VADE)
                         Dim prmTUTAR As OleDb.OleDbParameter = cmdSATIRIND.Parameters.AddWithValue("TUTAR", TUTAR)
@@ -154,7 +155,7 @@ Partial Public Class IF_frmPortfoydenSenetCik
                         MessageBox.Show(ex.Message)
                     End Try
                     ' Each step has its own handler, so a failed step shows a message and the
-                    ' later steps still run.
+                    ' later steps still run, except after a failed voucher line insert.
                     Try
                         Dim UPDATEQUERY As String = "UPDATE TBLSENETHAREKETLERI SET KILIT = 'True' WHERE IND = ?"
                         Dim komut As OleDb.OleDbCommand = New OleDb.OleDbCommand(UPDATEQUERY, cn)
