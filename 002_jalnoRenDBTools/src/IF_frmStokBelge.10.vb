@@ -20,8 +20,8 @@ Partial Public Class IF_frmStokBelge
                 ' TUTAR= BİRİMFİYAT * MİKTAR
 
                 If txtIslemTipi.Text = "Toptan" Then
-                    For k As Integer = 0 To FATURAGRIDVIEW.RowCount - 1
-                        ' A null cell makes ToString throw. The outer Catch then swallows the
+                    For k As Integer = 0 To FATURAGRIDVIEW.DataRowCount - 1
+                        ' A null cell makes ToString throw. The outer Catch then reports the
                         ' error and stops the loop, but rows already processed stay converted both
                         ' in the grid and in the database.
                         ADS = FATURAGRIDVIEW.GetRowCellValue(k, "IND").ToString
@@ -67,7 +67,7 @@ Partial Public Class IF_frmStokBelge
                     Next
 
                 ElseIf txtIslemTipi.Text = "Perakende" Then
-                    For k As Integer = 0 To FATURAGRIDVIEW.RowCount - 1
+                    For k As Integer = 0 To FATURAGRIDVIEW.DataRowCount - 1
                         ADS = FATURAGRIDVIEW.GetRowCellValue(k, "IND").ToString
                         SFIYAT = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(k, "BIRIMFIYAT").ToString)
                         GERCEKTOPLAM = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(k, "GERCEKTOPLAM").ToString)
@@ -101,7 +101,7 @@ Partial Public Class IF_frmStokBelge
                     Next
                 End If
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         Else
 
@@ -314,7 +314,7 @@ Partial Public Class IF_frmStokBelge
                         cmd.Parameters.AddWithValue("TUTAR", TTR)
                         cmd.Parameters.AddWithValue("IND", ID)
                         ' The same connection object is opened and closed once per row. Errors on
-                        ' a row are swallowed silently and the loop continues with the next
+                        ' a row are shown and the loop continues with the next
                         ' selected row.
                         con.Open()
                         cmd.CommandText = str
@@ -322,6 +322,7 @@ Partial Public Class IF_frmStokBelge
                         con.Close()
                     Catch ex As Exception
                         con.Close()
+                        MessageBox.Show(ex.Message)
                     End Try
                 Next
                 ' Runs once after every selected row has been written, so recalculation, reload
@@ -377,6 +378,7 @@ Partial Public Class IF_frmStokBelge
                         con.Close()
                     Catch ex As Exception
                         con.Close()
+                        MessageBox.Show(ex.Message)
                     End Try
                 Next
                 HESAPLA(Convert.ToInt32(IND.Text), Me.Text)
@@ -429,6 +431,7 @@ Partial Public Class IF_frmStokBelge
                         con.Close()
                     Catch ex As Exception
                         con.Close()
+                        MessageBox.Show(ex.Message)
                     End Try
                 Next
                 HESAPLA(Convert.ToInt32(IND.Text), Me.Text)
@@ -481,6 +484,7 @@ Partial Public Class IF_frmStokBelge
                         con.Close()
                     Catch ex As Exception
                         con.Close()
+                        MessageBox.Show(ex.Message)
                     End Try
                 Next
                 HESAPLA(Convert.ToInt32(IND.Text), Me.Text)
