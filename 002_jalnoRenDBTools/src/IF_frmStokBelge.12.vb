@@ -130,8 +130,8 @@ Partial Public Class IF_frmStokBelge
 
     ''' <summary>
     ''' Copies this document's header and lines into a new document of type _OlusturulacakBelge.
-    ''' Returns the new IND, or 0 when nothing was created; every failure is reported in a message
-    ''' box.
+    ''' Returns the new IND, or 0 when nothing was created or the new document could not be locked
+    ''' and linked to this one; every failure is reported in a message box.
     ''' </summary>
     Public Function fncBelgelendir(ByVal _OlusturulacakBelge As String) As Integer
 
@@ -229,12 +229,13 @@ Partial Public Class IF_frmStokBelge
                                     ' This update targets the new document's header, not the
                                     ' source. It sets KILIT and stores the source IND, the series
                                     ' and number joined (e.g. "A" + "123" gives "A123"), and the
-                                    ' source date as yyyy-MM-dd. A failure here is ignored, and
-                                    ' the new IND is still returned.
+                                    ' source date as yyyy-MM-dd. A failure here is reported in a
+                                    ' message box and 0 is returned.
                                     OleHelper.ExecSQL("UPDATE TBL" & jalnoRen.DBTools.Belge.BelgeTipi_TABLO(_OlusturulacakBelge) & "BASLIK SET KILIT = 1, ALTBELGEIND = '" & Me.IND.Text.Replace("'", "''") & "',ALTBELGENO = '" & Me.txtBelgeSeri.Text.Replace("'", "''") & Me.txtBelgeNo.Text.Replace("'", "''") & "', ALTBELGETARIHI = '" & Convert.ToDateTime(Me.txtBelgeTarihi.Text).ToString("yyyy-MM-dd") & "' WHERE IND = '" & BELGEIND & "' AND FATURATIPI = '" & _OlusturulacakBelge.Replace("'", "''") & "'")
                                     SQLCalistir("UPDATE TBL" & jalnoRen.DBTools.Belge.BelgeTipi_TABLO(_OlusturulacakBelge) & "BASLIK SET ALTBELGETIPI = ? WHERE IND = ?", Me.Text, CStr(BELGEIND))
                                 Catch ex As Exception
-
+                                    MsgBox("Belge Oluşturulamadı! - " & ex.Message.ToString)
+                                    Return 0
                                 End Try
 
                                 fncBelgelendir = BELGEIND
