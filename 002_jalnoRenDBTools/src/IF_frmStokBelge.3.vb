@@ -60,7 +60,7 @@ Partial Public Class IF_frmStokBelge
                 Else
                     Try
                         FATURAGRIDVIEW.FocusedRowHandle = LastRowHandle
-                        FATURAGRIDVIEW.FocusedColumn.VisibleIndex = LastColumnVisiblieIndex
+                        FATURAGRIDVIEW.FocusedColumn = FATURAGRIDVIEW.VisibleColumns(LastColumnVisiblieIndex)
                     Catch ex As Exception
 
                     End Try
@@ -69,6 +69,8 @@ Partial Public Class IF_frmStokBelge
 
         Catch ex As Exception
             CloseWaitForm()
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         Try
             HESAPLA(Convert.ToInt32(Me.IND.Text), Me.Text)
@@ -88,7 +90,8 @@ Partial Public Class IF_frmStokBelge
         Try
             STOKSAYISI = Convert.ToInt32(OleHelper.GetDataValue("SELECT COUNT(STOKIND) AS SAYI FROM TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "HAREKET WHERE BELGEIND = '" & Me.IND.Text & "'"))
         Catch ex As Exception
-            STOKSAYISI = 0
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         If STOKSAYISI = 0 Then
             BelgeSil_SQL(Convert.ToInt32(Me.IND.Text), Me.Text)
@@ -101,7 +104,8 @@ Partial Public Class IF_frmStokBelge
                 Try
                     KAYDIVAR = Convert.ToInt32(OleHelper.GetDataValue("SELECT COUNT(IND) FROM TBLCARIHAREKETLERI WHERE BELGEIND = '" & Me.IND.Text & "' AND BELGETIPI = '" & Me.Text & "'"))
                 Catch ex As Exception
-                    KAYDIVAR = 0
+                    MessageBox.Show(ex.Message)
+                    KAYDIVAR = -1
                 End Try
                 Try
                     If KAYDIVAR = 0 Then
@@ -142,13 +146,15 @@ Partial Public Class IF_frmStokBelge
                     Dim KALEMIND As String = Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("IND")).ToString
                     Dim STOKIND As String = Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("STOKIND")).ToString
                     Dim BIRIMIND As String = Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("BIRIMIND")).ToString
-                    Dim MIKTAR As Decimal = Convert.ToDecimal(Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("MIKTAR")).ToString)
+                    Dim MIKTARMETIN As String = Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("MIKTAR")).ToString
+                    Dim MIKTAR As Decimal = If(MIKTARMETIN.Trim() = "", 0D, Convert.ToDecimal(MIKTARMETIN))
                     Dim KAYITVAR As Integer = 0
                     Try
                         KAYITVAR = Convert.ToInt32(OleHelper.GetDataValue("SELECT COUNT(IND) FROM TBLSTOKHAREKETLERI WHERE BELGEIND = '" & Me.IND.Text & "' AND SATIRIND = '" & KALEMIND & "' AND " &
                                                                           " BELGETIPI = '" & Me.Text & "'"))
                     Catch ex As Exception
-                        KAYITVAR = 0
+                        MessageBox.Show(ex.Message)
+                        Continue For
                     End Try
                     If KAYITVAR = 0 Then
                         Try
@@ -183,6 +189,7 @@ Partial Public Class IF_frmStokBelge
 
                         Catch ex As Exception
                             Baglan.Close()
+                            MessageBox.Show(ex.Message)
                         End Try
                         Me.FATURAGRIDVIEW.UnselectRow(rowHandle)
                     End If
@@ -218,7 +225,8 @@ Partial Public Class IF_frmStokBelge
                     Dim KALEMIND As String = Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("IND")).ToString
                     Dim STOKIND As String = Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("STOKIND")).ToString
                     Dim BIRIMIND As String = Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("BIRIMIND")).ToString
-                    Dim MIKTAR As Decimal = Convert.ToDecimal(Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("MIKTAR")).ToString)
+                    Dim MIKTARMETIN As String = Me.FATURAGRIDVIEW.GetRowCellValue(rowHandle, Me.FATURAGRIDVIEW.Columns("MIKTAR")).ToString
+                    Dim MIKTAR As Decimal = If(MIKTARMETIN.Trim() = "", 0D, Convert.ToDecimal(MIKTARMETIN))
                     Dim KAYITVAR As Integer = 0
                     Try
                         KAYITVAR = Convert.ToInt32(OleHelper.GetDataValue("SELECT COUNT(IND) FROM TBLSTOKHAREKETLERI WHERE BELGEIND = '" & Me.IND.Text & "' AND SATIRIND = '" & KALEMIND & "' AND " &
@@ -239,6 +247,7 @@ Partial Public Class IF_frmStokBelge
                             Baglan.Close()
                         Catch ex As Exception
                             Baglan.Close()
+                            MessageBox.Show(ex.Message)
                         End Try
                         Me.FATURAGRIDVIEW.UnselectRow(rowHandle)
                     End If
