@@ -49,6 +49,7 @@ Partial Public Class IF_frmStokBelge
                         ElseIf Me.Text.Contains("Satış İrsaliyesi") Then
                             If Belge.eirsaliyeBELGESERI = "" Then
                                 MessageBox.Show("Belge No Oluşturulamadı! Şube Tanımlarından Belge Seri Tanımı Yapılmamış.", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                                Exit Sub
                             Else
                                 txtBelgeSeri.Text = OleHelper.GetDataValue("select ISNULL(eirsaliyeBELGESERI,'') AS BELGESERI from TBLSUBELER WHERE SUBE = '" & SQLMETIN(txtSube.Text) & "'").ToString
                             End If
@@ -87,7 +88,7 @@ Partial Public Class IF_frmStokBelge
                     End If
                 End If
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         End If
 
@@ -101,7 +102,7 @@ Partial Public Class IF_frmStokBelge
             EfaturaMi = False
         End Try
 
-        If EfaturaMi = False Or txtVergiTipi.Text = "G" Or Text <> "Satış Faturası" Or Text <> "Satış Faturası (İade)" Then
+        If EfaturaMi = False Or txtVergiTipi.Text = "G" Or (Text <> "Satış Faturası" And Text <> "Satış Faturası (İade)") Then
             ' CARIIND must hold an integer here. This conversion sits outside the Try, so a
             ' non-numeric value raises an error to the caller.
             txtBelgeSeri.Text = Belge.BELGESERIBUL(Me.Text, CType(CARIIND.Text, Integer), txtSube.Text)
@@ -290,15 +291,14 @@ Partial Public Class IF_frmStokBelge
             ' "1,0000" is written as 1.0000.
             IND.Text = OleHelper.GetDataValue("INSERT INTO TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "BASLIK (FATURATIPI,EVRAKTIPI,BELGETARIHI,BELGESERI,BELGESERINO,BELGENO,PARABIRIMI,CARIIND,CARIKODU,CARIADI,SUBE,PERSONEL,OK1,OK2,OK3,BELGEKURU,ISLEMTIPI,ALTBELGENO,ALTBELGETARIHI,ALTBELGEIND,ACIKLAMA,MASRAF,ALTISKORAN,ALTISKTUTAR,TOPLAM,TOPLAMISKONTO,ARATOPLAM,TOPLAMKDV,GENELTOPLAM,CREUSER,CREDATE,VERGITIPI) VALUES ('" & SQLMETIN(Me.Text) & "','" & SQLMETIN(txtEvrakTipi.Text) & "','" & Convert.ToDateTime(txtBelgeTarihi.Text).ToString("yyyy-MM-dd") & "','" & SQLMETIN(txtBelgeSeri.Text) & "','" & SQLMETIN(txtBelgeNo.Text) & "','" & SQLMETIN(txtBelgeSeri.Text & txtBelgeNo.Text) & "','" & SQLMETIN(txtParaBirimi.Text) & "','" & SQLMETIN(CARIIND.Text) & "','" & SQLMETIN(txtCariKodu.Text) & "','" & SQLMETIN(txtCariAdi.Text) & "','" & SQLMETIN(txtSube.Text) & "','" & SQLMETIN(txtPersonelAdi.Text) & "','" & SQLMETIN(txtOK1.Text) & "','" & SQLMETIN(txtOK2.Text) & "','" & SQLMETIN(txtOK3.Text) & "','" & Convert.ToDecimal(txtKurORJ.Text).ToString("n4").Replace(",", ".") & "','" & SQLMETIN(txtIslemTipi.Text) & "',NULL,NULL,NULL,'" & SQLMETIN(TXT_ALTACIKLAMA.Text) & "','0','0','0','0','0','0','0','0','" & SQLMETIN(OleHelper.UserName) & "',GETDATE(),'R'); SELECT SCOPE_IDENTITY()")
         Catch ex As Exception
-            ' A failed insert leaves IND as "0", which the ledger row below and the return value
-            ' then use.
+            ' A failed insert leaves IND as "0", which the return value then uses.
             IND.Text = "0"
             MessageBox.Show(ex.Message)
         End Try
 
         ' Only invoices, dispatch notes and entry/exit slips post a row to the customer account
         ' ledger.
-        If Me.Text.Contains("Alış Faturası") Or Me.Text.Contains("Satış Faturası") Or Me.Text.Contains("Alış İrsaliyesi") Or Me.Text.Contains("Satış İrsaliyesi") Or Me.Text.Contains("Giriş Fişi") Or Me.Text.Contains("Çıkış Fişi") Then
+        If (Me.Text.Contains("Alış Faturası") Or Me.Text.Contains("Satış Faturası") Or Me.Text.Contains("Alış İrsaliyesi") Or Me.Text.Contains("Satış İrsaliyesi") Or Me.Text.Contains("Giriş Fişi") Or Me.Text.Contains("Çıkış Fişi")) And IND.Text <> "0" Then
             Try
                 ' The ledger row starts with zero debit and credit. It is linked to the header
                 ' through BELGEIND, and BELGENO uses the same series-plus-number text.
