@@ -131,7 +131,7 @@ Partial Public Class IF_frmStokBelge
             Dim RECORD As OleDb.OleDbDataReader = komut.ExecuteReader()
             While RECORD.Read
                 ' These columns have no guard. A NULL in any of them ends the header load at that
-                ' field, and the outer handler shows no message.
+                ' field, and the outer handler shows its message.
                 CARIIND.Text = RECORD("CARIIND")
                 FATURATIPI = RECORD("FATURATIPI")
                 txtEvrakTipi.Text = RECORD("EVRAKTIPI")
@@ -222,6 +222,7 @@ Partial Public Class IF_frmStokBelge
 
         Catch ex As Exception
             baglanti.Close()
+            MessageBox.Show(ex.Message)
         End Try
 
 
@@ -403,9 +404,10 @@ Partial Public Class IF_frmStokBelge
         End Try
         Try
             ' This Try encloses the whole loop. A NULL or empty value in MIKTAR, KDV, BIRIMFIYAT,
-            ' ISK1 to ISK3, TUTAR or BIRIMMIKTAR stops all remaining lines. Update failures are
+            ' ISK1 to ISK3, TUTAR or BIRIMMIKTAR skips only that line, with a message. Update failures are
             ' caught inside, per line.
             For Each SATIR As DataRow In Tablo.Rows
+                Try
                 SATIRIND = SATIR("IND").ToString
                 STOKBIRIMIND = SATIR("BIRIMIND").ToString
                 STOKIND = SATIR("STOKIND").ToString
@@ -484,12 +486,12 @@ Partial Public Class IF_frmStokBelge
                             baglanti.Open()
                             Dim komut As OleDb.OleDbCommand
                             ' CARPAN here is the TBLSTOKBIRIM column, not the local variable.
-                            ' Every unit row of the stock gets the line's unit cost times its own
+                            ' Every unit row of the stock gets the line's base-unit cost times its own
                             ' multiplier, e.g. 86.3037 for multiplier 1 and 1035.6444 for
                             ' multiplier 12. A later line for the same stock overwrites an earlier
                             ' one.
                             komut = New OleDb.OleDbCommand("UPDATE TBLSTOKBIRIM SET MALIYET = ? * CARPAN WHERE STOKIND = ?", baglanti)
-                            komut.Parameters.AddWithValue("MALIYET", ASIL_MALIYETBIRIM)
+                            komut.Parameters.AddWithValue("MALIYET", ASIL_MALIYETBIRIM / CARPAN)
                             komut.Parameters.AddWithValue("STOKIND", STOKIND)
                             komut.ExecuteNonQuery()
 
@@ -588,7 +590,9 @@ Partial Public Class IF_frmStokBelge
                 Catch ex As Exception
                 End Try
 
-
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message)
+                End Try
             Next
         Catch ex As Exception
 
