@@ -48,7 +48,7 @@ Partial Public Class IF_frmStokBelge
                 ' quantity is checked on the next edit.
                 If e.Column.Name <> "colMIKTAR" Then
                     geciciMiktar = Convert.ToDecimal(FATURAGRIDVIEW.GetFocusedRowCellValue("MIKTAR").ToString)
-                    If Convert.ToInt32(FATURAGRIDVIEW.GetFocusedRowCellValue("MIKTAR").ToString) <= 0 Then
+                    If geciciMiktar <= 0 Then
                         FATURAGRIDVIEW.SetFocusedRowCellValue("MIKTAR", 1)
                         MessageBox.Show("Miktar Alanına '0' veya '0' dan Küçük Değer Giremezsiniz!", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     End If
@@ -141,8 +141,7 @@ Partial Public Class IF_frmStokBelge
                 STOKIND = FATURAGRIDVIEW.GetFocusedRowCellValue("STOKIND").ToString
                 ' These assignments convert strings to Decimal implicitly. An empty or non-numeric
                 ' cell throws and jumps to the outer Catch, which skips all later calculations and
-                ' grid writes. The UPDATE below still runs, using whatever values were read up to
-                ' that point and zero for the rest.
+                ' grid writes. The row, stock movement and price updates below are then skipped.
                 ValOPSIYON = FATURAGRIDVIEW.GetFocusedRowCellValue("OPSIYON").ToString
                 BIRIMIND = FATURAGRIDVIEW.GetFocusedRowCellValue("BIRIMIND").ToString
                 BARKOD = FATURAGRIDVIEW.GetFocusedRowCellValue("BARKOD").ToString
@@ -184,6 +183,7 @@ Partial Public Class IF_frmStokBelge
                     Dim ValISK11 As Decimal = ValISK1
                     Dim ValISK22 As Decimal = ValISK2
                     Dim ValISK33 As Decimal = ValISK3
+                    Dim ValMasrafTL As Decimal = 0
 
                     ' The three discounts cascade, each applied to what the previous ones left.
                     ' Example: price 100 with 10, 5 and 2 percent gives 10, then 4.5 (on 90), then
@@ -196,13 +196,13 @@ Partial Public Class IF_frmStokBelge
                     Try
                         ' MASRAF is a percentage of the discounted price and is added back.
                         ' Continuing the example, 3 percent of 83.79 is 2.5137, so NETFIYAT is
-                        ' 86.3037. ValMasraf now holds the amount, not the percentage, and that
-                        ' amount is what gets saved to MASRAF.
-                        ValMasraf = ((ValBirimFiyat - ValTOPISKTL) * ValMasraf) / 100
+                        ' 86.3037. ValMasrafTL holds the amount, while ValMasraf keeps the
+                        ' percentage, which is what gets saved to MASRAF.
+                        ValMasrafTL = ((ValBirimFiyat - ValTOPISKTL) * ValMasraf) / 100
                     Catch ex As Exception
-                        ValMasraf = 0
+                        ValMasrafTL = 0
                     End Try
-                    ValNETFIYAT = ValBirimFiyat - ValTOPISKTL + ValMasraf
+                    ValNETFIYAT = ValBirimFiyat - ValTOPISKTL + ValMasrafTL
                     ' The cost is the net unit price including expense, before the bottom discount
                     ' and tax.
                     ValMALIYET = ValNETFIYAT
@@ -254,6 +254,8 @@ Partial Public Class IF_frmStokBelge
                 Catch ex As Exception
                 End Try
             Catch ex As Exception
+                HESAPLA(Convert.ToInt32(IND.Text), Me.Text)
+                Exit Sub
             End Try
 
             ' One connection is opened and closed separately for each step, with no transaction.
