@@ -275,7 +275,7 @@ Partial Public Class IF_frmStokBelge
         End If
 
         ' An İade type opens as an İade document (as Belge.StokBelgeOlustur makes it); the box's change
-        ' runs BELGETIPIBUL, which keeps a FATURATIPI that already names an İade type.
+        ' runs BELGETIPIBUL, which keeps a FATURATIPI that already names the matching İade type.
         FATURATIPI = Me.Text
         If Me.Text.Contains("İade") Then txtEvrakTipi.Text = "İade"
         BELGETIPIBUL()

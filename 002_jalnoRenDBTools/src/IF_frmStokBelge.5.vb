@@ -134,6 +134,12 @@ Partial Public Class IF_frmStokBelge
                 ' field, and the outer handler shows its message.
                 CARIIND.Text = RECORD("CARIIND")
                 FATURATIPI = RECORD("FATURATIPI")
+                ' The tax kind is read before the document kind, whose change runs BELGETIPIBUL.
+                Try
+                    txtVergiTipi.Text = RECORD("VERGITIPI")
+                Catch ex As Exception
+
+                End Try
                 txtEvrakTipi.Text = RECORD("EVRAKTIPI")
                 txtBelgeTarihi.Text = RECORD("BELGETARIHI")
                 txtBelgeSeri.Text = RECORD("BELGESERI")
@@ -205,13 +211,6 @@ Partial Public Class IF_frmStokBelge
 
                 Try
                     YAZDIRILDI = RECORD("YAZDIRILDI")
-                Catch ex As Exception
-
-                End Try
-
-
-                Try
-                    txtVergiTipi.Text = RECORD("VERGITIPI")
                 Catch ex As Exception
 
                 End Try

@@ -23,16 +23,16 @@ Partial Public Class IF_frmStokBelge
                                         " " +
                                         "SELECT  " +
                                         " " +
-                                        "SUM(MASRAF) AS TOPLAMMASRAF " +
+                                        "ISNULL(SUM(MASRAF),0) AS TOPLAMMASRAF " +
                                         ",SUM(GERCEKTOPLAM) AS TOPLAMGERCEKTOPLAM " +
-                                        ",SUM(TUTAR) AS TOPLAM " +
+                                        ",ISNULL(SUM(TUTAR),0) AS TOPLAM " +
                                         ",SUM(TUTAR)-SUM(GERCEKTOPLAM) AS KALEMISKONTO " +
                                         ",AVG(ALTISKORAN) AS ALTISKORAN " +
                                         ",SUM(ALTISKTUTAR) AS ALTISKTUTAR " +
-                                        ",SUM(ALTISKTUTAR)+(SUM(TUTAR)-SUM(GERCEKTOPLAM)) AS TOPLAMISKONTO " +
-                                        ",SUM(ENGERCEKTOPLAM) AS ARATOPLAM " +
-                                        ",SUM(KDVTUTAR) AS KDVTUTAR " +
-                                        ",SUM(KDVDAHILTUTAR) AS GENELTOPLAM " +
+                                        ",ISNULL(SUM(ALTISKTUTAR)+(SUM(TUTAR)-SUM(GERCEKTOPLAM)),0) AS TOPLAMISKONTO " +
+                                        ",ISNULL(SUM(ENGERCEKTOPLAM),0) AS ARATOPLAM " +
+                                        ",ISNULL(SUM(KDVTUTAR),0) AS KDVTUTAR " +
+                                        ",ISNULL(SUM(KDVDAHILTUTAR),0) AS GENELTOPLAM " +
                                         " FROM   " +
                                         "( " +
                                         "SELECT  " +
@@ -51,8 +51,8 @@ Partial Public Class IF_frmStokBelge
                                                             , "Tablo")
 
             ' An aggregate query with no GROUP BY always returns exactly one row, so this loop
-            ' runs once. With no lines the sums are DBNull, Convert.ToDecimal throws at the first
-            ' total, and the outer Catch leaves every box with its previous value.
+            ' runs once. With no lines the sums are NULL, and the totals shown in the boxes come
+            ' back as 0 through ISNULL.
             For Each Row In dt.Rows
                 Try
                     Dim yenisatioran As Decimal = 0.0
@@ -305,15 +305,15 @@ Partial Public Class IF_frmStokBelge
             Else
                 If txtVergiTipi.Text = "R" Then
                     ' In the non-Normal branches FATURATIPI must already hold a value, because
-                    ' Contains is called on it. A type that already ends in "(İade)" is kept as it
-                    ' is.
-                    If FATURATIPI.Contains("(İade)") Then
+                    ' Contains is called on it. A type that already is the matching return type is
+                    ' kept as it is.
+                    If FATURATIPI.Contains("Satış Faturası (İade)") Then
                     Else
                         FATURATIPI = "Satış Faturası (İade)"
                     End If
 
                 ElseIf txtVergiTipi.Text = "G" Then
-                    If FATURATIPI.Contains("(İade)") Then
+                    If FATURATIPI.Contains("Çıkış Fişi (İade)") Then
                     Else
                         FATURATIPI = "Çıkış Fişi (İade)"
                     End If
@@ -331,13 +331,13 @@ Partial Public Class IF_frmStokBelge
                 End If
             Else
                 If txtVergiTipi.Text = "R" Then
-                    If FATURATIPI.Contains("(İade)") Then
+                    If FATURATIPI.Contains("Alış Faturası (İade)") Then
                     Else
                         FATURATIPI = "Alış Faturası (İade)"
                     End If
 
                 ElseIf txtVergiTipi.Text = "G" Then
-                    If FATURATIPI.Contains("(İade)") Then
+                    If FATURATIPI.Contains("Giriş Fişi (İade)") Then
                     Else
                         FATURATIPI = "Giriş Fişi (İade)"
                     End If
@@ -457,7 +457,7 @@ Partial Public Class IF_frmStokBelge
     Private Sub txtSube_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtSube.SelectedIndexChanged
         HESAPLA(Convert.ToInt32(Me.IND.Text), Me.Text)
         If txtBelgeNo.Text = "" Then
-            Belge.BELGESERIBUL(Me.Text, CInt(Me.CARIIND.Text), txtSube.Text)
+            txtBelgeSeri.Text = Belge.BELGESERIBUL(Me.Text, CInt(Me.CARIIND.Text), txtSube.Text)
         End If
     End Sub
 
