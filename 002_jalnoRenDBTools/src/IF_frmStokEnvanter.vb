@@ -35,6 +35,7 @@ Partial Public Class IF_frmStokEnvanter
             jalnoRen.DBTools.OleHelper.setColumnDisplayFormat(Me.STOKENVANTERGW, "Decimal", "n2")
         Catch ex As Exception
             cn.Close()
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
 
