@@ -42,7 +42,8 @@ Partial Public Class IF_frmStokKarti
 
             lblBarkodHaneSayisi.Text = TXT_BARKOD.Text.Length.ToString
             BarkodResim.Text = TXT_BARKOD.Text
-
+            TXT_BARKODSTD.Text = "Code 128"
+            Me.BarkodResim.Symbology = New DevExpress.XtraPrinting.BarCode.Code128Generator()
 
             If TXT_BARKOD.Text.Length.ToString = "13" Then
                 TXT_BARKODSTD.Text = "Ean 13"
@@ -57,7 +58,7 @@ Partial Public Class IF_frmStokKarti
             End If
 
             ' The length text is converted back to a number here, so this is a numeric
-            ' comparison. Lengths 9, 11 and 12 match no check and keep the previous type.
+            ' comparison. Lengths 9, 11 and 12 match no check and keep the Code 128 set above.
             If TXT_BARKOD.Text.Length.ToString < 8 Then
                 TXT_BARKODSTD.Text = "Code 128"
                 Me.BarkodResim.Symbology = New DevExpress.XtraPrinting.BarCode.Code128Generator()
@@ -82,6 +83,7 @@ Partial Public Class IF_frmStokKarti
 
         End Try
         Try
+            Dim eskiResim As Image = BarkodStatus.BackgroundImage
             If BarkodResim.Text = TXT_BARKOD.Text Then
                 ' This path is relative to the working directory. A missing file is caught and
                 ' leaves the icon unchanged.
@@ -90,6 +92,7 @@ Partial Public Class IF_frmStokKarti
                 BarkodStatus.BackgroundImage = Image.FromFile("Object\images\barcodenotcheck.png")
 
             End If
+            If eskiResim IsNot Nothing Then eskiResim.Dispose()
 
         Catch ex As Exception
 
