@@ -51,9 +51,10 @@ Partial Public Class IF_frmStokKarti
             ESKIID = rCOUNT.Item("IND")
         End While
         cn.Close()
-        ' This branch runs only when the code is not used by any row, so no Try wraps it. Any
-        ' exception below ends the handler without closing the form.
+        ' This branch runs only when the code is not used by any row. Any exception below closes
+        ' the connection and is shown in a message, and the form stays open.
         If SAYI = "0" Then
+            Try
             ' Only exact empty text fails this check. Text made of spaces passes, and no other
             ' field is checked before the numeric conversions.
             If TXT_STOKTIPI.Text = "" Or TXT_STOKKODU.Text = "" Or TXT_MALINCINSI.Text = "" Then
@@ -137,6 +138,11 @@ Partial Public Class IF_frmStokKarti
                 CMDstokkarti.Parameters.AddWithValue("ET_GG", CStr(txtGittiGidiyorUrunu.Checked))
                 CMDstokkarti.Parameters.AddWithValue("ET_HB", CStr(txtHepsiBuradaUrunu.Checked))
                 CMDstokkarti.Parameters.AddWithValue("ET_EPTT", CStr(txtAmazonUrunu.Checked))
+                ' The unit row's numeric fields are converted here too, so that empty or
+                ' non-numeric text stops the save before the item row is written.
+                For Each birimDeger As String In {txtMaliyet.Text, TXT_ALISFIYATI.Text, TXT_ALISKDVORANI.Text, TXT_SATISKDVORANI.Text, TXT_SATISFIYATI1.Text, TXT_SATISFIYATI2.Text, TXT_SATISFIYATI3.Text, TXT_YUKSEKLIK.Text, TXT_EN.Text, TXT_BOY.Text, TXT_AGIRLIK.Text, TXT_ALAN.Text, TXT_HACIM.Text}
+                    Convert.ToDecimal(birimDeger)
+                Next
                 cn.Open()
                 CMDstokkarti.CommandText = strSQL
                 CMDstokkarti.ExecuteNonQuery()
@@ -194,8 +200,8 @@ Partial Public Class IF_frmStokKarti
                          "?,?,?,?,?,?,?" &
                          ")"
 
-                ' The TBLSTOK row has already been committed at this point. A conversion failure
-                ' in this block leaves the item without its default unit row.
+                ' The TBLSTOK row has already been committed at this point. The numeric fields
+                ' below were already converted once before that insert ran.
                 Dim CMDstokkartibirim As New OleDbCommand(strSQL2, cn)
                 CMDstokkartibirim.Parameters.AddWithValue("MALIYET", Convert.ToDecimal(txtMaliyet.Text))
                 ' The STOKIND parameter sits second because the literal 'Ana Birim' comes between
@@ -367,9 +373,13 @@ Partial Public Class IF_frmStokKarti
             ' the card was saved.
             DialogResult = DialogResult.OK
             Close()
+            Catch ex As Exception
+                cn.Close()
+                MessageBox.Show(ex.Message, "Dikkat!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
         Else
-            ' The code is already in use. The Try below catches every exception without a message,
-            ' so any failure in this branch leaves the form open and silent.
+            ' The code is already in use. The Try below catches every exception and shows it in a
+            ' message, so any failure in this branch leaves the form open.
             Try
                 ' ESKIID is compared as text with the form's key. Equal means the only match found
                 ' is this item's own row, so it may be saved without changing its code.
@@ -658,6 +668,8 @@ Partial Public Class IF_frmStokKarti
                     Exit Sub
                 End If
             Catch ex As Exception
+                cn.Close()
+                MessageBox.Show(ex.Message, "Dikkat!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
 
