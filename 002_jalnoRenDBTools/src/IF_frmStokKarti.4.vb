@@ -34,15 +34,18 @@ Partial Public Class IF_frmStokKarti
         Dim okuyucu As OleDbDataReader
 
         ' The list is cleared first so a refresh does not add each unit twice. This method has no
-        ' Try, so a failed open or read goes to the caller.
+        ' Catch, so a failed open or read goes to the caller.
         TXT_BIRIMADI.Properties.Items.Clear()
-        baglan.Open()
-        komut = New OleDbCommand("select * from TBLBIRIMTANIMLARI", baglan)
-        okuyucu = komut.ExecuteReader
-        Do While okuyucu.Read
-            TXT_BIRIMADI.Properties.Items.Add(okuyucu("BIRIMADI"))
-        Loop
-        baglan.Close()
+        Try
+            baglan.Open()
+            komut = New OleDbCommand("select * from TBLBIRIMTANIMLARI", baglan)
+            okuyucu = komut.ExecuteReader
+            Do While okuyucu.Read
+                TXT_BIRIMADI.Properties.Items.Add(okuyucu("BIRIMADI"))
+            Loop
+        Finally
+            baglan.Close()
+        End Try
         TXT_BIRIMADI.SelectedIndex = "0"
     End Sub
     Sub ESKIBILGILERIGETIR()
@@ -209,13 +212,15 @@ Partial Public Class IF_frmStokKarti
         ' override them. OpenSubKey returns Nothing when a key is missing. The exception then
         ' skips every setting after it and shows its message.
         Try
-            TXT_BIRIMADI.Text = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("BIRIM").ToString()
-            TXT_SATISFIYATI1PB.Text = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("SF1PB").ToString()
-            TXT_SATISFIYATI2PB.Text = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("SF2PB").ToString()
-            TXT_SATISFIYATI3PB.Text = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("SF3PB").ToString()
-            TXT_ALISKDVORANI.Text = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("ALISKDVORANI").ToString()
-            TXT_SATISKDVORANI.Text = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("SATISKDVORANI").ToString()
-            TXT_KDVDAHIL.Checked = CBool(Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("KDVDAHIL").ToString())
+            Using anahtar As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("ILKDESK\StokAyar")
+                TXT_BIRIMADI.Text = anahtar.GetValue("BIRIM").ToString()
+                TXT_SATISFIYATI1PB.Text = anahtar.GetValue("SF1PB").ToString()
+                TXT_SATISFIYATI2PB.Text = anahtar.GetValue("SF2PB").ToString()
+                TXT_SATISFIYATI3PB.Text = anahtar.GetValue("SF3PB").ToString()
+                TXT_ALISKDVORANI.Text = anahtar.GetValue("ALISKDVORANI").ToString()
+                TXT_SATISKDVORANI.Text = anahtar.GetValue("SATISKDVORANI").ToString()
+                TXT_KDVDAHIL.Checked = CBool(anahtar.GetValue("KDVDAHIL").ToString())
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -394,13 +399,19 @@ Partial Public Class IF_frmStokKarti
         komut = New OleDbCommand("SELECT TOP 1 STOKKODU FROM TBLSTOK WHERE STOKKODU LIKE ? ORDER BY STOKKODU DESC", baglan)
         komut.Parameters.AddWithValue("?", karakter)
         baglan.Open()
-        okuyucu = komut.ExecuteReader
-        Do While okuyucu.Read
-            ' The code is converted to Decimal. A code with letters throws here, and nothing
-            ' catches it.
-            l = okuyucu("STOKKODU")
-        Loop
-        baglan.Close()
+        Try
+            okuyucu = komut.ExecuteReader
+            Do While okuyucu.Read
+                ' The code is converted to Decimal. A code with letters throws here; the message
+                ' is shown and no code is generated.
+                l = okuyucu("STOKKODU")
+            Loop
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            baglan.Close()
+        End Try
         s = l
         ' No matching code leaves l at 0. For prefix "1", the first code is "1000000001".
         If s = "0" Then
