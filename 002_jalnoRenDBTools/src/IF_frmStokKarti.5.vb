@@ -60,7 +60,7 @@ Partial Public Class IF_frmStokKarti
                             cmd.Parameters.AddWithValue("ACIKLAMA", TXT_ISTIHBARAT.Text)
                             cmd.Parameters.AddWithValue("KDVDEPARTMANI", TXT_KDVDEPARTMANI.Text)
                             ' Convert.ToDecimal throws on empty or non-numeric text and parses
-                            ' with the current culture. The Catch below then ends the save without
+                            ' with the current culture. The Catch below then ends the save with
                             ' a message, and nothing is written if the failure comes before
                             ' ExecuteScalar.
                             cmd.Parameters.AddWithValue("OPSIYON", Convert.ToDecimal(TXT_OPSIYON.Text))
@@ -82,6 +82,11 @@ Partial Public Class IF_frmStokKarti
                             cmd.Parameters.AddWithValue("ET_GG", CStr(txtGittiGidiyorUrunu.Checked))
                             cmd.Parameters.AddWithValue("ET_HB", CStr(txtHepsiBuradaUrunu.Checked))
                             cmd.Parameters.AddWithValue("ET_EPTT", CStr(txtAmazonUrunu.Checked))
+                            ' The unit row's numeric fields are converted here too, so that empty or
+                            ' non-numeric text stops the save before the item row is written.
+                            For Each birimDeger As String In {txtMaliyet.Text, TXT_ALISFIYATI.Text, TXT_ALISKDVORANI.Text, TXT_SATISKDVORANI.Text, TXT_SATISFIYATI1.Text, TXT_SATISFIYATI2.Text, TXT_SATISFIYATI3.Text, TXT_YUKSEKLIK.Text, TXT_EN.Text, TXT_BOY.Text, TXT_AGIRLIK.Text, TXT_ALAN.Text, TXT_HACIM.Text}
+                                Convert.ToDecimal(birimDeger)
+                            Next
                             baglan.Open()
                             cmd.CommandText = sql
                             ' The SELECT SCOPE_IDENTITY() in the batch returns the key of the row
@@ -135,7 +140,8 @@ Partial Public Class IF_frmStokKarti
 
                 End If
             Catch ex As Exception
-
+                baglan.Close()
+                MessageBox.Show(ex.Message, "Dikkat!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
 
@@ -311,8 +317,9 @@ Partial Public Class IF_frmStokKarti
         Dim sonuc6 As Decimal
 
         ' The text operands are converted to numbers implicitly using the current culture. An
-        ' empty or non-numeric field raises InvalidCastException, and nothing in this handler
-        ' catches it.
+        ' empty or non-numeric field raises InvalidCastException, and the handler shows the
+        ' error.
+        Try
         If TXT_KDVDAHIL.Checked = True Then
             ' With KDVDAHIL checked, the price is cost plus margin, then plus sales VAT. For
             ' example, 100 at a 20% margin and 18% VAT gives 120, then 141.6. Here kdv1 to kdv3
@@ -348,6 +355,9 @@ Partial Public Class IF_frmStokKarti
             TXT_SATISFIYATI3.Text = sonuc6
 
         End If
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Dikkat!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub tabBenzerUrunler_Click(sender As Object, e As EventArgs) Handles tabBenzerUrunler.Click
@@ -444,7 +454,7 @@ Partial Public Class IF_frmStokKarti
         Dim baglan As OleDbConnection
         Dim katind As String
 
-        ' Any failure is swallowed. TXT_KATEGORI is cleared only after the insert and
+        ' Any failure is shown to the user. TXT_KATEGORI is cleared only after the insert and
         ' KATEGORIBILGILERI have both run.
         Try
             baglan = GetCn()
@@ -455,11 +465,15 @@ Partial Public Class IF_frmStokKarti
             baglan.Open()
             rdr = cmdKONTROL.ExecuteReader()
             While rdr.Read
-                ' TOP 1 returns at most one row. With no match, katind stays Nothing and the If
-                ' below sends an empty string as KATEGORIIND.
+                ' TOP 1 returns at most one row. With no match, katind stays Nothing and the
+                ' entry is rejected below.
                 katind = rdr("IND")
             End While
             baglan.Close()
+            If katind Is Nothing Then
+                MessageBox.Show("Kategori Bulunamadı!", "Dikkat!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             Dim sql2 As String
             ' The command is built while sql2 is still Nothing. The CommandText assignment below
             ' is what gives it its SQL, so it must stay before ExecuteNonQuery.
@@ -475,7 +489,8 @@ Partial Public Class IF_frmStokKarti
             TXT_KATEGORI.Text = ""
 
         Catch ex As Exception
-
+            If baglan IsNot Nothing Then baglan.Close()
+            MessageBox.Show(ex.Message, "Dikkat!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
