@@ -8,10 +8,11 @@ Partial Public Class IF_frmStokTeminFirmaEkle
         Return cn
     End Function
     Private Sub SYeniTeminEdilenFirmaEkle_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim cn As OleDb.OleDbConnection = Nothing
         Try
 
 
-            Dim cn As OleDb.OleDbConnection = GetCn()
+            cn = GetCn()
             cn.Open()
 
             Dim Cmd As New OleDb.OleDbCommand("SELECT IND,FIRMATIPI, FIRMAKODU, FIRMAUNVANI, YETKILI FROM TBLCARI WHERE DURUM = 'Aktif'", cn)
@@ -32,7 +33,8 @@ Partial Public Class IF_frmStokTeminFirmaEkle
             CARIARAGRIDVIEW.Focus()
             CARIARAGRIDVIEW.ShowFindPanel()
         Catch ex As Exception
-
+            If cn IsNot Nothing Then cn.Close()
+            MessageBox.Show(ex.Message, "Hata!", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -69,6 +71,7 @@ Partial Public Class IF_frmStokTeminFirmaEkle
                     MessageBox.Show("Bu Firma Daha Önce Bu Stok İçin Tanımlanmış!", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End If
             Catch ex As Exception
+                cn.Close()
                 MessageBox.Show("Seçilecek Firma Bulunamadı!", "Hata!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
@@ -102,6 +105,7 @@ Partial Public Class IF_frmStokTeminFirmaEkle
                     MessageBox.Show("Bu Firma Daha Önce Bu Stok İçin Tanımlanmış!", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 End If
             Catch ex As Exception
+                cn.Close()
                 MessageBox.Show("Seçilecek Firma Bulunamadı!", "Hata!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
