@@ -106,6 +106,7 @@ Partial Public Class IF_frmTumBirimler
 
             Catch ey As Exception
                 Cn.Close()
+                MsgBox(ey.Message)
             End Try
 
 
@@ -133,6 +134,7 @@ Partial Public Class IF_frmTumBirimler
 
                 Catch ey As Exception
                     Cn.Close()
+                    MsgBox(ey.Message)
                 End Try
 
             Else
@@ -154,12 +156,14 @@ Partial Public Class IF_frmTumBirimler
 
                     End Try
                     Cn.Close()
+                    BTN_KAYDET.Enabled = True
 
                 Catch ey As Exception
                     Cn.Close()
+                    BTN_KAYDET.Enabled = False
+                    MsgBox(ey.Message)
                 End Try
 
-                BTN_KAYDET.Enabled = True
 
             End If
 
@@ -172,8 +176,8 @@ Partial Public Class IF_frmTumBirimler
         Try
 
             Dim Selection = TUMBIRIMLERGW.GetSelectedRows()
-            ' With no selected row, Selection(0) throws and the empty Catch ends the click
-            ' silently.
+            ' With no selected row, Selection(0) throws and the Catch shows the error
+            ' message.
             Dim BIRIMIND As String = TUMBIRIMLERGW.GetRowCellValue(Selection(0), "IND").ToString.Trim
             Dim FIYATADI As String = TUMBIRIMLERGW.GetRowCellValue(Selection(0), "FIYATADI").ToString.Trim
 
@@ -197,6 +201,7 @@ Partial Public Class IF_frmTumBirimler
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub
