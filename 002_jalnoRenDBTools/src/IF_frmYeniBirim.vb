@@ -24,9 +24,10 @@ Partial Public Class IF_frmYeniBirim
             Dim cmd As New OleDb.OleDbCommand(sql, cn)
             ' OleDb binds ? placeholders by position, not by name. The parameters below must be
             ' added in exactly this column order, with IND last for the WHERE clause.
-            sql = "UPDATE TBLSTOKBIRIM SET" & " MALIYET = ?," & "BIRIMADI = ?,CARPAN = ?,ALISFIYATI = ?,ALISFIYATIPB = ?,ALISKDV = ?,SATISKDV = ?,KDVDAHIL = ?,SATISFIYATI1 = ?,SATISFIYATI2 = ?,SATISFIYATI3 = ?,SATISFIYATI1PB = ?,SATISFIYATI2PB = ?,SATISFIYATI3PB = ?,BARKODSTD = ?,BARKOD = ?,YUKSEKLIK = ?,EN = ?,BOY = ?,AGIRLIK = ?,ALAN = ?,HACIM = ?" & " WHERE IND = ?"
+            sql = "UPDATE TBLSTOKBIRIM SET" & " MALIYET = ?," & "FIYATADI = ?," & "BIRIMADI = ?,CARPAN = ?,ALISFIYATI = ?,ALISFIYATIPB = ?,ALISKDV = ?,SATISKDV = ?,KDVDAHIL = ?,SATISFIYATI1 = ?,SATISFIYATI2 = ?,SATISFIYATI3 = ?,SATISFIYATI1PB = ?,SATISFIYATI2PB = ?,SATISFIYATI3PB = ?,BARKODSTD = ?,BARKOD = ?,YUKSEKLIK = ?,EN = ?,BOY = ?,AGIRLIK = ?,ALAN = ?,HACIM = ?" & " WHERE IND = ?"
 
             cmd.Parameters.AddWithValue("MALIYET", Convert.ToDecimal(txtMaliyet.Text))
+            cmd.Parameters.AddWithValue("FIYATADI", txtFiyatAdi.Text)
             cmd.Parameters.AddWithValue("BIRIMADI", TXT_BIRIMADI.Text)
             cmd.Parameters.AddWithValue("CARPAN", TXT_CARPAN.Text)
             cmd.Parameters.AddWithValue("ALISFIYATI", Convert.ToDecimal(TXT_ALISFIYATI.Text))
@@ -317,14 +318,16 @@ Partial Public Class IF_frmYeniBirim
         ' All defaults share one Try. The first missing key or value stops the remaining defaults
         ' from being applied.
         Try
-            TXT_BIRIMADI.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("BIRIM").ToString()
-            TXT_SATISFIYATI1PB.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("SF1PB").ToString()
-            TXT_SATISFIYATI2PB.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("SF2PB").ToString()
-            TXT_SATISFIYATI3PB.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("SF3PB").ToString()
-            TXT_ALISKDVORANI.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("ALISKDVORANI").ToString()
-            TXT_SATISKDVORANI.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("SATISKDVORANI").ToString()
-            TXT_KDVDAHIL.Checked = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("KDVDAHIL").ToString()
-            txtFiyatAdi.Text = Registry.CurrentUser.OpenSubKey("ILKDESK").OpenSubKey("StokAyar").GetValue("FIYATADI").ToString()
+            Using stokAyar As RegistryKey = Registry.CurrentUser.OpenSubKey("ILKDESK\StokAyar")
+                TXT_BIRIMADI.Text = stokAyar.GetValue("BIRIM").ToString()
+                TXT_SATISFIYATI1PB.Text = stokAyar.GetValue("SF1PB").ToString()
+                TXT_SATISFIYATI2PB.Text = stokAyar.GetValue("SF2PB").ToString()
+                TXT_SATISFIYATI3PB.Text = stokAyar.GetValue("SF3PB").ToString()
+                TXT_ALISKDVORANI.Text = stokAyar.GetValue("ALISKDVORANI").ToString()
+                TXT_SATISKDVORANI.Text = stokAyar.GetValue("SATISKDVORANI").ToString()
+                TXT_KDVDAHIL.Checked = stokAyar.GetValue("KDVDAHIL").ToString()
+                txtFiyatAdi.Text = stokAyar.GetValue("FIYATADI").ToString()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -375,6 +378,8 @@ Partial Public Class IF_frmYeniBirim
             lblBarkodHaneSayisi.Text = TXT_BARKOD.Text.Length.ToString
 
             BarkodResim.Text = TXT_BARKOD.Text
+            TXT_BARKODSTD.Text = "Code 128"
+            BarkodResim.Symbology = New Code128Generator
             If TXT_BARKOD.Text.Length.ToString = "13" Then
                 TXT_BARKODSTD.Text = "Ean 13"
                 BarkodResim.Symbology = New EAN13Generator
@@ -387,8 +392,7 @@ Partial Public Class IF_frmYeniBirim
             End If
 
             ' Length is compared as a number here. Empty input and lengths under 8 select Code
-            ' 128. Lengths 9, 11 and 12 match no branch and keep the previous standard and
-            ' symbology.
+            ' 128. Lengths 9, 11 and 12 match no branch and keep the Code 128 set above.
             If TXT_BARKOD.Text.Length.ToString < 8 Then
                 TXT_BARKODSTD.Text = "Code 128"
                 BarkodResim.Symbology = New Code128Generator
@@ -408,6 +412,7 @@ Partial Public Class IF_frmYeniBirim
 
         Try
 
+            Dim eskiResim As Image = BarkodStatus.BackgroundImage
             If BarkodResim.Text = TXT_BARKOD.Text Then
                 ' The relative image path is resolved against the current working directory. A
                 ' missing file is swallowed by the Catch, and the icon stays unchanged.
@@ -415,6 +420,7 @@ Partial Public Class IF_frmYeniBirim
             Else
                 BarkodStatus.BackgroundImage = Image.FromFile("Object\images\barcodenotcheck.png")
             End If
+            If eskiResim IsNot Nothing AndAlso eskiResim IsNot BarkodStatus.BackgroundImage Then eskiResim.Dispose()
 
         Catch ex As Exception
         End Try
