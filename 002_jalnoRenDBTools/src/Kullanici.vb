@@ -21,6 +21,8 @@ Public Class Kullanici
 
         Catch ex As Exception
             GELEN_KULLANICIIND = "0 - Veritabanı Bağlantısı Hatası" & ex.Message.ToString
+        Finally
+            cn.Close()
         End Try
         Return GELEN_KULLANICIIND
     End Function
@@ -43,6 +45,8 @@ Public Class Kullanici
 
         Catch ex As Exception
             Throw ex
+        Finally
+            cn.Close()
         End Try
     End Function
 
