@@ -17,8 +17,8 @@ Partial Public Class IF_frmCariBordro
         Dim satirBORDROIND As String
         Dim Sorgu As String
         Dim DrFatura As OleDbDataReader
-        ' These are declared outside the loop, so a selected row with no matching movement keeps
-        ' the values read for the previous selected row. If the reader returns several rows, the
+        ' These are declared outside the loop and cleared before each selected row's lookup, so a
+        ' row with no matching movement reads Nothing. If the reader returns several rows, the
         ' last one wins.
         Dim FaturaDevirdurum As String
         Dim FaturaDevirKILIT As String
@@ -44,6 +44,7 @@ Partial Public Class IF_frmCariBordro
                     ' The type text must match exactly; any other spelling falls to the card, cash
                     ' and bank branch.
                     If ISLEMTIPI = "Çek" Then
+                        FaturaDevirKILIT = Nothing : FaturaDevirdurum = Nothing : FaturaDevirportfoyno = Nothing
                         Try
                             cn.Open()
                             Dim cmdFatura As New OleDbCommand("SELECT * FROM TBLCEKHAREKETLERI WHERE SATIRIND = ?", cn)
@@ -67,8 +68,8 @@ Partial Public Class IF_frmCariBordro
 
 
                         ' Only a movement whose KILIT reads "False" may be deleted. With no
-                        ' matching row, KILIT is Nothing on the first selected row, and Nothing
-                        ' never equals "False", so that line is kept and the warning shows.
+                        ' matching row, KILIT is Nothing, and Nothing never equals "False", so
+                        ' that line is kept and the warning shows.
                         If FaturaDevirKILIT = "False" Then
                             If FaturaDevirdurum = "Ciro Edildi" Then
                                 Try
@@ -148,6 +149,7 @@ Partial Public Class IF_frmCariBordro
                             MessageBox.Show("Bu Çek Başka Bir Belgeyle İlişkilendirilmiştir. Silmek İçin Bir Üst Belgeyi İptal Etmelisiniz!", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         End If
                     ElseIf ISLEMTIPI = "Senet" Then
+                        SenetDevirKILIT = Nothing : SenetDevirdurum = Nothing : SenetDevirportfoyno = Nothing
                         Try
                             cn.Open()
                             Dim cmdFatura As New OleDbCommand("SELECT * FROM TBLSENETHAREKETLERI WHERE SATIRIND = ?", cn)
