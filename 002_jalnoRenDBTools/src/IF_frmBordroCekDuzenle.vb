@@ -26,18 +26,18 @@ Partial Public Class IF_frmBordroCekDuzenle
             sor.Parameters.AddWithValue("SATIRIND", IND.Text)
             Dim oku As OleDb.OleDbDataReader = sor.ExecuteReader
             While oku.Read
-                txtCekBankaAdi.Text = oku.Item("BANKAADI")
-                txtCekSubeAdi.Text = oku.Item("SUBEADI")
-                txtCekHesapNo.Text = oku.Item("HESAPNO")
-                txtCekNo.Text = oku.Item("CEKNO")
-                txtCekKesideEden.Text = oku.Item("KESIDEEDEN")
-                txtCekKesideYeri.Text = oku.Item("KESIDEYERI")
+                txtCekBankaAdi.Text = oku.Item("BANKAADI").ToString
+                txtCekSubeAdi.Text = oku.Item("SUBEADI").ToString
+                txtCekHesapNo.Text = oku.Item("HESAPNO").ToString
+                txtCekNo.Text = oku.Item("CEKNO").ToString
+                txtCekKesideEden.Text = oku.Item("KESIDEEDEN").ToString
+                txtCekKesideYeri.Text = oku.Item("KESIDEYERI").ToString
                 Try
                     txtCekVade.Text = Convert.ToDateTime(oku.Item("VADE")).ToString("dd.MM.yyyy")
                 Catch ex As Exception
                 End Try
                 txtCekTutar.Text = Convert.ToDecimal(oku.Item("TUTAR")).ToString
-                txtCekNot.Text = oku.Item("NOT")
+                txtCekNot.Text = oku.Item("NOT").ToString
                 KILIT = oku.Item("KILIT").ToString
                 DURUM = oku.Item("DURUM").ToString
             End While
@@ -114,6 +114,7 @@ Partial Public Class IF_frmBordroCekDuzenle
                     Me.Close()
                 End If
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub
