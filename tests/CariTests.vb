@@ -293,6 +293,27 @@ Public Class CariKartTests
     End Sub
 
     <Fact>
+    Public Sub SerisizIlceyeGecinceKodTablolardanKurulur()
+        Yaz("INSERT INTO TBLCARIKARTSERISI (FIRMATIPI,SEHIRADI,ILCEADI,FIRMATIPIKODU,SEHIRKODU,ILCEKODU,SONSERINO) VALUES (?,?,?,?,?,?,?)", "SATICI", "ANKARA", "ÇANKAYA", "320", "06", "02", "0041")
+        Dim kod As String = Nothing
+        Ac(Of IF_frmCariKart)(Sub(k)
+                                  C(k, "TXT_CARITIPI").Text = "SATICI"
+                                  C(k, "TXT_SEHIR").Text = "ANKARA"
+                                  C(k, "TXT_ILCE").Text = "ÇANKAYA"
+                                  Tikla(k, "BTN_FIRMAKODUURET")
+                                  ' A district with no series row builds the code from the tables, not from the last one.
+                                  C(k, "TXT_ILCE").Text = "ANKARA"
+                                  Tikla(k, "BTN_FIRMAKODUURET")
+                                  Bekle()
+                                  kod = C(k, "TXT_FIRMAKODU").Text
+                                  Tikla(k, "BTN_IPTAL")
+                              End Sub)
+        Tikla(Secici("Belge Kopyala"), "SimpleButton1")
+        HataVarsa()
+        Assert.Equal("320.0601.0001", kod)
+    End Sub
+
+    <Fact>
     Public Sub KayitliKartYuklenirDegerleriniKorurGeriYazilir()
         Dim cari = YeniCari("ESKİ ÜNVAN", "SATICI", "USD")
         Dim ara = Secici("Belge Kopyala")
@@ -618,6 +639,41 @@ Public Class CariBordroTests
         Assert.Equal(String.Format("{0}|Portföye Girdi|True|{1} / {2}|Ciro Edildi|False|{3}", giris, portfoy(1), cikis, satirlar(1)), Satir("SELECT BELGEIND, DURUM, KILIT, SATIRIND FROM TBLSENETHAREKETLERI ORDER BY IND"))
         Assert.Equal("300|0", Satir("SELECT BORC, ALACAK FROM TBLCARIHAREKETLERI WHERE BELGEIND = ?", cikis))
     End Sub
+
+    <Fact>
+    Public Sub CikisBordrosuIptalindeCiroEdilenlerinHepsininKilidiAcilir()
+        Dim alici = YeniCari("ALICI"), satici = YeniCari("SATICI")
+        Bordro("Cari Giriş Bordrosu", alici, Sub(b)
+                                                  C(b, "txtSube").Text = "MERKEZ"
+                                                  For i = 1 To 2
+                                                      SatirEkle(b, "Çek", "100,00", Cek("31.12.2030"))
+                                                      SatirEkle(b, "Senet", "200,00", Senet("30.11.2030"))
+                                                  Next
+                                                  b.Close()
+                                              End Sub)
+        ' Both cheques and both notes are endorsed onto one exit voucher, which is then cancelled.
+        Dim hepsi = Sub(p As Form) Sonra(p, Sub()
+                                                For i = 0 To Gw(p, "PORTFOYDEKICEKLERGW").DataRowCount - 1
+                                                    Gw(p, "PORTFOYDEKICEKLERGW").SelectRow(i)
+                                                Next
+                                                Tikla(p, "btnTahsilEt")
+                                            End Sub)
+        iz.Ac(Of IF_frmPortfoydenCekCik)(Sub(p) hepsi(p))
+        iz.Ac(Of IF_frmPortfoydenSenetCik)(Sub(p) hepsi(p))
+        Bordro("Cari Çıkış Bordrosu", satici, Sub(b)
+                                                   C(b, "txtSube").Text = "MERKEZ"
+                                                   For Each tip In {"Çek", "Senet"}
+                                                       iz.Ac(Of IF_BordroHareketEkle)(Sub(h) Sonra(h, Sub() C(h, "txtIslemTipi").Text = tip))
+                                                       Tikla(b, "YeniSatırEkleToolStripMenuItem")
+                                                   Next
+                                                   b.Close()
+                                               End Sub)
+        Dim cikis = BordroInd()
+        Assert.Equal("True / True", Satir("SELECT KILIT FROM TBLCEKHAREKETLERI WHERE DURUM = 'Portföye Girdi' ORDER BY IND"))
+        Bordro("Cari Çıkış Bordrosu", satici, Sub(b) Tikla(b, "BelgeyiİptalEtToolStripMenuItem"), cikis)
+        Assert.Equal("False / False", Satir("SELECT KILIT FROM TBLCEKHAREKETLERI WHERE DURUM = 'Portföye Girdi' ORDER BY IND"))
+        Assert.Equal("False / False", Satir("SELECT KILIT FROM TBLSENETHAREKETLERI WHERE DURUM = 'Portföye Girdi' ORDER BY IND"))
+    End Sub
 End Class
 
 ''' <summary>Job 5: the line editors and the cheque/note details, as the voucher opens them.</summary>
@@ -779,6 +835,21 @@ Public Class CariVirmanTests
     End Sub
 
     ' A stored transfer opened by its IND (the hidden label a host sets before showing it).
+    <Fact>
+    Public Sub SifirTutarliVirmanKaydedilmez()
+        Dim kaynak = YeniCari("KAYNAK"), hedef = YeniCari("HEDEF")
+        Virman(0, Sub(v)
+                      C(v, "CIKIS_CARIIND").Text = kaynak.ToString() : v.CIKIS_CARIBILGILERI()
+                      C(v, "GIRIS_CARIIND").Text = hedef.ToString() : v.GIRIS_CARIBILGILERI()
+                      C(v, "txtNakitTutar").Text = "0,00"
+                      Tikla(v, "BelgeKaydetToolStripMenuItem")
+                      C(v, "txtNakitTutar").Text = ""
+                      v.Close()
+                  End Sub)
+        Assert.Equal({"Zorunlu Alanları Doldurmadan Belgeyi Kayıt Edemezsiniz!"}, iz.Mesajlar)
+        Assert.Equal("0|0", Satir("SELECT (SELECT COUNT(*) FROM TBLCARIVIRMANHAREKET), (SELECT COUNT(*) FROM TBLCARIHAREKETLERI)"))
+    End Sub
+
     Private Sub Virman(ind As Object, islem As Action(Of IF_frmCariVirman))
         Dim v As New IF_frmCariVirman
         acik.Add(v)

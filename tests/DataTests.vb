@@ -151,6 +151,15 @@ Public Class KullaniciTests
     End Sub
 
     <Fact>
+    Public Sub GirisYapSorguHatasindanSonraCalisir()
+        TestDb.Yeni()
+        OleHelper.ExecSQL("DROP TABLE TBLUSERS")
+        Assert.StartsWith("0 - ", Kullanici.GirisYap("ADMIN", "1234"))
+        TestDb.Yeni()
+        Assert.Equal("1", Kullanici.GirisYap("ADMIN", "1234"))
+    End Sub
+
+    <Fact>
     Public Sub YetkiKontrolIkinciCagridaDaCalisir()
         TestDb.Yeni()
         Assert.Equal(1, Kullanici.YetkiKontrol(1).Rows.Count)
@@ -228,6 +237,8 @@ Public Class BelgeTests
             Assert.Equal("F", Belge.BELGESERIBUL("Alış Faturası", 1, "MERKEZ"))
             OleHelper.ExecSQL("UPDATE TBLCARI SET efaturaBELGETIPI = 'EFATURA' WHERE IND = 1")
             Assert.Equal("EFA", Belge.BELGESERIBUL("Satış Faturası", 1, "MERKEZ"))
+            ' A branch with no row gives no series, not an error text stored as one.
+            Assert.Equal("", Belge.BELGESERIBUL("Satış Faturası", 1, "YOK"))
         End Using
     End Sub
 End Class
