@@ -125,6 +125,21 @@ Public Class StokKartTests
     End Sub
 
     <Fact>
+    Public Sub YeniKartBosFiyatlaYazilmaz()
+        Using iz As New FormIzleyici
+            Dim f = Kart("0")
+            Cagir(f, "btnStokKoduUret_Click")
+            f.TXT_MALINCINSI.Text = "Armut"
+            f.TXT_SATISFIYATI2.Text = ""
+            Bekle(300)
+            f.BTN_KAYDET.PerformClick()
+            ' The empty price stops the save with a message before the card row is written.
+            Assert.Equal(1, iz.Mesajlar.Count)
+            Assert.Equal(1L, V("SELECT COUNT(*) FROM TBLSTOK"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MevcutKartYuklenirVeGeriKaydedilir()
         OrnekKart()
         Using iz As New FormIzleyici
@@ -195,8 +210,9 @@ Public Class StokKartTests
                           f.TXT_BARKOD.Text = b
                           Return C(f, "TXT_BARKODSTD").Text & "/" & C(f, "BarkodResim").Symbology.GetType().Name
                       End Function
-            Assert.Equal({"Ean 8/EAN8Generator", "UPC/UPCAGenerator", "Gramaj/Code128Generator", "Code 128/Code128Generator", "Code 128/Code128Generator"},
-                         {std("12345670"), std("1234567890"), std("12345"), std("ABC"), std("12345678901234")})
+            ' 9 digits after 8 do not keep EAN-8.
+            Assert.Equal({"Ean 8/EAN8Generator", "Code 128/Code128Generator", "UPC/UPCAGenerator", "Gramaj/Code128Generator", "Code 128/Code128Generator", "Code 128/Code128Generator"},
+                         {std("12345670"), std("123456789"), std("1234567890"), std("12345"), std("ABC"), std("12345678901234")})
             ' A 13-digit code shows its EAN-13 text, with the right check digit.
             std("1234567890120")
             Assert.Equal({"1234567890128"}, iz.Mesajlar)
@@ -299,6 +315,9 @@ Public Class StokKartTests
             Dim gw = C(f, "URUNKATEGORIGW")
             Assert.Equal("Meyve,Sebze", Satirlar(gw, "KATEGORIADI"))
             Assert.Equal("", C(f, "TXT_KATEGORI").Text)
+            ' A name that is no category adds no link.
+            C(f, "TXT_KATEGORI").Text = "Yok"
+            C(f, "SimpleButton9").PerformClick()
             gw.FocusedRowHandle = 0
             Cagir(f, "URUNKATEGORIGW_KeyDown", Nothing, New KeyEventArgs(Keys.Control Or Keys.Delete))
             Assert.Equal("Sebze", Satirlar(gw, "KATEGORIADI"))
@@ -327,6 +346,22 @@ Public Class StokKartTests
             gw.FocusedRowHandle = 0
             C(f, "SimpleButton16").PerformClick()
             Assert.Equal("4006381333931", Satirlar(gw, "BARKOD"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MuadilBarkodDokuzHaneCode128Olur()
+        OrnekKart()
+        Using iz As New FormIzleyici
+            Dim f = Kart("2")
+            Sekme(f, "tabMuadilBarkodlar")
+            Ac(Of IF_frmMuadilBarkodEkle)(iz, Sub(m)
+                                                 C(m, "TXT_BARKOD").Text = "12345678"
+                                                 C(m, "TXT_BARKOD").Text = "123456789"
+                                                 Cagir(m, "BTN_KAYDET_Click")
+                                             End Sub)
+            C(f, "SimpleButton18").PerformClick()
+            Assert.Equal("Code 128", Satir("SELECT BARKODSTD FROM TBLSTOKBIRIM WHERE BARKOD = '123456789'"))
         End Using
     End Sub
 
@@ -463,12 +498,13 @@ Public Class StokKartTests
                                            C(y, "btnHesapla").PerformClick()
                                            gorulen &= " " & y.DialogResult.ToString() ' the calculator leaves the dialog open
                                            C(y, "TXT_SATISFIYATI1").Text = "155"
+                                           C(y, "txtFiyatAdi").Text = "Perakende"
                                            C(y, "SimpleButton1").PerformClick()
                                        End Sub)
             gw.FocusedRowHandle = 1
             C(t, "SimpleButton16").PerformClick()
             Assert.Equal("KOLI 12 150 EUR None", gorulen)
-            Assert.Equal("MUADIL=KG=1=0,Toptan=KOLI=12=155", Satirlar(gw, "FIYATADI", "BIRIMADI", "CARPAN", "SATISFIYATI1"))
+            Assert.Equal("MUADIL=KG=1=0,Perakende=KOLI=12=155", Satirlar(gw, "FIYATADI", "BIRIMADI", "CARPAN", "SATISFIYATI1"))
         End Using
     End Sub
 
