@@ -152,7 +152,7 @@ Partial Class IF_frmBordroKrediKartDuzenle
         Me.txtKKIslemTarihi.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.txtKKIslemTarihi.Properties.CalendarView = DevExpress.XtraEditors.Repository.CalendarView.Classic
         Me.txtKKIslemTarihi.Properties.CloseUpKey = New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None)
-        Me.txtKKIslemTarihi.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)/([012]?[1-9]|[123]0|31)/([123][0-9])?[0-9][0-9]"
+        Me.txtKKIslemTarihi.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)/(0?[1-9]|1[012])/([123][0-9])?[0-9][0-9]"
         Me.txtKKIslemTarihi.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.txtKKIslemTarihi.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
         Me.txtKKIslemTarihi.Size = New System.Drawing.Size(123, 20)
