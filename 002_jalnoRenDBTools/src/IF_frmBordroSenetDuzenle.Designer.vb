@@ -203,7 +203,7 @@ Partial Class IF_frmBordroSenetDuzenle
         Me.txtSenetVade.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.txtSenetVade.Properties.CalendarView = DevExpress.XtraEditors.Repository.CalendarView.Vista
         Me.txtSenetVade.Properties.CloseUpKey = New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None)
-        Me.txtSenetVade.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)/([012]?[1-9]|[123]0|31)/([123][0-9])?[0-9][0-9]"
+        Me.txtSenetVade.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)/(0?[1-9]|1[012])/([123][0-9])?[0-9][0-9]"
         Me.txtSenetVade.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.txtSenetVade.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[False]
         Me.txtSenetVade.Size = New System.Drawing.Size(109, 20)
