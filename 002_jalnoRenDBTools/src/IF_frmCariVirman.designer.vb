@@ -404,7 +404,7 @@ Partial Class IF_frmCariVirman
         Me.txtBelgeTarihi.Properties.CalendarTimeProperties.Buttons.AddRange(New DevExpress.XtraEditors.Controls.EditorButton() {New DevExpress.XtraEditors.Controls.EditorButton(DevExpress.XtraEditors.Controls.ButtonPredefines.Combo)})
         Me.txtBelgeTarihi.Properties.CalendarView = DevExpress.XtraEditors.Repository.CalendarView.Classic
         Me.txtBelgeTarihi.Properties.CloseUpKey = New DevExpress.Utils.KeyShortcut(System.Windows.Forms.Keys.None)
-        Me.txtBelgeTarihi.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)/([012]?[1-9]|[123]0|31)/([123][0-9])?[0-9][0-9]"
+        Me.txtBelgeTarihi.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)/(0?[1-9]|1[012])/([123][0-9])?[0-9][0-9]"
         Me.txtBelgeTarihi.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.txtBelgeTarihi.Properties.VistaDisplayMode = DevExpress.Utils.DefaultBoolean.[True]
         Me.txtBelgeTarihi.Size = New System.Drawing.Size(160, 20)
