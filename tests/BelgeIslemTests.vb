@@ -208,14 +208,15 @@ Public Class BelgeIslemTests
         OleHelper.ExecSQL("UPDATE TBLCARI SET efaturaBELGETIPI = 'TEMELFATURA' WHERE IND = 2")
         Dim seri As New List(Of String)
         Using iz As New FormIzleyici
-            ' An e-invoice customer takes the branch's e-invoice series, any other the e-archive one.
-            Belgede(iz, "Satış Faturası", 0, 2, Sub(f) seri.Add(X(f, "txtBelgeSeri")))
-            Belgede(iz, "Satış Faturası", 0, 1, Sub(f) seri.Add(X(f, "txtBelgeSeri")))
+            ' An e-invoice customer takes the branch's e-invoice series, any other the e-archive one; the
+            ' number comes on close.
+            Belgede(iz, "Satış Faturası", 0, 2, Sub(f) seri.Add(X(f, "txtBelgeSeri", "txtBelgeNo")))
+            Belgede(iz, "Satış Faturası", 0, 1, Sub(f) seri.Add(X(f, "txtBelgeSeri", "txtBelgeNo")))
             ' A purchase keeps the registry series.
             Belgede(iz, "Alış Faturası", 0, 2, Sub(f) seri.Add(X(f, "txtBelgeSeri")))
             Assert.Empty(iz.Mesajlar)
         End Using
-        Assert.Equal({"EFA", "EAR", "SF"}, seri)
+        Assert.Equal({"EFA ", "EAR ", "SF"}, seri)
         ' A waybill made without a number gets the e-waybill series and the first number on close.
         Dim irs = Olustur("Satış İrsaliyesi", 2, 2, 1, 10)
         Assert.Equal({"EIR " & yil & "000000001"}, S("SELECT BELGESERI, BELGESERINO FROM TBLIRSBASLIK WHERE IND = " & irs))
@@ -706,5 +707,94 @@ Public Class BelgeIslemTests
         Assert.Equal({"stok 2", "cari 2", "fiyat 2 2", "envanter 2 Elma"}, acilan)
         Assert.True(IO.File.Exists("View/Layout/satisfaturasi.idll"))
         Assert.True(bekleme)
+    End Sub
+
+    <Fact>
+    Public Sub IadeVergiTipiDegisirKayitliFisAyniAcilir()
+        Dim ind = Olustur("Satış Faturası (İade)", 2, 2, 1, 10)
+        Dim tipler As New List(Of String)
+        Using iz As New FormIzleyici(DialogResult.No)
+            ' A sales return switched to G becomes a return slip, stored so, and opens as one.
+            Belgede(iz, "Satış Faturası (İade)", ind, 2, Sub(f)
+                Cagir(f, "txtVergiTipi_Click")
+                C(f, "txtVergiTipi").Text = "G"
+                tipler.Add(f.Text)
+            End Sub)
+            Belgede(iz, "Çıkış Fişi (İade)", ind, 2, Sub(f) tipler.Add(f.Text & " " & X(f, "txtVergiTipi")))
+        End Using
+        Assert.Equal({"Çıkış Fişi (İade)", "Çıkış Fişi (İade) G"}, tipler)
+        Assert.Equal({"Çıkış Fişi (İade) G"}, S("SELECT FATURATIPI, VERGITIPI FROM TBLFATBASLIK"))
+    End Sub
+
+    <Fact>
+    Public Sub TumSatirlarSilinceToplamlarSifirlanir()
+        Dim ind = Olustur("Satış Faturası", 2, 2, 3, 10)
+        Dim toplam As String = ""
+        Using iz As New FormIzleyici(DialogResult.Yes)
+            Belgede(iz, "Satış Faturası", ind, 2, Sub(f)
+                C(f, "TümSatırlarıSeçToolStripMenuItem").PerformClick()
+                C(f, "SeçiliSatırlarıSilToolStripMenuItem").PerformClick()
+                toplam = X(f, "txtAnaToplam", "txtAraToplam", "txtToplamKDV", "txtGenelToplam")
+            End Sub)
+        End Using
+        Assert.Equal("0,00 0,00 0,00 0,00", toplam)
+    End Sub
+
+    <Fact>
+    Public Sub SatirMasrafiYuzdeOlarakKalir()
+        Dim ind = Olustur("Satış Faturası", 2, 2, 2, 100)
+        Using iz As New FormIzleyici
+            Belgede(iz, "Satış Faturası", ind, 2, Sub(f)
+                Dim gw = C(f, "FATURAGRIDVIEW")
+                gw.FocusedRowHandle = 0
+                gw.SetRowCellValue(0, "MASRAF", 3)
+                gw.SetRowCellValue(0, "ISK1", 10)
+            End Sub)
+        End Using
+        ' 100 less 10 % is 90, plus 3 % is 92,7; MASRAF stays the rate 3.
+        Assert.Equal({"3 92,7"}, S("SELECT MASRAF, NETFIYAT FROM TBLFATHAREKET"))
+    End Sub
+
+    <Fact>
+    Public Sub BosMiktarliSatirKapanistaStokHareketiAlir()
+        Dim ind = Olustur("Satış Faturası", 2, 2, 1, 10, 3, 2, 5)
+        OleHelper.ExecSQL("UPDATE TBLFATHAREKET SET MIKTAR = NULL WHERE STOKIND = 2")
+        OleHelper.ExecSQL("DELETE FROM TBLSTOKHAREKETLERI")
+        Using iz As New FormIzleyici
+            Belgede(iz, "Satış Faturası", ind, 2, Sub(f) Return)
+        End Using
+        Assert.Equal({"2 0", "3 2"}, S("SELECT STOKIND, CIKAN FROM TBLSTOKHAREKETLERI ORDER BY STOKIND"))
+    End Sub
+
+    <Fact>
+    Public Sub ToptanFaturaKoliMaliyetiBirimeBolunur()
+        Dim ind = Olustur("Alış Faturası", 2, 4, 1, 48)
+        OleHelper.ExecSQL("UPDATE TBLFATHAREKET SET BIRIMMIKTAR = 12")
+        Using iz As New FormIzleyici
+            Belgede(iz, "Alış Faturası", ind, 2, Sub(f) f.TOPTANFATURAHESAPLA(ind, "Alış Faturası", "FAT", "MERKEZ", "", "TL", "", "", "", ""))
+            Assert.Empty(iz.Mesajlar)
+        End Using
+        ' A box of 12 bought at 48: the piece costs 4, the box 48.
+        Assert.Equal({"ADET 4", "KOLI 48"}, S("SELECT BIRIMADI, MALIYET FROM TBLSTOKBIRIM WHERE STOKIND = 3 ORDER BY IND"))
+    End Sub
+
+    <Fact>
+    Public Sub ExcelIcindeKartiAcilamayanSatirAtlanir()
+        Dim ind = Olustur("Satış Faturası", 2, 2, 3, 10, 3, 2, 5)
+        ' The second line has a new code and no name, so no card can be made for it.
+        OleHelper.ExecSQL("UPDATE TBLFATHAREKET SET STOKKODU = 'KRZ', BARKOD = '8690000000999', MALINCINSI = '' WHERE BIRIMIND = 3")
+        Dim satirlar = IO.Path.Combine(klasor, "satirlar.xlsx")
+        Using iz As New FormIzleyici(DialogResult.Yes)
+            Belgede(iz, "Satış Faturası", ind, 2, Sub(f)
+                DosyaSec(satirlar)
+                C(f, "DışarıAktarToolStripMenuItem").PerformClick()
+            End Sub)
+            Belgede(iz, "Satış Faturası", 0, 2, Sub(f)
+                Ac(Of IF_frmExcelBelgeImport)(iz, Sub(x) Sonra(Function() C(x, "lblToplamKayitSayisi1").Text <> "0", Sub() C(x, "SimpleButton1").PerformClick()))
+                DosyaSec(satirlar)
+                C(f, "DosyaSeçToolStripMenuItem").PerformClick()
+                Assert.Equal({"2 ELM ELMA"}, S("SELECT STOKIND, STOKKODU, MALINCINSI FROM TBLFATHAREKET WHERE BELGEIND = " & X(f, "IND") & " ORDER BY IND"))
+            End Sub)
+        End Using
     End Sub
 End Class
