@@ -1,5 +1,5 @@
 ''' <summary>
-''' The document jobs (issue 7), each run as the library's callers run them: Belge.ShowBelge opens
+''' The document jobs, each run as the library's callers run them: Belge.ShowBelge opens
 ''' IF_frmStokBelge modally and the test acts on it through FormIzleyici. Every test gets a fresh
 ''' database, the HKCU\ILKDESK\BelgeAyarlari values the documents read (restored afterwards) and a
 ''' working folder with the View, Design and Plugins folders the documents reach by relative paths.
@@ -144,7 +144,7 @@ Public Class BelgeIslemTests
         Cagir(f, "btnStokSec_KeyDown", Nothing, New KeyEventArgs(Keys.Enter))
     End Sub
 
-    ' ---- 1. new and existing documents, 4. closing them ----
+    ' ---- new and existing documents, closing them ----
     <Fact>
     Public Sub YeniBelgeListelerCariSeriVeBaslik()
         Using iz As New FormIzleyici
@@ -222,7 +222,7 @@ Public Class BelgeIslemTests
         Assert.Equal({"EIR " & yil & "000000001"}, S("SELECT BELGESERI, BELGESERINO FROM TBLIRSBASLIK WHERE IND = " & irs))
     End Sub
 
-    ' ---- 2. lines ----
+    ' ---- lines ----
     <Fact>
     Public Sub SatirlarStokAramasiylaEklenir()
         Using iz As New FormIzleyici(DialogResult.No)
@@ -339,7 +339,7 @@ Public Class BelgeIslemTests
         Assert.Equal({"2"}, S("SELECT STOKIND FROM TBLSTOKHAREKETLERI"))
     End Sub
 
-    ' ---- 3. header edits and type switches ----
+    ' ---- header edits and type switches ----
     <Fact>
     Public Sub BaslikDegisikligiToplamlarlaKaydedilir()
         Dim ind = Olustur("Satış Faturası", 2, 2, 3, 10)
@@ -381,7 +381,7 @@ Public Class BelgeIslemTests
         End Using
     End Sub
 
-    ' ---- 5. delete, copy, convert, linked documents, close by payment ----
+    ' ---- delete, copy, convert, linked documents, close by payment ----
     <Fact>
     Public Sub BelgeSilinir()
         Dim ind = Olustur("Alış Faturası", 2, 2, 1, 8)
@@ -511,7 +511,7 @@ Public Class BelgeIslemTests
         Assert.EndsWith(" 11,80 " & ind, bordro)
     End Sub
 
-    ' ---- 6. print and plugins ----
+    ' ---- print and plugins ----
     <Fact>
     Public Sub YazdirilirIkinciYazdirmaSorulurEklentiAcilir()
         Dim ind = Olustur("Satış Faturası", 2, 2, 1, 10)
@@ -543,7 +543,7 @@ Public Class BelgeIslemTests
         End Using
     End Sub
 
-    ' ---- 7. document settings ----
+    ' ---- document settings ----
     <Fact>
     Public Sub BelgeAyarlariGosterilirVeKaydedilir()
         Using iz As New FormIzleyici
@@ -565,7 +565,7 @@ Public Class BelgeIslemTests
         End Using
     End Sub
 
-    ' ---- 8. profit and loss ----
+    ' ---- profit and loss ----
     <Fact>
     Public Sub KarZararGosterilirAktarilirYazdirilir()
         IO.Directory.CreateDirectory("Design/kz")
@@ -606,7 +606,7 @@ Public Class BelgeIslemTests
         Assert.Contains(Application.OpenForms.Cast(Of Form), Function(x) x.Text.Replace("\", "/") = "Rapor Önizleme - Design/kz/KarZarar.frx")
     End Sub
 
-    ' ---- 9. Excel ----
+    ' ---- Excel ----
     <Fact>
     Public Sub ExcelDisaAktarSablonVeIceAl()
         Dim ind = Olustur("Satış Faturası", 2, 2, 3, 10, 3, 2, 5)
@@ -639,7 +639,7 @@ Public Class BelgeIslemTests
         Assert.Equal({"KRZ KİRAZ 8690000000999"}, S("SELECT STOKKODU, MALINCINSI, BARKOD FROM TBLSTOK JOIN TBLSTOKBIRIM ON STOKIND = TBLSTOK.IND WHERE TBLSTOK.IND = 4"))
     End Sub
 
-    ' ---- 10. list of old documents ----
+    ' ---- list of old documents ----
     <Fact>
     Public Sub EskiBelgelerListelenirVeAcilir()
         Dim ind = Olustur("Alınan Teklif", 2, 2, 1, 10)
@@ -665,7 +665,7 @@ Public Class BelgeIslemTests
         Assert.Equal("Alınan Teklif " & ind & " 120.01", acilan)
     End Sub
 
-    ' ---- 11. cards and analyses from a line, layouts, the wait form ----
+    ' ---- cards and analyses from a line, layouts, the wait form ----
     <Fact>
     Public Sub KartlarAnalizlerGorunumVeBekleme()
         Dim ind = Olustur("Satış Faturası", 2, 2, 3, 10)

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Shared by the customer tests (issue 8): a fresh database per test, the voucher defaults in the
+''' Shared by the customer tests: a fresh database per test, the voucher defaults in the
 ''' registry, a FormIzleyici that answers message boxes with Yes and acts on the modal windows,
 ''' members by name (the forms' controls are Friend) and SQL with "?" parameters.
 ''' </summary>
@@ -200,7 +200,7 @@ Public MustInherit Class CariTestTemeli
     End Function
 End Class
 
-''' <summary>Job 1: the customer picker (IF_frmCariKartAra).</summary>
+''' <summary>The customer picker (IF_frmCariKartAra).</summary>
 Public Class CariSeciciTests
     Inherits CariTestTemeli
 
@@ -247,7 +247,7 @@ Public Class CariSeciciTests
     End Sub
 End Class
 
-''' <summary>Job 2: the customer card (IF_frmCariKart) as the picker opens it.</summary>
+''' <summary>The customer card (IF_frmCariKart) as the picker opens it.</summary>
 Public Class CariKartTests
     Inherits CariTestTemeli
 
@@ -343,7 +343,7 @@ Public Class CariKartTests
     End Sub
 End Class
 
-''' <summary>Job 3: the e-invoice taxpayer query against the portal stand-in (stubs/HizliService).</summary>
+''' <summary>The e-invoice taxpayer query against the portal stand-in (stubs/HizliService).</summary>
 Public Class EFaturaTests
     Inherits CariTestTemeli
 
@@ -403,7 +403,7 @@ Public Class EFaturaTests
     End Sub
 End Class
 
-''' <summary>Job 4: the customer voucher (IF_frmCariBordro) with its lines (IF_BordroHareketEkle).</summary>
+''' <summary>The customer voucher (IF_frmCariBordro) with its lines (IF_BordroHareketEkle).</summary>
 Public Class CariBordroTests
     Inherits CariTestTemeli
 
@@ -676,7 +676,7 @@ Public Class CariBordroTests
     End Sub
 End Class
 
-''' <summary>Job 5: the line editors and the cheque/note details, as the voucher opens them.</summary>
+''' <summary>The line editors and the cheque/note details, as the voucher opens them.</summary>
 Public Class BordroSatirDuzenleTests
     Inherits CariTestTemeli
 
@@ -770,7 +770,7 @@ Public Class BordroSatirDuzenleTests
     End Sub
 End Class
 
-''' <summary>Job 6: print and document settings from the voucher.</summary>
+''' <summary>Print and document settings from the voucher.</summary>
 Public Class BordroYazdirAyarTests
     Inherits CariTestTemeli
 
@@ -799,7 +799,7 @@ Public Class BordroYazdirAyarTests
     End Sub
 End Class
 
-''' <summary>Job 7: the customer transfer (IF_frmCariVirman).</summary>
+''' <summary>The customer transfer (IF_frmCariVirman).</summary>
 Public Class CariVirmanTests
     Inherits CariTestTemeli
 

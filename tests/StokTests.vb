@@ -1,5 +1,5 @@
 ''' <summary>
-''' The stock card jobs (issue 6), each through the form as the host opens it. Every test gets a fresh
+''' The stock card jobs, each through the form as the host opens it. Every test gets a fresh
 ''' database and the HKCU\ILKDESK\StokAyar defaults the card reads; registry values are restored afterwards.
 ''' </summary>
 Public Class StokKartTests
@@ -101,7 +101,7 @@ Public Class StokKartTests
         OleHelper.ExecSQL("INSERT INTO TBLSTOKBIRIM (STOKIND, FIYATADI, VARSAYILAN, BIRIMADI, CARPAN, BARKOD) VALUES (2, 'MUADIL', 'False', 'KG', 1, '2000000000008')")
     End Sub
 
-    ' ---- 1. stock card ----
+    ' ---- stock card ----
     <Fact>
     Public Sub YeniKartListelerVarsayilanlarVeKayit()
         Using iz As New FormIzleyici
@@ -201,7 +201,7 @@ Public Class StokKartTests
         End Using
     End Sub
 
-    ' ---- 2. barcode ----
+    ' ---- barcode ----
     <Fact>
     Public Sub BarkodStandardiVeKontrolHanesi()
         Using iz As New FormIzleyici
@@ -247,7 +247,7 @@ Public Class StokKartTests
         End Using
     End Sub
 
-    ' ---- 3. price calculator, desi / m3, clear buttons ----
+    ' ---- price calculator, desi / m3, clear buttons ----
     <Fact>
     Public Sub FiyatHesaplamaDesiVeTemizle()
         Using iz As New FormIzleyici
@@ -279,7 +279,7 @@ Public Class StokKartTests
         End Using
     End Sub
 
-    ' ---- 4. categories, alternative barcodes, suppliers, images; the first tab click of a new card ----
+    ' ---- categories, alternative barcodes, suppliers, images; the first tab click of a new card ----
     <Fact>
     Public Sub YeniKartSekmedeSorulurKabulEdilinceKaydedilir()
         Using iz As New FormIzleyici(DialogResult.No)
@@ -423,7 +423,7 @@ Public Class StokKartTests
         End Using
     End Sub
 
-    ' ---- 5. units ----
+    ' ---- units ----
     ''' <summary>Card 2 also gets a second price unit: Toptan, KOLI of 12.</summary>
     Private Shared Sub KoliBirimi()
         OleHelper.ExecSQL("INSERT INTO TBLSTOKBIRIM (STOKIND, FIYATADI, VARSAYILAN, BIRIMADI, CARPAN, ALISFIYATI, SATISFIYATI1, SATISFIYATI1PB, BARKOD) VALUES (2, 'Toptan', 'False', 'KOLI', 12, 100, 150, 'EUR', '4006381333931')")
@@ -508,7 +508,7 @@ Public Class StokKartTests
         End Using
     End Sub
 
-    ' ---- 6. options ----
+    ' ---- options ----
     <Fact>
     Public Sub SecenekDegerleriListelenirEklenirDuzenlenirSilinir()
         OrnekKart()
@@ -569,7 +569,7 @@ Public Class StokKartTests
         End Using
     End Sub
 
-    ' ---- 7. inventory and price analysis ----
+    ' ---- inventory and price analysis ----
     <Fact>
     Public Sub EnvanterSubeBasinaGirenEksiCikan()
         OrnekKart()
@@ -616,7 +616,7 @@ Public Class StokKartTests
         End Using
     End Sub
 
-    ' ---- 8. grid layouts ----
+    ' ---- grid layouts ----
     <Fact>
     Public Sub GridDuzenleriKaydedilirGeriGelir()
         OrnekKart()
