@@ -169,10 +169,10 @@ Partial Public Class IF_frmCariBordro
     End Sub
 
     Private Sub frmYeniCariGirisBordrosu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim thrdDemo As Process
-        thrdDemo = Process.GetCurrentProcess()
+        Dim surec As Process
+        surec = Process.GetCurrentProcess()
         ' PriorityClass applies to the whole process and is not reset when this form closes.
-        thrdDemo.PriorityClass = ProcessPriorityClass.High
+        surec.PriorityClass = ProcessPriorityClass.High
         Dim cn As OleDbConnection
         cn = GetCn()
     End Sub

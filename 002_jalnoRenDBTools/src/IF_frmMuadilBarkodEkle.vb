@@ -183,10 +183,9 @@ Partial Public Class IF_frmMuadilBarkodEkle
             Else
                 Throw New Exception
             End If
-            Dim temp2 As String = EAN_Barcode
             Dim val As Long = 0
             Dim toplam As Integer = 0
-            If Long.TryParse(temp2, val) Then
+            If Long.TryParse(EAN_Barcode, val) Then
                 'number control
             Else : Throw New Exception
             End If
@@ -237,10 +236,9 @@ Partial Public Class IF_frmMuadilBarkodEkle
             Else
                 Throw New Exception
             End If
-            Dim temp2 As String = EAN_Barcode
             Dim val As Long = 0
             Dim toplam As Integer = 0
-            If Long.TryParse(temp2, val) Then
+            If Long.TryParse(EAN_Barcode, val) Then
                 'number control
             Else : Throw New Exception
             End If

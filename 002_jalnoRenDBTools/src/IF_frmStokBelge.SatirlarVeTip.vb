@@ -178,15 +178,15 @@ Partial Public Class IF_frmStokBelge
 
     Private Sub btnStokSec_KeyDown(sender As Object, e As KeyEventArgs) Handles btnStokSec.KeyDown
         Dim RowIndex As Integer = FATURAGRIDVIEW.FocusedRowHandle
-        Dim havuzstr As String
+        Dim satirBirimi As String
         Try
-            havuzstr = (FATURAGRIDVIEW.GetRowCellValue(RowIndex, FATURAGRIDVIEW.Columns("BIRIM").ToString))
+            satirBirimi = (FATURAGRIDVIEW.GetRowCellValue(RowIndex, FATURAGRIDVIEW.Columns("BIRIM").ToString))
         Catch ex As Exception
-            havuzstr = ""
+            satirBirimi = ""
         End Try
         ' Only a row with no BIRIM opens the search. A missing cell or a read error counts as
         ' empty.
-        If havuzstr = "" Then
+        If satirBirimi = "" Then
             If e.KeyCode = Keys.Enter Then
                 STOKARABUTONU()
                 If e.KeyCode = Keys.Down Then
@@ -202,14 +202,14 @@ Partial Public Class IF_frmStokBelge
 
     Private Sub btnStokSec_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles btnStokSec.ButtonClick
         Dim RowIndex As Integer = FATURAGRIDVIEW.FocusedRowHandle
-        Dim havuzstr As String
+        Dim satirBirimi As String
         Try
-            havuzstr = (FATURAGRIDVIEW.GetRowCellValue(RowIndex, FATURAGRIDVIEW.Columns("BIRIM").ToString))
+            satirBirimi = (FATURAGRIDVIEW.GetRowCellValue(RowIndex, FATURAGRIDVIEW.Columns("BIRIM").ToString))
         Catch ex As Exception
-            havuzstr = ""
+            satirBirimi = ""
         End Try
 
-        If havuzstr = "" Then
+        If satirBirimi = "" Then
             STOKARABUTONU()
         End If
         BELGEKALEMLERIYENILE(True)

@@ -491,14 +491,14 @@ Partial Public Class IF_frmStokKarti
             ' This copy has to happen before the checksum call, because the checksum functions
             ' append to TXT_BARKOD instead of building the full barcode themselves.
             TXT_BARKOD.Text = TXT_STOKKODU.Text
-            Dim deneme As String
-            deneme = (TXT_STOKKODU.Text.Length).ToString
+            Dim kodUzunlugu As String
+            kodUzunlugu = (TXT_STOKKODU.Text.Length).ToString
             ' Only 12- and 7-character stock codes get a check digit and a barcode standard. For
             ' any other length TXT_BARKOD is left as a plain copy of the stock code.
-            If deneme = "12" Then
+            If kodUzunlugu = "12" Then
                 TXT_BARKODSTD.Text = "Ean 13"
                 Call EAN_Checksum13(TXT_BARKOD.Text, 13)
-            ElseIf deneme = "7" Then
+            ElseIf kodUzunlugu = "7" Then
                 ' EAN KODU İÇİN BUALNLAR
                 TXT_BARKODSTD.Text = "Ean 8"
                 Call EAN_Checksum8(TXT_BARKOD.Text, 8)

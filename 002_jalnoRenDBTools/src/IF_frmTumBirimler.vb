@@ -7,9 +7,7 @@ Partial Public Class IF_frmTumBirimler
     ''' </summary>
     Private Shared Function GetCn() As OleDbConnection
 
-        Dim rubip As String = "File Name = " & OleHelper.UDLFile
-        Dim Cn As OleDbConnection = New OleDbConnection(rubip)
-        Dim myCommand As New OleDbCommand
+        Dim Cn As OleDbConnection = New OleDbConnection("File Name = " & OleHelper.UDLFile)
         Return Cn
 
     End Function
