@@ -1,4 +1,0 @@
-Partial Class IF_frmCariKart
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
