@@ -541,10 +541,14 @@ Public Class CariBordroTests
                                                  Dim g = Gw(b)
                                                  g.FocusedRowHandle = 0
                                                  g.SetFocusedRowCellValue("TUTAR", 120D)
+                                                 ' A zero amount is refused and the stored one comes back.
+                                                 g.SetFocusedRowCellValue("TUTAR", 0D)
+                                                 Assert.Equal(120D, CDec(g.GetFocusedRowCellValue("TUTAR")))
                                                  g.FocusedRowHandle = 1
                                                  g.SetFocusedRowCellValue("GUN", 10)
                                                  b.Close()
                                              End Sub)
+        Assert.Equal({"Tutar Alanına '0' Değeri Giremezsiniz!"}, iz.Mesajlar)
         Assert.Equal("Nakit|0|120 / Çek|10|50", Satir("SELECT ISLEMTIPI, GUN, TUTAR FROM TBLBORDROHAREKET ORDER BY IND"))
         Assert.Equal("11.06.2030|01.06.2030", Satir("SELECT VADE, ORJVADE FROM TBLBORDROHAREKET WHERE ISLEMTIPI = 'Çek'"))
         Assert.Equal("11.06.2030", Satir("SELECT VADE FROM TBLCEKHAREKETLERI"))

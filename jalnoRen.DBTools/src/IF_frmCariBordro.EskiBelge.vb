@@ -291,16 +291,18 @@ Partial Public Class IF_frmCariBordro
             Dim DTUTAR As Decimal
             STRTUTAR = FATURAGRIDVIEW.GetFocusedRowCellValue("TUTAR").ToString
             DTUTAR = 1
-            ' The zero-amount check runs only when a column other than TUTAR changed.
-            If e.Column.Name = "colTUTAR" Then
+            ' The zero-amount check runs for every edit, TUTAR's own included. A zero puts back the
+            ' amount stored for the line, unless that is zero too.
+            DTUTAR = Decimal.Parse(FATURAGRIDVIEW.GetFocusedRowCellValue("TUTAR").ToString())
+            If FATURAGRIDVIEW.GetFocusedRowCellValue("TUTAR").ToString() = 0 Then
+                Dim cmdTutar As New OleDb.OleDbCommand("SELECT TUTAR FROM TBLBORDROHAREKET WHERE IND = ?", CN)
+                cmdTutar.Parameters.AddWithValue("IND", FATURAGRIDVIEW.GetFocusedRowCellValue("IND").ToString())
+                CN.Open()
+                STRTUTAR = cmdTutar.ExecuteScalar()
+                CN.Close()
+                If STRTUTAR <> 0 Then FATURAGRIDVIEW.SetFocusedRowCellValue("TUTAR", STRTUTAR)
+                MessageBox.Show("Tutar Alanına '0' Değeri Giremezsiniz!", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Else
-                DTUTAR = Decimal.Parse(FATURAGRIDVIEW.GetFocusedRowCellValue("TUTAR").ToString())
-                If FATURAGRIDVIEW.GetFocusedRowCellValue("TUTAR").ToString() = 0 Then
-                    FATURAGRIDVIEW.SetFocusedRowCellValue("TUTAR", STRTUTAR)
-                    MessageBox.Show("Tutar Alanına '0' Değeri Giremezsiniz!", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                Else
-
-                End If
 
             End If
         Catch ex As Exception
