@@ -165,6 +165,9 @@ Public Class StokKartTests
     <Fact>
     Public Sub KodBaskaKarttaysaReddedilirKodUretimiArtar()
         OrnekKart()
+        ' A type whose prefix "11" begins with Ticari Mal's "1" keeps its codes out of that series.
+        OleHelper.ExecSQL("INSERT INTO TBLSTOKTIPLERI (STOKTIPI, KOD) VALUES ('Ambalaj', '11')")
+        OleHelper.ExecSQL("INSERT INTO TBLSTOK (IND, STOKTIPI, STOKKODU, MALINCINSI, DURUM) VALUES (3, 'Ambalaj', '11000000001', 'Kutu', 'Aktif')")
         Using iz As New FormIzleyici
             Dim f = Kart("0")
             Cagir(f, "btnStokKoduUret_Click")
@@ -179,7 +182,7 @@ Public Class StokKartTests
             Cagir(f, "btnStokKoduUret_Click")
             Assert.Equal("2000000001", f.TXT_STOKKODU.Text)
         End Using
-        Assert.Equal(2L, V("SELECT COUNT(*) FROM TBLSTOK"))
+        Assert.Equal(3L, V("SELECT COUNT(*) FROM TBLSTOK"))
     End Sub
 
     <Fact>
@@ -394,17 +397,21 @@ Public Class StokKartTests
         OrnekKart()
         Dim klasor = IO.Path.Combine(TestDb.Klasor, "resim")
         IO.Directory.CreateDirectory(klasor)
-        Dim yollar = {"kirmizi.png", "mavi.png", "kopya.jpg"}.Select(Function(n) IO.Path.Combine(klasor, n)).ToArray()
+        Dim yollar = {"kirmizi.png", "mavi.png", "kopya.jpg", "bozuk.png"}.Select(Function(n) IO.Path.Combine(klasor, n)).ToArray()
         For Each y In yollar.Take(2)
             Using b As New Drawing.Bitmap(6, 4)
                 b.Save(y, Drawing.Imaging.ImageFormat.Png)
             End Using
         Next
         IO.File.Delete(yollar(2))
+        IO.File.WriteAllText(yollar(3), "resim değil")
         Using iz As New FormIzleyici
             Dim f = Kart("2")
             Sekme(f, "tabGorselBilgiler")
-            DosyaSec(yollar(0), yollar(1))
+            ' Delete with no image in the grid does nothing.
+            C(f, "SimpleButton17").PerformClick()
+            ' A file that is not an image is skipped with a warning, not stored as a copy of the one before it.
+            DosyaSec(yollar(0), yollar(3), yollar(1))
             C(f, "SimpleButton12").PerformClick()
             Dim gw = C(f, "RESIMLERGW")
             Assert.Equal(2, gw.DataRowCount)
@@ -417,7 +424,7 @@ Public Class StokKartTests
                                             C(r, "ResimFarklıKaydetToolStripMenuItem").PerformClick()
                                         End Sub)
             Cagir(f, "RESIMLERGW_DoubleClick")
-            Assert.Equal({"8690000000012"}, iz.Mesajlar) ' only the EAN-13 text the loaded barcode shows
+            Assert.Equal({"8690000000012", "Resim Eklenemedi! Resim Formatını Kontrol Edin veya İsmini Düzeltin."}, iz.Mesajlar) ' the EAN-13 text the loaded barcode shows, then the skipped file
             Assert.Equal(New Drawing.Size(6, 4), boyut)
             Assert.Equal({&HFF, &HD8}, IO.File.ReadAllBytes(yollar(2)).Take(2).Select(Function(b) CInt(b)))
         End Using

@@ -375,7 +375,7 @@ Partial Public Class IF_frmStokKarti
         Dim s As String
 
         ' The prefix is the KOD of the selected type. If no type matches, the prefix stays empty
-        ' and the LIKE below matches every code.
+        ' and the LIKE below matches every nine-character code.
         komut = New OleDbCommand("select * from TBLSTOKTIPLERI WHERE STOKTIPI = ?", baglan)
         komut.Parameters.AddWithValue("?", TXT_STOKTIPI.Text)
         baglan.Open()
@@ -392,7 +392,9 @@ Partial Public Class IF_frmStokKarti
         Loop
         baglan.Close()
 
-        karakter = STOKTIPIKOD & "%"
+        ' The prefix and nine characters, as the codes made below, so a type whose KOD begins with
+        ' this one's (e.g. "11" and "1") keeps its codes out of this series.
+        karakter = STOKTIPIKOD & "_________"
 
         ' DESC sorts the text, not the number. This gives the highest code only while codes under
         ' a prefix have equal length.

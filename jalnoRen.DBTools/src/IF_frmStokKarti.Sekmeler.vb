@@ -249,7 +249,7 @@ Partial Public Class IF_frmStokKarti
             End Try
 
             ' Every selected file is loaded into the one picbox, and each file is inserted as its
-            ' own row.
+            ' own row. A file that does not load as an image is skipped with a warning.
             For Each resimlerim As String In Resimyol.FileNames
 
                 Try
@@ -263,7 +263,8 @@ Partial Public Class IF_frmStokKarti
 
                 Catch ex As Exception
 
-                    Exit Try
+                    MessageBox.Show("Resim Eklenemedi! Resim Formatını Kontrol Edin veya İsmini Düzeltin.", "Uyarı!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Continue For
 
                 End Try
 
@@ -295,10 +296,10 @@ Partial Public Class IF_frmStokKarti
     Private Sub SimpleButton17_Click(sender As Object, e As EventArgs) Handles SimpleButton17.Click
         Dim cn As OleDbConnection = GetCn()
 
-        ' Only the first selected image card is deleted.
-        Dim SELROW As Integer() = RESIMLERGW.GetSelectedRows
-        Dim SELIND As String = RESIMLERGW.GetRowCellValue(SELROW(0), "IND").ToString.Trim
+        ' Only the first selected image card is deleted. With none selected nothing is deleted.
         Try
+            Dim SELROW As Integer() = RESIMLERGW.GetSelectedRows
+            Dim SELIND As String = RESIMLERGW.GetRowCellValue(SELROW(0), "IND").ToString.Trim
             cn.Open()
             Dim komut As New OleDbCommand("DELETE FROM TBLSTOKGORSEL WHERE IND = ?", cn)
             komut.Parameters.AddWithValue("IND", SELIND)
