@@ -291,6 +291,11 @@ Public Class BelgeIslemTests
                 gw.SetRowCellValue(0, "BIRIMFIYAT", 5)
                 Assert.Equal({"İskonto Alanına 0 dan Küçük 100 den Büyük Değer Giremezsiniz!"}, iz.Mesajlar.Distinct())
                 gw.SetRowCellValue(0, "ISK1", 10)
+                ' At a rate of 0 the line cannot be stored: that is said, and its stock movement and prices stay.
+                iz.Mesajlar.Clear()
+                C(f, "txtKurORJ").Text = "0"
+                gw.SetRowCellValue(0, "MIKTAR", 5)
+                Assert.NotEmpty(iz.Mesajlar)
             End Sub)
         End Using
         ' 2 × 5 less 10 %: net price 4,5, real total 9; the stock enters 2.
@@ -324,6 +329,11 @@ Public Class BelgeIslemTests
                 Assert.Equal({"5 25,65", "5 114"}, S("SELECT ISK2, GERCEKTOPLAM FROM TBLFATHAREKET ORDER BY IND"))
                 Assert.Equal({"139,65 13,74 153,39"}, S("SELECT ARATOPLAM, TOPLAMKDV, GENELTOPLAM FROM TBLFATBASLIK"))
                 Assert.Equal({"153,39"}, S("SELECT BORC FROM TBLCARIHAREKETLERI"))
+                ' A delivery term spreads to the stored lines too.
+                gw.SetRowCellValue(1, "TESLIMSARTI", "FOB")
+                gw.FocusedColumn = gw.Columns("TESLIMSARTI")
+                C(f, "SeçiliDeğeriYayToolStripMenuItem").PerformClick()
+                Assert.Equal({"FOB", "FOB"}, S("SELECT TESLIMSARTI FROM TBLFATHAREKET ORDER BY IND"))
                 ' The first sale price stored on each line (the box line keeps its old unit's) goes to the selected lines.
                 C(f, "TümSatırlarıSeçToolStripMenuItem").PerformClick()
                 C(f, "FiyatUygulaToolStripMenuItem").PerformClick()
@@ -352,11 +362,18 @@ Public Class BelgeIslemTests
                 C(f, "TXT_ALTACIKLAMA").Text = "not"
                 C(f, "txtParaBirimi").Text = "USD"
                 Assert.Equal("30,00 27,00 4,86 31,86", X(f, "txtAnaToplam", "txtAraToplam", "txtToplamKDV", "txtGenelToplam"))
+                C(f, "txtKurORJ").Text = "1.234,5"
+                ' A total box left empty stops the save, and that is said.
+                C(f, "txtAltMasraf").Text = ""
+                C(f, "TXT_ALTACIKLAMA").Text = "not 2"
+                Assert.Equal(1, iz.Mesajlar.Count)
+                C(f, "txtAltMasraf").Text = "0,00"
+                C(f, "TXT_ALTACIKLAMA").Text = "not"
             End Sub)
         End Using
-        Assert.Equal({"USD not 30 10 3 27 4,86 31,86"}, S("SELECT PARABIRIMI, ACIKLAMA, TOPLAM, ALTISKORAN, ALTISKTUTAR, ARATOPLAM, TOPLAMKDV, GENELTOPLAM FROM TBLFATBASLIK"))
-        ' A sale debits the customer with the grand total.
-        Assert.Equal({"31,86 0 USD not"}, S("SELECT BORC, ALACAK, PARABIRIMI, ACIKLAMA FROM TBLCARIHAREKETLERI"))
+        Assert.Equal({"USD not 30 10 3 27 4,86 31,86 1234,5"}, S("SELECT PARABIRIMI, ACIKLAMA, TOPLAM, ALTISKORAN, ALTISKTUTAR, ARATOPLAM, TOPLAMKDV, GENELTOPLAM, BELGEKURU FROM TBLFATBASLIK"))
+        ' A sale debits the customer with the grand total, at the document's rate.
+        Assert.Equal({"31,86 0 USD not 1234,5"}, S("SELECT BORC, ALACAK, PARABIRIMI, ACIKLAMA, KUR FROM TBLCARIHAREKETLERI"))
     End Sub
 
     <Fact>
@@ -624,6 +641,13 @@ Public Class BelgeIslemTests
             Assert.Equal("şablon", IO.File.ReadAllText(sablon))
             iz.Mesajlar.Clear()
             Belgede(iz, "Satış Faturası", 0, 2, Sub(f)
+                ' With no date the import does not open; that is said.
+                Dim tarih = X(f, "txtBelgeTarihi")
+                C(f, "txtBelgeTarihi").Text = ""
+                C(f, "DosyaSeçToolStripMenuItem").PerformClick()
+                Assert.Equal(1, iz.Mesajlar.Count)
+                C(f, "txtBelgeTarihi").Text = tarih
+                iz.Mesajlar.Clear()
                 ' The watcher meets the form while its Load still asks for the file; the rows come after that.
                 Ac(Of IF_frmExcelBelgeImport)(iz, Sub(x) Sonra(Function() C(x, "lblToplamKayitSayisi1").Text <> "0", Sub()
                                                                                                                   Assert.Equal(2, CInt(C(x, "EXCELGW").DataRowCount))
@@ -764,6 +788,41 @@ Public Class BelgeIslemTests
             Belgede(iz, "Satış Faturası", ind, 2, Sub(f) Return)
         End Using
         Assert.Equal({"2 0", "3 2"}, S("SELECT STOKIND, CIKAN FROM TBLSTOKHAREKETLERI ORDER BY STOKIND"))
+    End Sub
+
+    <Fact>
+    Public Sub BosMiktarliSatirYaymayiVeKdvSifirlamayiDurdurmaz()
+        Dim ind = Olustur("Satış Faturası", 2, 2, 1, 10, 3, 2, 5, 2, 3, 10)
+        OleHelper.ExecSQL("UPDATE TBLFATHAREKET SET MIKTAR = NULL WHERE BIRIMIND = 3")
+        Using iz As New FormIzleyici(DialogResult.Yes)
+            Belgede(iz, "Satış Faturası", ind, 2, Sub(f)
+                Dim gw = C(f, "FATURAGRIDVIEW")
+                ' The line with no quantity is said and skipped; the lines after it still get the value.
+                gw.FocusedRowHandle = 0
+                gw.SetRowCellValue(0, "ISK1", 5)
+                gw.FocusedColumn = gw.Columns("ISK1")
+                C(f, "SeçiliDeğeriYayToolStripMenuItem").PerformClick()
+                Assert.Equal({"5", "5"}, S("SELECT ISK1 FROM TBLFATHAREKET WHERE BIRIMIND = 2 ORDER BY IND"))
+                Assert.Equal(1, iz.Mesajlar.Count)
+                ' So does zeroing the VAT rates for tax type G.
+                iz.Mesajlar.Clear()
+                Cagir(f, "txtVergiTipi_Click")
+                C(f, "txtVergiTipi").Text = "G"
+                Assert.Equal({"0", "0"}, S("SELECT KDV FROM TBLFATHAREKET WHERE BIRIMIND = 2 ORDER BY IND"))
+                Assert.Equal(2, iz.Mesajlar.Count)
+            End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PerakendeHesaplamaBosMiktarliSatirdaDurmaz()
+        Dim ind = Olustur("Alış Faturası", 2, 3, 1, 4, 2, 2, 8)
+        OleHelper.ExecSQL("UPDATE TBLFATHAREKET SET MIKTAR = NULL WHERE BIRIMIND = 3")
+        Using iz As New FormIzleyici
+            Belgede(iz, "Alış Faturası", ind, 2, Sub(f) f.PERAKENDEFATURAHESAPLA(ind, "Alış Faturası", "FAT", "MERKEZ", "", "TL", "", "", "", ""))
+        End Using
+        ' The line after the one with no quantity still gives its card the cost: 8 less 18 % VAT.
+        Assert.Equal({"6,78"}, S("SELECT ROUND(MALIYET, 2) FROM TBLSTOKBIRIM WHERE STOKIND = 2"))
     End Sub
 
     <Fact>

@@ -46,8 +46,8 @@ Partial Public Class IF_frmStokBelge
         Catch ex As Exception
 
         End Try
-        Try
-            For Each SATIRLAR As DataRow In SatirTablosu.Rows
+        For Each SATIRLAR As DataRow In SatirTablosu.Rows
+            Try
                 Dim SATIRIND As String = SATIRLAR("IND").ToString
                 Dim STOKIND As String = SATIRLAR("STOKIND").ToString
                 ANADEGER = Convert.ToDecimal(SATIRLAR("MIKTAR").ToString)
@@ -160,10 +160,10 @@ Partial Public Class IF_frmStokBelge
 
                 End Try
 
-            Next
-        Catch ex As Exception
+            Catch ex As Exception
 
-        End Try
+            End Try
+        Next
 
 
     End Sub
@@ -192,7 +192,8 @@ Partial Public Class IF_frmStokBelge
                 Dim KDVTop As Decimal = New Decimal()
                 Dim GenTop As Decimal = New Decimal()
                 ' Any textbox that does not parse as a date or decimal throws here, and the whole
-                ' header and account sync is skipped silently.
+                ' header and account sync is skipped. Once the form is shown, the message says so;
+                ' while a document loads, its boxes are still being filled one by one.
                 BelgeKayitTarihi = Convert.ToDateTime(txtBelgeTarihi.Text)
                 KurORJ = Convert.ToDecimal(txtKurORJ.Text)
                 Masraf = Convert.ToDecimal(txtAltMasraf.Text)
@@ -264,10 +265,11 @@ Partial Public Class IF_frmStokBelge
                             txtOK3.Text,
                             TXT_ALTACIKLAMA.Text,
                             Convert.ToDateTime(txtBelgeTarihi.Text).ToString("yyyy-MM-dd"),
-                            Convert.ToDecimal(txtKurORJ.Text).ToString("n4").Replace(",", "."),
+                            Convert.ToDecimal(txtKurORJ.Text).ToString("n4").Replace(".", "").Replace(",", "."),
                             CStr(_BelgeIND),
                             _BelgeTipi)
                     Catch ex As Exception
+                        MsgBox(ex.ToString)
                     End Try
                     Try
                         ' BELGETUTAR on every stock movement of the document carries the
@@ -279,11 +281,11 @@ Partial Public Class IF_frmStokBelge
                             CStr(_BelgeIND),
                             _BelgeTipi)
                     Catch ex As Exception
-
+                        MsgBox(ex.ToString)
                     End Try
                 End If
             Catch ex As Exception
-
+                If Visible Then MsgBox(ex.Message)
             End Try
 
         Catch ex As Exception

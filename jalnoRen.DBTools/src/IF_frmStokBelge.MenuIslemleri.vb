@@ -84,8 +84,8 @@ Partial Public Class IF_frmStokBelge
             ' The display text, not the raw cell value, is what gets copied to every row.
             Dim SecilenDeger As String = FATURAGRIDVIEW.GetFocusedRowCellDisplayText(AlanAdi)
 
-            ' TESLIMSARTI and TASIMASEKLI pass this check and are set in the grid, but they are
-            ' not among the columns the UPDATE below writes.
+            ' TESLIMSARTI and TASIMASEKLI are set in the grid and written by the UPDATE below, as the
+            ' number columns are.
             If AlanAdi = "MIKTAR" Or AlanAdi = "BIRIMFIYAT" Or AlanAdi = "KDV" Or AlanAdi = "ISK1" Or AlanAdi = "ISK2" Or
                 AlanAdi = "ISK3" Or AlanAdi = "OPSIYON" Or AlanAdi = "MASRAF" Or AlanAdi = "TESLIMSARTI" Or AlanAdi = "TASIMASEKLI" Then
 
@@ -108,35 +108,36 @@ Partial Public Class IF_frmStokBelge
                     ' this is -1, so the loop is skipped and only the recalculation runs.
                     Dim SATIRSAYISIson As Int32 = FATURAGRIDVIEW.DataRowCount - 1
 
-                    ' A failed UPDATE only shows its message, and the loop goes on to the next
-                    ' row. A cell that does not convert to Decimal throws outside that handler,
-                    ' ends the loop in the outer handler and skips the recalculation below.
+                    ' A line whose cells do not convert to Decimal, or whose UPDATE fails, only
+                    ' shows its message, and the loop goes on to the next row.
                     For i As Int32 = 0 To SATIRSAYISIson Step 1
                         'SECİLEN DEGERİ YAY
                         FATURAGRIDVIEW.SetRowCellValue(i, AlanAdi, SecilenDeger)
 
-                        STOKIND = FATURAGRIDVIEW.GetRowCellValue(i, "IND").ToString()
-                        BIRIMFIYAT = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "BIRIMFIYAT").ToString())
-                        KDV = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "KDV").ToString)
-
-                        MIKTAR = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "MIKTAR").ToString)
-                        ISK1 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK1").ToString)
-                        ISK2 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK2").ToString)
-                        ISK3 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK3").ToString)
-                        OPSIYON = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "OPSIYON").ToString)
-                        MASRAF = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "MASRAF").ToString)
-                        ' The line amount is price times quantity only. Discounts, KDV and MASRAF
-                        ' are stored but not applied here. Example: 12.50 × 4 = 50.00.
-                        TUTAR = BIRIMFIYAT * MIKTAR
-
                         Dim DCOMMAND As OleDb.OleDbCommand
                         Dim langCNDB As New OleDb.OleDbConnection("File Name = " + OleHelper.UDLFile)
                         Try
+                            STOKIND = FATURAGRIDVIEW.GetRowCellValue(i, "IND").ToString()
+                            BIRIMFIYAT = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "BIRIMFIYAT").ToString())
+                            KDV = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "KDV").ToString)
+
+                            MIKTAR = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "MIKTAR").ToString)
+                            ISK1 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK1").ToString)
+                            ISK2 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK2").ToString)
+                            ISK3 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK3").ToString)
+                            OPSIYON = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "OPSIYON").ToString)
+                            MASRAF = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "MASRAF").ToString)
+                            ' The line amount is price times quantity only. Discounts, KDV and MASRAF
+                            ' are stored but not applied here. Example: 12.50 × 4 = 50.00.
+                            TUTAR = BIRIMFIYAT * MIKTAR
+
                             langCNDB.Open()
                             ' OLE DB binds each ? by position, not by name, so the AddWithValue
                             ' calls below must stay in the same order as the SET columns, followed
                             ' by the WHERE key.
-                            DCOMMAND = New OleDb.OleDbCommand("UPDATE TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "HAREKET SET MIKTAR = ?,BIRIMFIYAT = ?,KDV=?,ISK1=?,ISK2=?,ISK3=?,OPSIYON=?,TUTAR=?,MASRAF=? WHERE IND = ?", langCNDB)
+                            DCOMMAND = New OleDb.OleDbCommand("UPDATE TBL" & Belge.BelgeTipi_TABLO(Me.Text) & "HAREKET SET TESLIMSARTI = ?,TASIMASEKLI = ?,MIKTAR = ?,BIRIMFIYAT = ?,KDV=?,ISK1=?,ISK2=?,ISK3=?,OPSIYON=?,TUTAR=?,MASRAF=? WHERE IND = ?", langCNDB)
+                            DCOMMAND.Parameters.AddWithValue("TESLIMSARTI", FATURAGRIDVIEW.GetRowCellValue(i, "TESLIMSARTI"))
+                            DCOMMAND.Parameters.AddWithValue("TASIMASEKLI", FATURAGRIDVIEW.GetRowCellValue(i, "TASIMASEKLI"))
                             DCOMMAND.Parameters.AddWithValue("MIKTAR", MIKTAR)
                             DCOMMAND.Parameters.AddWithValue("BIRIMFIYAT", BIRIMFIYAT)
                             DCOMMAND.Parameters.AddWithValue("KDV", KDV)
@@ -362,31 +363,34 @@ Partial Public Class IF_frmStokBelge
                                     Dim OPSIYON As Decimal
                                     Dim MASRAF As Decimal
 
-                                    Dim SATIRSAYISIson As Int32 = FATURAGRIDVIEW.RowCount - 1
+                                    ' The data rows only (RowCount also counts the new item
+                                    ' row). A line whose cells do not convert, or whose UPDATE
+                                    ' fails, shows its message, and the next row goes on.
+                                    Dim SATIRSAYISIson As Int32 = FATURAGRIDVIEW.DataRowCount - 1
 
                                     For i As Int32 = 0 To SATIRSAYISIson Step 1
                                         'SECİLEN DEGERİ YAY
                                         FATURAGRIDVIEW.SetRowCellValue(i, AlanAdi, SecilenDeger)
 
-                                        STOKIND = FATURAGRIDVIEW.GetRowCellValue(i, "IND").ToString()
-                                        BIRIMFIYAT = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "BIRIMFIYAT").ToString())
-                                        KDV = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "KDV").ToString)
-
-                                        MIKTAR = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "MIKTAR").ToString)
-                                        ISK1 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK1").ToString)
-                                        ISK2 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK2").ToString)
-                                        ISK3 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK3").ToString)
-                                        OPSIYON = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "OPSIYON").ToString)
-                                        MASRAF = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "MASRAF").ToString)
-
-                                        ' Unlike the spread handler, this one writes the price and
-                                        ' the new amount back into the grid. Example: 12.50 × 4
-                                        ' sets TUTAR to 50.00.
-                                        FATURAGRIDVIEW.SetRowCellValue(i, "BIRIMFIYAT", BIRIMFIYAT)
-                                        TUTAR = BIRIMFIYAT * MIKTAR
-                                        FATURAGRIDVIEW.SetRowCellValue(i, "TUTAR", TUTAR)
-
                                         Try
+                                            STOKIND = FATURAGRIDVIEW.GetRowCellValue(i, "IND").ToString()
+                                            BIRIMFIYAT = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "BIRIMFIYAT").ToString())
+                                            KDV = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "KDV").ToString)
+
+                                            MIKTAR = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "MIKTAR").ToString)
+                                            ISK1 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK1").ToString)
+                                            ISK2 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK2").ToString)
+                                            ISK3 = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "ISK3").ToString)
+                                            OPSIYON = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "OPSIYON").ToString)
+                                            MASRAF = Convert.ToDecimal(FATURAGRIDVIEW.GetRowCellValue(i, "MASRAF").ToString)
+
+                                            ' Unlike the spread handler, this one writes the price and
+                                            ' the new amount back into the grid. Example: 12.50 × 4
+                                            ' sets TUTAR to 50.00.
+                                            FATURAGRIDVIEW.SetRowCellValue(i, "BIRIMFIYAT", BIRIMFIYAT)
+                                            TUTAR = BIRIMFIYAT * MIKTAR
+                                            FATURAGRIDVIEW.SetRowCellValue(i, "TUTAR", TUTAR)
+
                                             ' This one connection serves every row. It is closed
                                             ' on both paths because Open on an already open
                                             ' connection throws, and that would fail every later
@@ -543,18 +547,23 @@ Partial Public Class IF_frmStokBelge
     Private Sub DosyaSeçToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DosyaSeçToolStripMenuItem.Click
         Dim BelgeImportForm As New IF_frmExcelBelgeImport
         ' The date text is parsed with the current culture. IND and CARIIND below must hold
-        ' integers.
-        BelgeImportForm._Tarih = Convert.ToDateTime(txtBelgeTarihi.Text)
-        ' Series and number are joined with no separator. Example: "A" and "000123" give
-        ' "A000123".
-        BelgeImportForm._BelgeNo = txtBelgeSeri.Text & txtBelgeNo.Text
-        BelgeImportForm._IslemTipi = txtIslemTipi.Text
-        BelgeImportForm._EvrakTipi = txtEvrakTipi.Text
-        BelgeImportForm._Sube = txtSube.Text
-        BelgeImportForm._BelgeTipi = Me.Text
+        ' integers; if one of these does not convert, the message is shown and no import opens.
+        Try
+            BelgeImportForm._Tarih = Convert.ToDateTime(txtBelgeTarihi.Text)
+            ' Series and number are joined with no separator. Example: "A" and "000123" give
+            ' "A000123".
+            BelgeImportForm._BelgeNo = txtBelgeSeri.Text & txtBelgeNo.Text
+            BelgeImportForm._IslemTipi = txtIslemTipi.Text
+            BelgeImportForm._EvrakTipi = txtEvrakTipi.Text
+            BelgeImportForm._Sube = txtSube.Text
+            BelgeImportForm._BelgeTipi = Me.Text
 
-        BelgeImportForm._BelgeIND = Convert.ToInt32(IND.Text)
-        BelgeImportForm._CariIND = Convert.ToInt32(CARIIND.Text)
+            BelgeImportForm._BelgeIND = Convert.ToInt32(IND.Text)
+            BelgeImportForm._CariIND = Convert.ToInt32(CARIIND.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         BelgeImportForm.ShowDialog(Me)
         ' The recalculation and reload run whether the import dialog was confirmed or cancelled.

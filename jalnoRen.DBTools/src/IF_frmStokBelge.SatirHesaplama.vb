@@ -259,8 +259,9 @@ Partial Public Class IF_frmStokBelge
             End Try
 
             ' One connection is opened and closed separately for each step, with no transaction.
-            ' Each step's failure is swallowed, so the row can be saved while the stock movement
-            ' or the price update fails.
+            ' A failed row update shows its message and stops before the later steps. Their
+            ' failures are swallowed, so the row can be saved while the stock movement or the
+            ' price update fails.
             Dim FaturaSatirGuncelle As OleDbConnection = New OleDbConnection("File Name = " + OleHelper.UDLFile + "")
             Try
                 FaturaSatirGuncelle.Open()
@@ -293,7 +294,7 @@ Partial Public Class IF_frmStokBelge
                 FaturaSatirGuncelleKomut.Parameters.AddWithValue("BIRIMMIKTAR", ValBirimMiktar)
                 ' The grid keeps GERCEKTOPLAM in document currency, but the table stores it
                 ' divided by the rate in txtKurORJ. An empty or zero rate throws here, so the
-                ' Catch skips the whole row update.
+                ' Catch skips the whole row update and the steps after it.
                 FaturaSatirGuncelleKomut.Parameters.AddWithValue("GERCEKTOPLAM", ValTOPLAM / Convert.ToDecimal(txtKurORJ.Text))
                 FaturaSatirGuncelleKomut.Parameters.AddWithValue("NETFIYAT", ValNETFIYAT)
                 FaturaSatirGuncelleKomut.Parameters.AddWithValue("IND", If(SatirIND, ""))
@@ -301,6 +302,9 @@ Partial Public Class IF_frmStokBelge
                 FaturaSatirGuncelle.Close()
             Catch ex As Exception
                 FaturaSatirGuncelle.Close()
+                MessageBox.Show(ex.Message)
+                HESAPLA(Convert.ToInt32(IND.Text), Me.Text)
+                Exit Sub
             End Try
             ' The stock movement check matches the caption with Contains, while the purchase price
             ' check below needs an exact caption.
